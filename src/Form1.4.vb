@@ -1,0 +1,583 @@
+Imports System.IO
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Public Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The version setting is overwritten on every load and then shown in the Version label.
+        My.Settings.VersionNumber = "2.4"
+
+        ' The tab is disabled just before this test, so the block below runs on every load.
+        Me.BaHTab.Enabled = False
+
+        If BaHTab.Enabled = False Then
+
+            AfterCAJGroupBox.Hide()
+
+            VIPOnly.Show()
+
+            ' Checking this item makes the tab selection below choose index 1.
+            Me.ShrinkAOSToolStripMenuItem.Checked = True
+            ' Answering Yes leaves NewToApp True, so the prompt appears again on the next start;
+            ' only No turns it off.
+            If My.Settings.NewToApp = True Then
+                Dim msg1 = "Are you new to AlviVex? Click 'Yes' to be taken to the Help/How To Menu. Click 'No' if you already know what to do. Selections will be saved to avoid future start-up message boxes."
+                Dim title1 = "Are you new to AlviVex?"
+                ' DefaultButton2 makes No the default, so pressing Enter dismisses the prompt for
+                ' good.
+                Dim style1 = MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2
+                Dim response1 = MsgBox(msg1, style1, title1)
+                If response1 = MsgBoxResult.Yes Then
+                    My.Settings.NewToApp = True
+                    HowTo.Show()
+                    HowTo.TopMost = True
+                Else
+                    My.Settings.NewToApp = False
+                End If
+            End If
+        End If
+
+        Version.Text = "Version: " & My.Settings.VersionNumber
+        VersionTextFilter = New NumberOnlyTextbox(VersionText, True, True, AddressOf M_OnKeyDown)
+        SkinsMenu()
+        AlwaysOnTop()
+        ' The folder list must be filled before the saved name is selected below, or the selection
+        ' finds no matching item.
+        RefreshOSFolders()
+        OSFolder.Text = My.Settings.InstallDir
+        OTASave.Text = My.Settings.OTADir
+        OSFolderBox.SelectedItem = My.Settings.OSFolderBox
+        DeviceComboBox.SelectedItem = "Choose Device"
+        FileType.SelectedItem = "File Type"
+        Browse.Select()
+        ' Reapplies the whole language group so each language box matches the master box.
+        If Me.RemoveLangs.Checked = True Then 'makes sure that the removing all languages actually removes all the languages
+            RemoveAllLangs(True)
+        End If
+
+        ' The first checked menu item wins; with none checked, tab 0 is shown.
+        If Me.ShrinkAOSToolStripMenuItem.Checked Then
+            TabControl1.SelectedIndex = 1
+        ElseIf Me.CreateAJADToolStripMenuItem.Checked Then
+            TabControl1.SelectedIndex = 2
+        ElseIf Me.OTADownloaderToolStripMenuItem.Checked Then
+            TabControl1.SelectedIndex = 3
+        ElseIf Me.BuildAHybridToolStripMenuItem.Checked Then
+            TabControl1.SelectedIndex = 4
+        ElseIf Me.PhoneToolsToolStripMenuItem.Checked Then
+            TabControl1.SelectedIndex = 5
+        ElseIf Me.OtherToolStripMenuItem.Checked Then
+            TabControl1.SelectedIndex = 6
+        Else
+            TabControl1.SelectedIndex = 0
+        End If
+
+        ' The save target follows the Save2Shrink option: the install folder or the CaJ folder.
+        If Me.Save2Shrink.Checked = True Then
+            SaveTo.Text = My.Settings.InstallDir
+        Else
+            SaveTo.Text = My.Settings.CaJDir
+        End If
+        If My.Settings.ShowOverTheTop = True Then
+            Advanced.Show()
+        Else
+            Advanced.Hide()
+        End If
+
+        ' Each test is a substring match on the whole path, and the first match wins, so a folder
+        ' whose path contains any of these numbers anywhere picks that model. 9100 is tested
+        ' before 9105 and both map to the same entry. An empty path matches nothing and leaves
+        ' "Choose Device".
+        If OSFolder.Text Is Nothing Then
+
+        ElseIf OSFolder.Text.Contains(9700) = True Then
+            DeviceComboBox.SelectedItem = "9700 (Bold)"
+
+        ElseIf OSFolder.Text.Contains(9630) = True Then
+            DeviceComboBox.SelectedItem = "9630 (Tour)"
+
+        ElseIf OSFolder.Text.Contains(9780) = True Then
+            DeviceComboBox.SelectedItem = "9780 (Bold)"
+
+        ElseIf OSFolder.Text.Contains(9550) = True Then
+            DeviceComboBox.SelectedItem = "9550 (Storm 2)"
+
+        ElseIf OSFolder.Text.Contains(9530) = True Then
+            DeviceComboBox.SelectedItem = "9530 (Storm)"
+
+        ElseIf OSFolder.Text.Contains(9650) = True Then
+            DeviceComboBox.SelectedItem = "9650 (Bold)"
+
+        ElseIf OSFolder.Text.Contains(9800) = True Then
+            DeviceComboBox.SelectedItem = "9800 (Torch)"
+
+        ElseIf OSFolder.Text.Contains(9300) = True Then
+            DeviceComboBox.SelectedItem = "9300 (Curve 3G)"
+
+        ElseIf OSFolder.Text.Contains(9330) = True Then
+            DeviceComboBox.SelectedItem = "9330 (Curve 3G)"
+
+        ElseIf OSFolder.Text.Contains(9100) = True Then
+            DeviceComboBox.SelectedItem = "9100/9105 (Pearl 3G)"
+
+        ElseIf OSFolder.Text.Contains(9105) = True Then
+            DeviceComboBox.SelectedItem = "9100/9105 (Pearl 3G)"
+
+        ElseIf OSFolder.Text.Contains(9520) = True Then
+            DeviceComboBox.SelectedItem = "9520 (Storm 2)"
+
+        ElseIf OSFolder.Text.Contains(9500) = True Then
+            DeviceComboBox.SelectedItem = "9500 (Storm)"
+
+        ElseIf OSFolder.Text.Contains(9000) = True Then
+            DeviceComboBox.SelectedItem = "9000 (Bold)"
+
+        ElseIf OSFolder.Text.Contains(8900) = True Then
+            DeviceComboBox.SelectedItem = "8900 (Curve)"
+
+        ElseIf OSFolder.Text.Contains(8520) = True Then
+            DeviceComboBox.SelectedItem = "8520 (Gemini)"
+
+        ElseIf OSFolder.Text.Contains(8330) = True Then
+            DeviceComboBox.SelectedItem = "8330 (Curve)"
+
+        ElseIf OSFolder.Text.Contains(8130) = True Then
+            ' SelectedItem only selects a value already in Items, so the Pearl models are added to
+            ' the list before being selected.
+            DeviceComboBox.Items.Add("8130 (Pearl)")
+            DeviceComboBox.SelectedItem = "8130 (Pearl)"
+
+        ElseIf OSFolder.Text.Contains(8120) = True Then
+            DeviceComboBox.Items.Add("8120 (Pearl)")
+            DeviceComboBox.SelectedItem = "8120 (Pearl)"
+
+        ElseIf OSFolder.Text.Contains(8110) = True Then
+            DeviceComboBox.Items.Add("8110 (Pearl)")
+            DeviceComboBox.SelectedItem = "8110 (Pearl)"
+
+        ElseIf OSFolder.Text.Contains(8100) = True Then
+            DeviceComboBox.Items.Add("8100 (Pearl)")
+            DeviceComboBox.SelectedItem = "8100 (Pearl)"
+        End If
+        If CheckAtStartToolStripMenuItem.Checked = True Then
+            CheckForUpdates()
+        End If
+
+    End Sub
+    ''' <summary>
+    ''' Folder names, not full paths, are listed. With no LoaderDir the list stays empty after
+    ''' Clear.
+    ''' </summary>
+    Public Sub RefreshOSFolders()
+        OSFolderBox.Items.Clear() 'Load folders all folders that contain BlackBerry OSs/JADs for this program.
+        Dim folder As Object
+        ' FileSystemObject is late-bound COM, so member names on fs and folder are not checked
+        ' until run time.
+        Dim fs As Object = CreateObject("Scripting.FileSystemObject")
+
+        ' FindLoaderFolder runs first so LoaderDir is read only after it has had the chance to set
+        ' it.
+        FindLoaderFolder()
+        If My.Settings.LoaderDir = "" Then 'If no LoaderDir folder then no OS's to choose from
+        Else
+            folder = fs.GetFolder(My.Settings.LoaderDir)
+            For Each f In folder.SubFolders
+                OSFolderBox.Items.Add(f.Name)
+            Next
+        End If
+    End Sub
+    ''' <summary>
+    ''' Closes the helper windows together with the main form.
+    ''' </summary>
+    Private Sub Form1_Closing(ByVal sender As Object, ByVal e As EventArgs) Handles Me.FormClosing
+        If ChangesLog.Visible Then
+            ChangesLog.Close()
+        End If
+        If HowTo.Visible Then
+            HowTo.Close()
+        End If
+    End Sub
+    Public Sub Browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Browse.Click
+        ToolStripStatusLabel1.Text = "Browsing... (Select the install folder of your OS)"
+        ' Only the non-x86 path is tested; otherwise the dialog starts at the x86 path without
+        ' checking that it exists.
+        If My.Computer.FileSystem.DirectoryExists("C:\Program Files\Common Files\Research In Motion\Shared\Loader Files\") Then
+            With FolderBrowserDialog1
+                .SelectedPath = "C:\Program Files\Common Files\Research In Motion\Shared\Loader Files"
+                .ShowNewFolderButton = False
+                .Description = "Navigate to your current OS Install folder (Not the Java or CDMA):"
+            End With
+        Else
+            With FolderBrowserDialog1
+                .SelectedPath = "C:\Program Files (x86)\Common Files\Research In Motion\Shared\Loader Files"
+                .ShowNewFolderButton = False
+                .Description = "Navigate to your current OS Install folder (Not the Java or CDMA):"
+            End With
+        End If
+        If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ' A trailing backslash is stored, so later joins such as InstallDir & "\Java\" produce
+            ' a doubled separator.
+            OSFolder.Text = FolderBrowserDialog1.SelectedPath & "\"
+            My.Settings.InstallDir = FolderBrowserDialog1.SelectedPath & "\"
+            GetFolderSize(OSFolder.Text & "/Java/", False)
+        End If
+        ' This runs whether or not a folder was chosen, so Cancel also saves settings and shows
+        ' the selected message.
+        My.Settings.Save()
+        ToolStripStatusLabel1.Text = "OS Folder selected. Shrink Away!"
+    End Sub
+    Protected Overloads Sub RemoveLangs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveLangs.Click
+        If RemoveLangs.Checked = True Then
+            RemoveAllLangs(True)
+        ElseIf RemoveLangs.Checked = False Then
+            RemoveAllLangs(False)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The master box is set as well, so calls from code such as SelectAll or load leave it
+    ''' matching its members. The other group setters follow the same pattern.
+    ''' </summary>
+    Public Sub RemoveAllLangs(ByVal Variable As Boolean)
+        RemoveLangs.Checked = Variable
+        Afrikaans.Checked = Variable
+        Arabic.Checked = Variable
+        Catalan.Checked = Variable
+        Chinese.Checked = Variable
+        Czech.Checked = Variable
+        Danish.Checked = Variable
+        Dutch.Checked = Variable
+        French.Checked = Variable
+        Galician.Checked = Variable
+        German.Checked = Variable
+        Greek.Checked = Variable
+        Hebrew.Checked = Variable
+        Hindi.Checked = Variable
+        Hungarian.Checked = Variable
+        Indonesian.Checked = Variable
+        Italian.Checked = Variable
+        Japanese.Checked = Variable
+        Korean.Checked = Variable
+        Norwegian.Checked = Variable
+        Polish.Checked = Variable
+        Portuguese.Checked = Variable
+        Romanian.Checked = Variable
+        Russian.Checked = Variable
+        Spanish.Checked = Variable
+        Swedish.Checked = Variable
+        Thai.Checked = Variable
+        Turkish.Checked = Variable
+        UKEnglish.Checked = Variable
+        Vietnamese.Checked = Variable
+        Financial.Checked = Variable
+        Legal.Checked = Variable
+        Medical.Checked = Variable
+    End Sub
+
+    Public Sub RemoveGames_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveGames.Click
+        If RemoveGames.Checked = True Then
+            RemoveAllGames(True)
+        End If
+        If RemoveGames.Checked = False Then
+            RemoveAllGames(False)
+        End If
+    End Sub
+
+    Public Sub RemoveAllGames(ByVal Variable As Boolean)
+        RemoveGames.Checked = Variable
+        BlockBreaker.Checked = Variable
+        Bejeweled.Checked = Variable
+        Brickbreaker.Checked = Variable
+        Klondike.Checked = Variable
+        Monoply.Checked = Variable
+        Peggle.Checked = Variable
+        Sudoku.Checked = Variable
+        Tetris.Checked = Variable
+        Texas.Checked = Variable
+        TheSims.Checked = Variable
+        WordMole.Checked = Variable
+    End Sub
+
+
+    Protected Overloads Sub RemoveDocsToGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveDocsToGo.Click
+        If RemoveDocsToGo.Checked = True Then
+            RemoveDocs2Go(True)
+        End If
+        If RemoveDocsToGo.Checked = False Then
+            RemoveDocs2Go(False)
+        End If
+    End Sub
+
+    Public Sub RemoveDocs2Go(ByVal Variable As Boolean)
+        RemoveDocsToGo.Checked = Variable
+        SheetToGo.Checked = Variable
+        SlideshowsToGo.Checked = Variable
+        WordToGo.Checked = Variable
+    End Sub
+
+    Protected Overloads Sub RemoveIM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveIM.Click
+        If RemoveIM.Checked = True Then
+            RemoveIMs(True)
+        End If
+        If RemoveIM.Checked = False Then
+            RemoveIMs(False)
+        End If
+    End Sub
+
+    Public Sub RemoveIMs(ByVal Variable As Boolean)
+        RemoveIM.Checked = Variable
+        AIM.Checked = Variable
+        BBM.Checked = Variable
+        Facebook.Checked = Variable
+        Fetion.Checked = Variable
+        Feeds.Checked = Variable
+        Flickr.Checked = Variable
+        Gmail.Checked = Variable
+        Google.Checked = Variable
+        ICQ.Checked = Variable
+        MSN.Checked = Variable
+        MySpace.Checked = Variable
+        Twitter.Checked = Variable
+        Yahoo.Checked = Variable
+    End Sub
+
+
+    Protected Overloads Sub RemoveFonts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveFonts.Click
+        If RemoveFonts.Checked = True Then
+            RemoveAllFonts(True)
+        End If
+        If RemoveFonts.Checked = False Then
+            RemoveAllFonts(False)
+        End If
+    End Sub
+
+    Public Sub RemoveAllFonts(ByVal Variable As Boolean)
+        RemoveFonts.Checked = Variable
+        Arial.Checked = Variable
+        ArabicFont.Checked = Variable
+        Courier.Checked = Variable
+        European.Checked = Variable
+        Georgia.Checked = Variable
+        Indic.Checked = Variable
+        JapaneseFont.Checked = Variable
+        Misc.Checked = Variable
+        Tahoma.Checked = Variable
+        Times.Checked = Variable
+        Trebuchet.Checked = Variable
+        Verdana.Checked = Variable
+    End Sub
+
+
+    Protected Overloads Sub RemoveDefaults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveDefaults.Click
+        If RemoveDefaults.Checked = True Then
+            RemoveDefault(True)
+        End If
+        If RemoveDefaults.Checked = False Then
+            RemoveDefault(False)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Ringtones is cleared with the group but never set by it; SelectAll asks about it separately.
+    ''' </summary>
+    Public Sub RemoveDefault(ByVal Variable As Boolean)
+        RemoveDefaults.Checked = Variable
+        Backgrounds.Checked = Variable
+        Music.Checked = Variable
+        ' Turning the group on keeps whatever the user chose for Ringtones.
+        If Variable = False Then
+            Ringtones.Checked = False
+        End If
+        Themes.Checked = Variable
+        Videos.Checked = Variable
+    End Sub
+
+    Protected Overloads Sub RemoveAllApps_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveAllApps.Click
+        If RemoveAllApps.Checked = True Then
+            RemoveApps(True)
+        ElseIf RemoveAllApps.Checked = False Then
+            RemoveApps(False)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Backgrounds, Themes and Videos also belong to the defaults group, so toggling this master
+    ''' box changes them too.
+    ''' </summary>
+    Public Sub RemoveApps(ByVal Variable As Boolean)
+        RemoveAllApps.Checked = Variable
+        AppWorld.Checked = Variable
+        AppCenter.Checked = Variable
+        ATTHotSpot.Checked = Variable
+        Backup.Checked = Variable
+        BBMaps.Checked = Variable
+        CityID.Checked = Variable
+        DoDCerts.Checked = Variable
+        Backgrounds.Checked = Variable
+        Themes.Checked = Variable
+        Videos.Checked = Variable
+        EventLog.Checked = Variable
+        HelpFiles.Checked = Variable
+        ITPolicyViewer.Checked = Variable
+        LunarCalendar.Checked = Variable
+        MemoPad.Checked = Variable
+        MusicCN.Checked = Variable
+        Movitalk.Checked = Variable
+        MyFaves.Checked = Variable
+        Stock.Checked = Variable
+        OTAUpgrade.Checked = Variable
+        PassApps.Checked = Variable
+        Podcasts.Checked = Variable
+        SetupWiz.Checked = Variable
+        SimCard.Checked = Variable
+        Slacker.Checked = Variable
+        SuretypeT12.Checked = Variable
+        SMime.Checked = Variable
+        MobileBackup.Checked = Variable
+        Tasks.Checked = Variable
+        TeleNav.Checked = Variable
+        TTY.Checked = Variable
+        VcastMusic.Checked = Variable
+        Vcast.Checked = Variable
+        VZWPTT.Checked = Variable
+        VVM.Checked = Variable
+        Vodafone.Checked = Variable
+        VNR.Checked = Variable
+        VAD.Checked = Variable
+        VZNav.Checked = Variable
+        YouTube.Checked = Variable
+    End Sub
+
+
+    Protected Overloads Sub SelectAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAll.Click
+        RemoveAllLangs(True)
+        RemoveApps(True)
+        RemoveDocs2Go(True)
+        RemoveIMs(True)
+        RemoveDefault(True)
+        RemoveAllFonts(True)
+        RemoveAllGames(True)
+
+        ' RemoveDefault leaves Ringtones unchanged, so the answer here decides it.
+        Dim msg = "Would you also like to remove the Default Ringtones?"
+        Dim title = "Remove Default Ringtones?"
+        ' DefaultButton2 makes No the default, which keeps the ringtones.
+        Dim style = MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2
+        Dim response = MsgBox(msg, style, title)
+        If response = MsgBoxResult.Yes Then
+            Ringtones.Checked = True
+            ToolStripStatusLabel1.Text = "All options have been selected."
+        Else
+            Ringtones.Checked = False
+            ToolStripStatusLabel1.Text = "All options have been selected except for the what you've said no to."
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' RemoveDefault runs last, after RemoveApps has already cleared Backgrounds, Themes and
+    ''' Videos.
+    ''' </summary>
+    Protected Overloads Sub SelectNone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectNone.Click
+        RemoveAllLangs(False)
+        RemoveApps(False)
+        RemoveDocs2Go(False)
+        RemoveIMs(False)
+        RemoveAllFonts(False)
+        RemoveAllGames(False)
+        RemoveDefault(False)
+        ToolStripStatusLabel1.Text = "All options have been deselected."
+    End Sub
+    Public Sub Shrink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Shrink.Click
+        ShrinkInitiate()
+    End Sub
+    ''' <summary>
+    ''' An empty path or a Loader Files root is rejected before any files are moved. The root checks
+    ''' are exact string comparisons.
+    ''' </summary>
+    Public Sub ShrinkInitiate()
+        If String.IsNullOrEmpty(OSFolder.Text) = True Then
+            MsgBox("You must place this .exe in your OS's Install folder and check the box below Browse. Otherwise, you must click Browse and choose the OS folder you would like Shrunk.")
+            ToolStripStatusLabel1.Text = "Make sure you place this!"
+
+
+        ElseIf OSFolder.Text = "C:\Program Files (x86)\Common Files\Research In Motion\Shared\Loader Files" Then
+            MsgBox("Make sure you choose your OS's install folder!")
+            ToolStripStatusLabel1.Text = "Make sure you choose your OS's install folder!"
+        ElseIf OSFolder.Text = "C:\Program Files\Common Files\Research In Motion\Shared\Loader Files" Then
+            MsgBox("Make sure you choose your OS's install folder!")
+            ToolStripStatusLabel1.Text = "Make sure you choose your OS's install folder!"
+
+        ElseIf OSFolder.Text = "D:\Program Files (x86)\Common Files\Research In Motion\Shared\Loader Files" Then
+            MsgBox("Make sure you choose your OS's install folder!")
+            ToolStripStatusLabel1.Text = "Make sure you choose your OS's install folder!"
+        ElseIf OSFolder.Text = "D:\Program Files\Common Files\Research In Motion\Shared\Loader Files" Then
+            MsgBox("Make sure you choose your OS's install folder!")
+            ToolStripStatusLabel1.Text = "Make sure you choose your OS's install folder!"
+
+        ElseIf OSFolder.Text = "E:\Program Files (x86)\Common Files\Research In Motion\Shared\Loader Files" Then
+            MsgBox("Make sure you choose your OS's install folder!")
+            ToolStripStatusLabel1.Text = "Make sure you choose your OS's install folder!"
+        ElseIf OSFolder.Text = "E:\Program Files\Common Files\Research In Motion\Shared\Loader Files" Then
+            MsgBox("Make sure you choose your OS's install folder!")
+            ToolStripStatusLabel1.Text = "Make sure you choose your OS's install folder!"
+        Else
+
+            ' RunWorkerAsync throws if the worker is already running, so a second request is
+            ' dropped here.
+            If ShrinkOSWorker.IsBusy Then Return
+            ShrinkOSWorker.RunWorkerAsync()
+            ' The button stays disabled so the shrink cannot be started twice.
+            Shrink.Enabled = False
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Command is "Shrink", "ShrinkALX", "PutBack" or "LiveShrink", compared case-sensitively; any
+    ''' other value does nothing. SearchString is a GetFiles wildcard pattern for the first three
+    ''' and an exact list entry for LiveShrink.
+    ''' </summary>
+    Public Sub MovingFiles(ByVal SearchString As String, ByVal Command As String)
+        Dim InstallDir = My.Settings.InstallDir
+        If Command = "Shrink" Then
+            ' Only the top level of Java is searched. Moving with overwrite True replaces a file
+            ' of the same name already in RemovedFiles. A missing folder makes GetFiles throw
+            ' instead of yielding nothing.
+            For Each ToGo In My.Computer.FileSystem.GetFiles(InstallDir & "\Java\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
+                Dim foo As New FileInfo(ToGo)
+                My.Computer.FileSystem.MoveFile(ToGo, InstallDir & "\Java\" & "RemovedFiles\" & foo.Name, True)
+            Next
+
+        ElseIf Command = "ShrinkALX" Then
+            ' The package root is searched, but matches go into the same Java\RemovedFiles folder
+            ' as Java files.
+            For Each ToGo In My.Computer.FileSystem.GetFiles(InstallDir & "\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
+                Dim foo As New FileInfo(ToGo)
+                My.Computer.FileSystem.MoveFile(ToGo, InstallDir & "\Java\" & "RemovedFiles\" & foo.Name, True)
+            Next
+
+        ElseIf Command = "PutBack" Then
+            ' Everything matching in RemovedFiles goes back into Java, including files that
+            ' ShrinkALX took from the package root.
+            For Each ToGo In My.Computer.FileSystem.GetFiles(InstallDir & "\Java\" & "RemovedFiles\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
+                Dim foo As New FileInfo(ToGo)
+                My.Computer.FileSystem.MoveFile(ToGo, InstallDir & "\Java\" & foo.Name, True)
+            Next
+
+        ElseIf Command = "LiveShrink" Then
+
+            ' Only names listed in JavaLoaderBox are recorded. CodList is space-separated with the
+            ' newest entry first, so "c" added to "b a" gives "c b a", and added to an empty list
+            ' gives "c ". Contains is a substring test, so a name that appears inside an existing
+            ' entry is not added.
+            If JavaLoaderBox.Items.Contains(SearchString) Then
+                If My.Settings.CodList.Contains(SearchString) Then
+                Else
+                    My.Settings.CodList = SearchString & " " & My.Settings.CodList
+                End If
+            End If
+        End If
+    End Sub
+
+
+End Class
