@@ -4,7 +4,7 @@ Imports System.Net
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim NumberOnly As NumberOnlyTextbox
+    Dim VersionTextFilter As NumberOnlyTextbox
 
     Public Sub BBMCP_Click(sender As System.Object, e As System.EventArgs) Handles BBMCP.Click
         ToolStripStatusLabel1.Text = "Launching BlackBerry Master Control Program"

@@ -287,7 +287,7 @@ Partial Public Class Form1
         n4_bb.ForeColor = ForeColor
         Crackberry.ForeColor = ForeColor
         oblevio.ForeColor = ForeColor
-        sellevik.ForeColor = ForeColor
+        mattyg.ForeColor = ForeColor
 
         If BackColor = SystemColors.Control Then
 
@@ -538,7 +538,7 @@ Partial Public Class Form1
             PullTweets("N4_BB")
         End If
 
-        If sellevik.Checked Then
+        If mattyg.Checked Then
             PullTweets("sellevik")
         End If
 

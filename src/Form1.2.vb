@@ -422,6 +422,7 @@ Partial Public Class Form1
         Me.welsazatwitter = New System.Windows.Forms.CheckBox
         Me.theiexplorers = New System.Windows.Forms.CheckBox
         Me.oblevio = New System.Windows.Forms.CheckBox
+        Me.mattyg = New System.Windows.Forms.CheckBox
         Me.URLShortenBox = New System.Windows.Forms.GroupBox
         Me.AutoTweetLink = New System.Windows.Forms.CheckBox
         Me.Shortener = New System.Windows.Forms.ComboBox

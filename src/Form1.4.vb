@@ -187,6 +187,44 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
+    ''' Points LoaderDir at the handset software's Loader Files folder, the first that exists at
+    ''' the paths Browse and ShrinkInitiate name. With none, LoaderDir stays as it was.
+    ''' </summary>
+    Public Sub FindLoaderFolder()
+        For Each Drive As String In New String() {"C:", "D:", "E:"}
+            For Each ProgramFiles As String In New String() {"\Program Files (x86)", "\Program Files"}
+                If My.Computer.FileSystem.DirectoryExists(Drive & ProgramFiles & "\Common Files\Research In Motion\Shared\Loader Files\") Then
+                    My.Settings.LoaderDir = Drive & ProgramFiles & "\Common Files\Research In Motion\Shared\Loader Files\"
+                    Exit Sub
+                End If
+            Next
+        Next
+    End Sub
+    ''' <summary>
+    ''' Size and file count of the OS's Java folder (its top level, so RemovedFiles is left out):
+    ''' before a shrink in JavaSize and BeforeFiles, after it in JavaSizeShrunk, AfterFiles and
+    ''' ShrinkTotal. TweetSize and TweetShrunkSize carry the same figures to TweetShrink.
+    ''' </summary>
+    Public Sub GetFolderSize(ByVal JavaPath As String, ByVal Shrunk As Boolean)
+        Dim JavaFiles = My.Computer.FileSystem.GetFiles(JavaPath, FileIO.SearchOption.SearchTopLevelOnly)
+        Dim Size As Long = 0
+        For Each JavaFile In JavaFiles
+            Size += My.Computer.FileSystem.GetFileInfo(JavaFile).Length
+        Next
+        If Shrunk Then
+            JavaSizeShrunk.Text = Format(Size / 1048576, "0.00") & " MB"
+            AfterFiles.Text = JavaFiles.Count
+            ShrinkTotal.Text = Format((JavaBytes - Size) / 1048576, "0.00") & " MB"
+            My.Settings.TweetShrunkSize = JavaSizeShrunk.Text
+        Else
+            JavaBytes = Size
+            JavaSize.Text = Format(Size / 1048576, "0.00") & " MB"
+            BeforeFiles.Text = JavaFiles.Count
+            My.Settings.TweetSize = JavaSize.Text
+        End If
+    End Sub
+    Dim JavaBytes As Long
+    ''' <summary>
     ''' Closes the helper windows together with the main form.
     ''' </summary>
     Private Sub Form1_Closing(ByVal sender As Object, ByVal e As EventArgs) Handles Me.FormClosing

@@ -68,6 +68,20 @@ Partial Public Class Form1
             GrabLatest(8330, "LatestOS.txt")
         End If
     End Sub
+
+    ''' <summary>
+    ''' Reads the model's file from the update site: its first line names the latest release, its
+    ''' second line is where to download it.
+    ''' </summary>
+    Public Sub GrabLatest(ByVal Model As String, ByVal FileName As String)
+        Dim Latest() As String = New Net.WebClient().DownloadString("http://www.sellevik.com/BBHTool/" & Model & "/" & FileName).Split(New String() {vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim Kind As String = FileName.Replace("Latest", "").Replace(".txt", "")
+        ToolStripStatusLabel1.Text = "The latest " & Kind & " for the " & Model & " is " & Latest(0)
+        If MsgBox("The latest " & Kind & " for the " & Model & " is " & Latest(0) & ". Would you like to download it?", MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, "Latest " & Kind) = MsgBoxResult.Yes Then
+            Process.Start(Latest(1))
+        End If
+        ToolStripStatusLabel1.Text = WelcomeText
+    End Sub
 #End Region
 
 #Region "OnKeyDown"

@@ -723,4 +723,20 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Lets the user pick a settings file and loads it; Cancel loads nothing.
+    ''' </summary>
+    Public Sub BrowseSettings()
+        ToolStripStatusLabel1.Text = "Browsing... (Select your BBHToolSettings.ini)"
+        OpenFileDialog1.Filter = "Settings Files (*.ini)|*.ini"
+        OpenFileDialog1.FilterIndex = 1
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.Multiselect = False
+        If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            LoadSettings(OpenFileDialog1.FileName)
+        Else
+            ToolStripStatusLabel1.Text = "No settings file was chosen."
+        End If
+    End Sub
+
 End Class

@@ -6,11 +6,11 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' A class-level Dim is Private. Both strings start as Nothing rather than an empty string, so
-    ''' string calls on them fail until they are set.
+    ''' A class-level Dim is Private. WelcomeText is the status bar's text after every job;
+    ''' UpdateLink is where the latest version is downloaded from.
     ''' </summary>
-    Dim WelcomeText As String
-    Dim UpdateLink As String
+    Dim WelcomeText As String = "Welcome to AlviVex by toolwright"
+    Dim UpdateLink As String = "http://www.sellevik.com/BBHTool/AlviVex.zip"
     ''' <summary>
     ''' Declared without New, so it stays Nothing until something assigns it. Reading tables from it
     ''' before then raises NullReferenceException.

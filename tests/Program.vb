@@ -1,0 +1,176 @@
+Imports System.Threading
+
+''' <summary>
+''' Starts AlviVex from its own start (My.Application's Main) on the one UI thread that all runs
+''' share, answers each modal dialog it shows with the next of the answers the test gives, and
+''' runs the test's clicks on the UI thread.
+''' </summary>
+Friend Class Program
+    Implements IDisposable
+
+    Public Form As Form1
+    Public ReadOnly Dialogs As New List(Of String)
+    Public Shared ReadOnly Errors As New List(Of Exception)
+    Private ReadOnly Answers As New Queue(Of Object)
+    Private ReadOnly Answerer As Thread
+    Private Running As Boolean = True
+    Private Shared ReadOnly Starts As New Queue(Of Program)
+    Private Shared ReadOnly Started As New AutoResetEvent(False)
+    Private Shared ReadOnly Ended As New AutoResetEvent(False)
+    Private Shared UIThread As Thread
+
+    ''' <summary>
+    ''' The UI thread touches My.Settings first, so that saving the settings on exit is tied to
+    ''' its My.Application, as in the program's own run; then it runs Main once for each start.
+    ''' </summary>
+    Private Shared Sub StartUIThread()
+        If UIThread IsNot Nothing Then Return
+        UIThread = New Thread(Sub()
+                                  AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
+                                  AddHandler Application.Idle, Sub(s, e) Started.Set()
+                                  Dim Touch = My.Settings.VersionNumber
+                                  Ended.Set()
+                                  Do
+                                      SyncLock Starts
+                                          If Starts.Count = 0 Then
+                                              Monitor.Wait(Starts)
+                                              Continue Do
+                                          End If
+                                          Starts.Dequeue()
+                                      End SyncLock
+                                      Try
+                                          AlviVex.My.MyApplication.Main(New String() {})
+                                      Catch ex As Exception
+                                          Errors.Add(ex)
+                                      End Try
+                                      Ended.Set()
+                                  Loop
+                              End Sub)
+        UIThread.IsBackground = True
+        UIThread.SetApartmentState(ApartmentState.STA)
+        UIThread.Start()
+        Ended.WaitOne()
+    End Sub
+
+    ''' <summary>Settings are reset before each start unless the test keeps them.</summary>
+    Public Shared Sub ResetSettings()
+        StartUIThread()
+        My.Settings.Reset()
+    End Sub
+
+    Public Sub New(ByVal ParamArray StartAnswers() As Object)
+        StartUIThread()
+        Errors.Clear()
+        Answer(StartAnswers)
+        Started.Reset()
+        SyncLock Starts
+            Starts.Enqueue(Me)
+            Monitor.Pulse(Starts)
+        End SyncLock
+        ' Nothing else touches Windows Forms until the UI thread's message loop runs.
+        WaitFor(Function() Started.WaitOne(0))
+        Answerer = New Thread(AddressOf AnswerDialogs)
+        Answerer.IsBackground = True
+        Answerer.Start()
+        WaitFor(Function()
+                    Form = Application.OpenForms.OfType(Of Form1)().FirstOrDefault(Function(f) Not f.IsDisposed)
+                    Return Form IsNot Nothing AndAlso Form.IsHandleCreated
+                End Function)
+        Idle()
+    End Sub
+
+    ''' <summary>
+    ''' Waits until two calls in a row through the UI thread's queue find the form shown and no
+    ''' dialog open: the running handler (Load, a click) has then returned.
+    ''' </summary>
+    Public Sub Idle()
+        Dim Calm = 0
+        WaitFor(Function()
+                    If Read(Function() Form.Visible AndAlso Not Application.OpenForms.Cast(Of Form).Any(Function(f) f.Modal AndAlso f.Visible)) Then Calm += 1 Else Calm = 0
+                    Return Calm = 2
+                End Function)
+    End Sub
+
+    ''' <summary>Queues answers for the dialogs still to come.</summary>
+    Public Sub Answer(ByVal ParamArray More() As Object)
+        SyncLock Answers
+            For Each a In More
+                Answers.Enqueue(a)
+            Next
+        End SyncLock
+    End Sub
+
+    ''' <summary>Runs an action on the UI thread and waits for it.</summary>
+    Public Sub Run(ByVal Action As Action)
+        Form.Invoke(Action)
+    End Sub
+
+    Public Function Read(Of T)(ByVal Getter As Func(Of T)) As T
+        Return CType(Form.Invoke(Getter), T)
+    End Function
+
+    Public Sub Click(ByVal Button As Button)
+        Run(Sub() Button.PerformClick())
+    End Sub
+
+    Public Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 30)
+        Dim Deadline = Date.Now.AddSeconds(Seconds)
+        Do Until Condition()
+            If Errors.Count > 0 Then Throw New Exception("AlviVex failed", Errors(0))
+            If Date.Now > Deadline Then Throw New TimeoutException("Dialogs: " & String.Join(" | ", Dialogs))
+            Thread.Sleep(50)
+        Loop
+    End Sub
+
+    Private Sub AnswerDialogs()
+        Do While Running
+            Thread.Sleep(100)
+            Dim Dialog As Form = Nothing
+            Try
+                Dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+            Catch ex As InvalidOperationException
+            End Try
+            If Dialog Is Nothing Then Continue Do
+            Try
+                Dialog.Invoke(Sub() Respond(Dialog))
+            Catch ex As Exception
+            End Try
+        Loop
+    End Sub
+
+    Private Sub Respond(ByVal Dialog As Form)
+        If Not Dialog.Visible Then Return
+        Dim Reply As Object = DialogResult.OK
+        SyncLock Answers
+            If Answers.Count > 0 Then Reply = Answers.Dequeue()
+        End SyncLock
+        Dim Field = Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dialogs.Add(Dialog.GetType().FullName & ": " & Dialog.Text & ": " & If(Field Is Nothing, "", CStr(Field.GetValue(Dialog))) & " <" & Describe(Dialog) & ">")
+        If TypeOf Reply Is String Then
+            Dim Box = Find(Of TextBox)(Dialog)
+            Box.Text = Reply
+            Reply = DialogResult.OK
+        End If
+        Dialog.DialogResult = CType(Reply, DialogResult)
+    End Sub
+
+    Private Function Describe(ByVal c As Control) As String
+        Return String.Join(",", c.Controls.Cast(Of Control).Select(Function(x) x.GetType().Name & "[" & x.Name & ":" & x.Text & "]{" & Describe(x) & "}"))
+    End Function
+
+    Public Shared Function Find(Of T As Control)(ByVal Parent As Control) As T
+        For Each c As Control In Parent.Controls
+            If TypeOf c Is T Then Return c
+            Dim Inner = Find(Of T)(c)
+            If Inner IsNot Nothing Then Return Inner
+        Next
+        Return Nothing
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ended.Reset()
+        If Form IsNot Nothing AndAlso Not Form.IsDisposed Then Form.BeginInvoke(Sub() Form.Close())
+        Ended.WaitOne(20000)
+        Running = False
+    End Sub
+End Class
