@@ -7,25 +7,25 @@ Imports System.Runtime.InteropServices
 <ProgId("Scripting.FileSystemObject")>
 Public Class FileSystemObject
     Public Function GetFolder(ByVal FolderPath As String) As Folder
-        Return New Folder(New DirectoryInfo(FolderPath))
+        Return New Folder(FolderPath)
     End Function
 
     Public Class Folder
-        Private Info As DirectoryInfo
+        Private FolderPath As String
 
-        Public Sub New(ByVal Info As DirectoryInfo)
-            Me.Info = Info
+        Public Sub New(ByVal FolderPath As String)
+            Me.FolderPath = FolderPath
         End Sub
 
         Public ReadOnly Property Name() As String
             Get
-                Return Info.Name
+                Return Path.GetFileName(FolderPath.TrimEnd("/"c, "\"c))
             End Get
         End Property
 
         Public ReadOnly Property SubFolders() As List(Of Folder)
             Get
-                Return Info.GetDirectories().Select(Function(d) New Folder(d)).ToList()
+                Return Directory.GetDirectories(FolderPath).Select(Function(d) New Folder(d)).ToList()
             End Get
         End Property
     End Class

@@ -12,7 +12,8 @@ Friend Class Program
     Public ReadOnly Dialogs As New List(Of String)
     Public Shared ReadOnly Errors As New List(Of Exception)
     Private ReadOnly Answers As New Queue(Of Object)
-    Private ReadOnly Answerer As Thread
+    Private ReadOnly Answered As New HashSet(Of Form)
+    Private Answerer As Thread
     Private Running As Boolean = True
     Private Shared ReadOnly Starts As New Queue(Of Program)
     Private Shared ReadOnly Started As New AutoResetEvent(False)
@@ -52,14 +53,26 @@ Friend Class Program
         Ended.WaitOne()
     End Sub
 
-    ''' <summary>Settings are reset before each start unless the test keeps them.</summary>
+    ''' <summary>Puts every setting back to its default and saves them, as on a new machine.</summary>
     Public Shared Sub ResetSettings()
         StartUIThread()
-        My.Settings.Reset()
+        For Each Setting As Configuration.SettingsProperty In My.Settings.Properties
+            My.Settings(Setting.Name) = ComponentModel.TypeDescriptor.GetConverter(Setting.PropertyType).ConvertFromInvariantString(CStr(Setting.DefaultValue))
+        Next
+        My.Settings.Save()
     End Sub
 
     Public Sub New(ByVal ParamArray StartAnswers() As Object)
         StartUIThread()
+        Try
+            Start(StartAnswers)
+        Catch
+            Dispose()
+            Throw
+        End Try
+    End Sub
+
+    Private Sub Start(ByVal StartAnswers() As Object)
         Errors.Clear()
         Answer(StartAnswers)
         Started.Reset()
@@ -123,8 +136,9 @@ Friend Class Program
     End Sub
 
     Private Sub AnswerDialogs()
-        Do While Running
+        Do
             Thread.Sleep(100)
+            If Not Running Then Return
             Dim Dialog As Form = Nothing
             Try
                 Dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
@@ -139,7 +153,19 @@ Friend Class Program
     End Sub
 
     Private Sub Respond(ByVal Dialog As Form)
-        If Not Dialog.Visible Then Return
+        ' A dialog is answered once each time it is shown (a file dialog's window is shown again).
+        SyncLock Answered
+            If Not Dialog.Visible OrElse Answered.Contains(Dialog) Then Return
+            Answered.Add(Dialog)
+        End SyncLock
+        Dim Hidden As EventHandler = Nothing
+        Hidden = Sub(s, e)
+                     SyncLock Answered
+                         Answered.Remove(Dialog)
+                     End SyncLock
+                     RemoveHandler Dialog.VisibleChanged, Hidden
+                 End Sub
+        AddHandler Dialog.VisibleChanged, Hidden
         Dim Reply As Object = DialogResult.OK
         SyncLock Answers
             If Answers.Count > 0 Then Reply = Answers.Dequeue()
@@ -147,8 +173,18 @@ Friend Class Program
         Dim Field = Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Dialogs.Add(Dialog.GetType().FullName & ": " & Dialog.Text & ": " & If(Field Is Nothing, "", CStr(Field.GetValue(Dialog))) & " <" & Describe(Dialog) & ">")
         If TypeOf Reply Is String Then
-            Dim Box = Find(Of TextBox)(Dialog)
-            Box.Text = Reply
+            ' A folder or file dialog is answered as a user picks in it; an input box gets the text.
+            Dim Flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim Owner = Dialog.GetType().GetField("owner", Flags)?.GetValue(Dialog)
+            If TypeOf Owner Is FolderBrowserDialog Then
+                CType(Owner, FolderBrowserDialog).SelectedPath = Reply
+            ElseIf TypeOf Owner Is FileDialog Then
+                CType(GetType(FileDialog).GetField("fileNameComboBox", Flags).GetValue(Owner), ComboBox).Text = Reply
+                CType(GetType(FileDialog).GetField("openSaveButton", Flags).GetValue(Owner), Button).PerformClick()
+                Return
+            Else
+                Find(Of TextBox)(Dialog).Text = Reply
+            End If
             Reply = DialogResult.OK
         End If
         Dialog.DialogResult = CType(Reply, DialogResult)
@@ -157,6 +193,28 @@ Friend Class Program
     Private Function Describe(ByVal c As Control) As String
         Return String.Join(",", c.Controls.Cast(Of Control).Select(Function(x) x.GetType().Name & "[" & x.Name & ":" & x.Text & "]{" & Describe(x) & "}"))
     End Function
+
+    ''' <summary>A new empty folder, made the current folder, as a user's working folder.</summary>
+    Public Shared Function Scratch() As String
+        Dim Folder = IO.Path.Combine(IO.Path.GetTempPath(), "alvivex-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(Folder)
+        Environment.CurrentDirectory = Folder
+        Return Folder
+    End Function
+
+    ''' <summary>
+    ''' Makes a folder whose name is a Windows path such as C:\Program Files\X in the current
+    ''' folder, where Mono looks such a path up (mkdir makes the name as it is; Mono would map it).
+    ''' </summary>
+    Public Shared Sub MakeWindowsFolder(ByVal Name As String)
+        Process.Start("mkdir", "-p """ & Name & """").WaitForExit()
+    End Sub
+
+    ''' <summary>Writes a file of the given size, making its folder.</summary>
+    Public Shared Sub MakeFile(ByVal FilePath As String, Optional ByVal Size As Integer = 10)
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(FilePath))
+        IO.File.WriteAllBytes(FilePath, New Byte(Size - 1) {})
+    End Sub
 
     Public Shared Function Find(Of T As Control)(ByVal Parent As Control) As T
         For Each c As Control In Parent.Controls
@@ -167,10 +225,18 @@ Friend Class Program
         Return Nothing
     End Function
 
+    ''' <summary>Closes every window the run left open, the main form last, and waits for the end.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        Ended.Reset()
-        If Form IsNot Nothing AndAlso Not Form.IsDisposed Then Form.BeginInvoke(Sub() Form.Close())
-        Ended.WaitOne(20000)
         Running = False
+        Answerer?.Join()
+        Dim Main = Application.OpenForms.OfType(Of Form1)().FirstOrDefault()
+        If Main Is Nothing Then Return
+        Ended.Reset()
+        Main.BeginInvoke(Sub()
+                             For Each Open In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
+                                 Open.Close()
+                             Next
+                         End Sub)
+        Ended.WaitOne(20000)
     End Sub
 End Class
