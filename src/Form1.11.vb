@@ -72,8 +72,8 @@ Partial Public Class Form1
                 Case Else
 
             End Select
+            ToolStripStatusLabel1.Text = WelcomeText
         End If
-        ToolStripStatusLabel1.Text = WelcomeText
     End Sub
 
     Public Sub CheckForUpdatesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click

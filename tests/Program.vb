@@ -104,6 +104,11 @@ Friend Class Program
                 End Function)
     End Sub
 
+    ''' <summary>Fails unless a dialog shown so far said the given words.</summary>
+    Public Sub AssertSaid(ByVal Words As String)
+        If Not Dialogs.Any(Function(d) d.Contains(Words)) Then Throw New Xunit.Sdk.XunitException("No dialog said """ & Words & """. Dialogs:" & vbLf & String.Join(vbLf, Dialogs))
+    End Sub
+
     ''' <summary>Queues answers for the dialogs still to come.</summary>
     Public Sub Answer(ByVal ParamArray More() As Object)
         SyncLock Answers
@@ -122,8 +127,43 @@ Friend Class Program
         Return CType(Form.Invoke(Getter), T)
     End Function
 
+    ''' <summary>Clicks a button, first going to its tab as a user would.</summary>
     Public Sub Click(ByVal Button As Button)
-        Run(Sub() Button.PerformClick())
+        Run(Sub()
+                GoToTab(Button)
+                Button.PerformClick()
+            End Sub)
+    End Sub
+
+    Private Shared Sub GoToTab(ByVal Target As Control)
+        Dim Parent = Target.Parent
+        Do Until Parent Is Nothing OrElse TypeOf Parent Is TabPage
+            Parent = Parent.Parent
+        Loop
+        If Parent IsNot Nothing Then CType(Parent.Parent, TabControl).SelectedTab = Parent
+    End Sub
+
+    Public Sub Click(ByVal Item As ToolStripMenuItem)
+        Run(Sub() Item.PerformClick())
+    End Sub
+
+    ''' <summary>Clicks any control (a check box, a text box, a picture) as the mouse would.</summary>
+    Public Sub ClickOn(ByVal Target As Control)
+        Run(Sub()
+                GoToTab(Target)
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
+            End Sub)
+    End Sub
+
+    ''' <summary>Drops files onto a control as Explorer would.</summary>
+    Public Sub Drop(ByVal Target As Control, ByVal ParamArray Files() As String)
+        Run(Sub()
+                GoToTab(Target)
+                Dim Data As New DataObject(DataFormats.FileDrop, Files)
+                Dim e As New DragEventArgs(Data, 0, 0, 0, DragDropEffects.All, DragDropEffects.None)
+                GetType(Control).GetMethod("OnDragEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {e})
+                GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {e})
+            End Sub)
     End Sub
 
     Public Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 30)
@@ -171,7 +211,7 @@ Friend Class Program
             If Answers.Count > 0 Then Reply = Answers.Dequeue()
         End SyncLock
         Dim Field = Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Dialogs.Add(Dialog.GetType().FullName & ": " & Dialog.Text & ": " & If(Field Is Nothing, "", CStr(Field.GetValue(Dialog))) & " <" & Describe(Dialog) & ">")
+        Dialogs.Add(Dialog.Text & ": " & If(Field Is Nothing, Describe(Dialog), CStr(Field.GetValue(Dialog))))
         If TypeOf Reply Is String Then
             ' A folder or file dialog is answered as a user picks in it; an input box gets the text.
             Dim Flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
@@ -191,7 +231,7 @@ Friend Class Program
     End Sub
 
     Private Function Describe(ByVal c As Control) As String
-        Return String.Join(",", c.Controls.Cast(Of Control).Select(Function(x) x.GetType().Name & "[" & x.Name & ":" & x.Text & "]{" & Describe(x) & "}"))
+        Return String.Join(" ", c.Controls.Cast(Of Control).Select(Function(x) x.Text & Describe(x)))
     End Function
 
     ''' <summary>A new empty folder, made the current folder, as a user's working folder.</summary>

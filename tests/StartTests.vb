@@ -9,7 +9,7 @@ Public Class StartTests
         Program.ResetSettings()
         Using p As New Program(MsgBoxResult.No)
             Assert.Equal("Version: 2.4", p.Read(Function() p.Form.Version.Text))
-            Assert.Contains("Are you new to AlviVex?", p.Dialogs(0))
+            p.AssertSaid("Are you new to AlviVex?")
         End Using
         My.Settings.Reload()
         Assert.False(My.Settings.NewToApp)
@@ -92,7 +92,7 @@ Public Class StartTests
             p.Click(p.Form.LoadShrink)
             Assert.True(p.Read(Function() p.Form.AppWorld.Checked))
             Assert.True(p.Read(Function() p.Form.Tetris.Checked))
-            Assert.Contains("Shrink settings have been loaded.", p.Dialogs.Last())
+            p.AssertSaid("Shrink settings have been loaded.")
         End Using
     End Sub
 End Class

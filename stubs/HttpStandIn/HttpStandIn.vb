@@ -1,0 +1,90 @@
+' Stand-in for the web servers AlviVex calls: its update site, the OTA, hybrid and radio file hosts,
+' the tweet timelines and the link shorteners. It listens on 127.0.0.1 and is reached as the
+' program's HTTP proxy (http_proxy), so the program's own URLs arrive unchanged.
+' Usage: HttpStandIn <port> <folder>
+' A GET of http://host/path answers the file <folder>/host/path, or 404 when there is none.
+' A link shortener's API (http://host/yourls-api.php?action=shorturl&format=simple&url=...
+' [&keyword=...]) makes and keeps a short link http://host/<keyword or next code> and answers it;
+' a GET of that short link redirects to the long one.
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Text
+Imports System.Threading
+
+Module HttpStandIn
+    Private Folder As String
+    Private ReadOnly Links As New Dictionary(Of String, String)
+
+    Sub Main(ByVal Args() As String)
+        Folder = Path.GetFullPath(Args(1))
+        Dim Listener As New TcpListener(IPAddress.Loopback, CInt(Args(0)))
+        Listener.Start()
+        Console.WriteLine("Serving " & Folder & " on 127.0.0.1:" & Args(0))
+        Do
+            Dim Client = Listener.AcceptTcpClient()
+            Dim Worker As New Thread(Sub() Answer(Client))
+            Worker.IsBackground = True
+            Worker.Start()
+        Loop
+    End Sub
+
+    Private Sub Answer(ByVal Client As TcpClient)
+        Using Client
+            Dim Stream = Client.GetStream()
+            Dim Reader As New StreamReader(Stream, Encoding.ASCII)
+            Dim RequestLine = Reader.ReadLine()
+            If RequestLine Is Nothing Then Return
+            Dim Host As String = Nothing
+            Dim Header = Reader.ReadLine()
+            Do While Not String.IsNullOrEmpty(Header)
+                If Header.StartsWith("Host:", StringComparison.OrdinalIgnoreCase) Then Host = Header.Substring(5).Trim()
+                Header = Reader.ReadLine()
+            Loop
+            Dim Target = RequestLine.Split(" "c)(1)
+            Dim Url = If(Target.StartsWith("/"), New Uri("http://" & Host & Target), New Uri(Target))
+            Console.WriteLine(RequestLine)
+            Dim Status As String = "200 OK", Location As String = Nothing, Body As Byte() = Nothing
+            Dim Query = Url.Query.TrimStart("?"c).Split("&"c).Where(Function(p) p.Contains("=")).ToDictionary(Function(p) p.Split("="c)(0), Function(p) Uri.UnescapeDataString(p.Substring(p.IndexOf("="c) + 1).Replace("+", " ")))
+            Dim ShortLink = Url.Host & Url.AbsolutePath
+            If Url.AbsolutePath = "/yourls-api.php" AndAlso Query.ContainsKey("url") Then
+                Body = Encoding.UTF8.GetBytes(Shorten(Url.Host, Query("url"), If(Query.ContainsKey("keyword"), Query("keyword"), "")))
+            ElseIf Links.ContainsKey(ShortLink) Then
+                Status = "301 Moved Permanently"
+                Location = Links(ShortLink)
+                Body = New Byte() {}
+            Else
+                Dim FilePath = Path.GetFullPath(Path.Combine(Folder, Url.Host & Uri.UnescapeDataString(Url.AbsolutePath)))
+                If FilePath.StartsWith(Folder & Path.DirectorySeparatorChar) AndAlso File.Exists(FilePath) Then
+                    Body = File.ReadAllBytes(FilePath)
+                Else
+                    Status = "404 Not Found"
+                    Body = Encoding.ASCII.GetBytes("Not Found")
+                End If
+            End If
+            Dim Head = "HTTP/1.1 " & Status & vbCrLf & "Content-Length: " & Body.Length & vbCrLf &
+                If(Location Is Nothing, "", "Location: " & Location & vbCrLf) & "Connection: close" & vbCrLf & vbCrLf
+            Dim HeadBytes = Encoding.ASCII.GetBytes(Head)
+            Stream.Write(HeadBytes, 0, HeadBytes.Length)
+            Stream.Write(Body, 0, Body.Length)
+        End Using
+    End Sub
+
+    ''' <summary>The short link for a long one: the keyword asked for, else the next free code.</summary>
+    Private Function Shorten(ByVal Host As String, ByVal LongUrl As String, ByVal Keyword As String) As String
+        SyncLock Links
+            If Keyword = "" Then
+                Dim Existing = Links.FirstOrDefault(Function(l) l.Key.StartsWith(Host & "/") AndAlso l.Value = LongUrl)
+                If Existing.Key IsNot Nothing Then Return "http://" & Existing.Key
+                Keyword = Convert.ToString(Links.Count + 1, 16)
+                Do While Links.ContainsKey(Host & "/" & Keyword)
+                    Keyword &= "x"
+                Loop
+            ElseIf Links.ContainsKey(Host & "/" & Keyword) AndAlso Links(Host & "/" & Keyword) <> LongUrl Then
+                Return "Error: short URL " & Keyword & " already exists"
+            End If
+            Links(Host & "/" & Keyword) = LongUrl
+            Return "http://" & Host & "/" & Keyword
+        End SyncLock
+    End Function
+End Module

@@ -1,0 +1,80 @@
+Imports System.IO
+Imports System.Net
+
+''' <summary>
+''' The stand-ins for the servers AlviVex calls, started once per test run: the HTTP stand-in,
+''' set as the program's proxy, and Debian's pyftpdlib as the OTA host's FTP server.
+''' </summary>
+Friend Class Servers
+    ''' <summary>The folder the HTTP stand-in serves, one folder per host.</summary>
+    Public Shared ReadOnly Site As String = Path.Combine(Path.GetTempPath(), "alvivex-site-" & Guid.NewGuid().ToString("N"))
+    Public Shared ReadOnly FtpRoot As String = Path.Combine(Path.GetTempPath(), "alvivex-ftp-" & Guid.NewGuid().ToString("N"))
+    Private Shared ReadOnly HttpLog As String = Site & ".log"
+    Private Shared Http As Process
+    Private Shared Ftp As Process
+
+    ''' <summary>Starts the HTTP stand-in and points the program's requests at it.</summary>
+    Public Shared Sub StartHttp()
+        If Http IsNot Nothing Then Return
+        Directory.CreateDirectory(Site)
+        Dim Port = FreePort()
+        Dim Start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "HttpStandIn.exe") & """ " & Port & " """ & Site & """")
+        Start.UseShellExecute = False
+        Start.RedirectStandardOutput = True
+        Http = Process.Start(Start)
+        AddHandler Http.OutputDataReceived, Sub(s, e) If e.Data IsNot Nothing Then File.AppendAllText(HttpLog, e.Data & vbLf)
+        Http.BeginOutputReadLine()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub(s, e) Http.Kill()
+        WaitForPort(Port)
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & Port)
+    End Sub
+
+    ''' <summary>Puts a file on the HTTP stand-in at the given URL.</summary>
+    Public Shared Sub Serve(ByVal Url As String, ByVal Content As String)
+        StartHttp()
+        Dim Target As New Uri(Url)
+        Dim FilePath = Path.Combine(Site, Target.Host & Target.AbsolutePath)
+        Directory.CreateDirectory(Path.GetDirectoryName(FilePath))
+        File.WriteAllText(FilePath, Content)
+    End Sub
+
+    ''' <summary>The request lines the HTTP stand-in has received.</summary>
+    Public Shared Function Requests() As String
+        Return If(File.Exists(HttpLog), File.ReadAllText(HttpLog), "")
+    End Function
+
+    ''' <summary>
+    ''' Starts the FTP server on port 21 with the user and password the program names, and maps
+    ''' the OTA host's name to this machine in the hosts file (FtpWebRequest uses no proxy).
+    ''' </summary>
+    Public Shared Sub StartFtp()
+        If Ftp IsNot Nothing Then Return
+        ' A server left by an earlier run that was stopped would hold the port.
+        Process.Start("pkill", "-f ""pyftpdlib -i 127.0.0.1 -p 21""").WaitForExit()
+        If Not File.ReadAllText("/etc/hosts").Contains("ftp.otahost.example") Then File.AppendAllText("/etc/hosts", vbLf & "127.0.0.1 ftp.otahost.example" & vbLf)
+        Directory.CreateDirectory(Path.Combine(FtpRoot, "html", "OTA"))
+        Ftp = Process.Start("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 21 -w -d """ & FtpRoot & """ -u YOUR_FTP_USER -P YOUR_FTP_PASSWORD")
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub(s, e) Ftp.Kill()
+        WaitForPort(21)
+    End Sub
+
+    Private Shared Function FreePort() As Integer
+        Dim Probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        Probe.Start()
+        FreePort = CType(Probe.LocalEndpoint, IPEndPoint).Port
+        Probe.Stop()
+    End Function
+
+    Private Shared Sub WaitForPort(ByVal Port As Integer)
+        For i = 1 To 100
+            Try
+                Using Client As New Sockets.TcpClient("127.0.0.1", Port)
+                    Return
+                End Using
+            Catch ex As Sockets.SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+        Throw New TimeoutException("No server on port " & Port)
+    End Sub
+End Class
