@@ -487,7 +487,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Protected Overloads Sub SelectAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAll.Click
+    Protected Overloads Sub SelectAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAll.Click, SelectAllToolStripMenuItem.Click
         RemoveAllLangs(True)
         RemoveApps(True)
         RemoveDocs2Go(True)
@@ -515,7 +515,7 @@ Partial Public Class Form1
     ''' RemoveDefault runs last, after RemoveApps has already cleared Backgrounds, Themes and
     ''' Videos.
     ''' </summary>
-    Protected Overloads Sub SelectNone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectNone.Click
+    Protected Overloads Sub SelectNone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectNone.Click, SelectNoneToolStripMenuItem.Click
         RemoveAllLangs(False)
         RemoveApps(False)
         RemoveDocs2Go(False)
@@ -525,8 +525,48 @@ Partial Public Class Form1
         RemoveDefault(False)
         ToolStripStatusLabel1.Text = "All options have been deselected."
     End Sub
-    Public Sub Shrink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Shrink.Click
+    Public Sub Shrink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Shrink.Click, ShrinkMyOSToolStripMenuItem.Click
         ShrinkInitiate()
+    End Sub
+    Public Sub RefreshFolders_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshFolders.Click
+        RefreshOSFolders()
+        ToolStripStatusLabel1.Text = "OS folders refreshed."
+    End Sub
+    Public Sub CustomShrink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomShrink.Click
+        CustomGroupBox.Show()
+        ToolStripStatusLabel1.Text = "Enter the files to shrink, one per line (wildcards such as net_rim_bb_camera* work)."
+    End Sub
+    ''' <summary>
+    ''' Shrinks by the patterns typed in the Custom Shrink box, one per line, as the ticked options
+    ''' shrink: out of Java into Java\RemovedFiles, where Put It Back finds them.
+    ''' </summary>
+    Public Sub CustomShrinkOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomShrinkOK.Click
+        If String.IsNullOrEmpty(OSFolder.Text) = True Then
+            MsgBox("You must click Browse and choose the OS folder you would like Shrunk.")
+            Exit Sub
+        End If
+        GetFolderSize(My.Settings.InstallDir & "\Java\", False)
+        If My.Computer.FileSystem.DirectoryExists(My.Settings.InstallDir & "\Java\RemovedFiles\") Then
+        Else
+            My.Computer.FileSystem.CreateDirectory(My.Settings.InstallDir & "\Java\RemovedFiles\")
+        End If
+        For Each CustomFile As String In CustomShrinkBox.Lines
+            If CustomFile.Trim <> "" Then
+                MovingFiles(CustomFile.Trim, "Shrink")
+            End If
+        Next
+        GetFolderSize(My.Settings.InstallDir & "\Java\", True)
+        ToolStripStatusLabel1.Text = "Your OS has been shrunk from " & JavaSize.Text & " to " & JavaSizeShrunk.Text & " with your custom settings."
+        MsgBox("Your OS has been shrunk from " & JavaSize.Text & " to " & JavaSizeShrunk.Text & " with your custom settings!")
+    End Sub
+    Public Sub LiveShrinkInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LiveShrinkInfo.Click
+        MsgBox("Shrink My OS Live! removes the options you have ticked straight from the device plugged in by USB, without loading a new OS. It needs JavaLoader.exe in AlviVex's folder and your device password in Phone Tools (if it has one). This is a BETA feature: back up your device first.", MsgBoxStyle.Information, "Shrink My OS Live!")
+    End Sub
+    ''' <summary>
+    ''' The Enter key presses the current tab's own button, as M_OnKeyDown picks it.
+    ''' </summary>
+    Public Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+        M_OnKeyDown(sender, Nothing)
     End Sub
     ''' <summary>
     ''' An empty path or a Loader Files root is rejected before any files are moved. The root checks

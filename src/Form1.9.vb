@@ -28,7 +28,7 @@ Partial Public Class Form1
         ToolStripStatusLabel1.Text = WelcomeText
     End Sub
 
-    Public Sub Loader1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loader1.Click
+    Public Sub Loader1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loader1.Click, Loader.Click, LaunchLoaderToolStripMenuItem.Click
         LaunchLoader()
     End Sub
 
@@ -709,11 +709,11 @@ Partial Public Class Form1
     ''' <summary>
     ''' Saving always goes through the overwrite prompt whenever the file already exists.
     ''' </summary>
-    Public Sub SaveShrink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveShrink.Click
+    Public Sub SaveShrink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveShrink.Click, SaveAllSettingsToolStripMenuItem.Click
         SaveSettingsToFile()
     End Sub
 
-    Public Sub LoadShrink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadShrink.Click
+    Public Sub LoadShrink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadShrink.Click, LoadAllSettingsToolStripMenuItem.Click
         ' This uses the same current-directory path that SaveSettingsToFile writes to. If no file
         ' is there, the user is asked to browse for one instead.
         If System.IO.File.Exists(My.Computer.FileSystem.CurrentDirectory & "\BBHToolSettings.ini") Then

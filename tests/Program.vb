@@ -26,6 +26,8 @@ Friend Class Program
     ''' </summary>
     Private Shared Sub StartUIThread()
         If UIThread IsNot Nothing Then Return
+        ' Programs are looked up in the current folder too, where the tests place their stand-ins.
+        Environment.SetEnvironmentVariable("PATH", ".:" & Environment.GetEnvironmentVariable("PATH"))
         UIThread = New Thread(Sub()
                                   AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
                                   AddHandler Application.Idle, Sub(s, e) Started.Set()
@@ -248,6 +250,34 @@ Friend Class Program
     ''' </summary>
     Public Shared Sub MakeWindowsFolder(ByVal Name As String)
         Process.Start("mkdir", "-p """ & Name & """").WaitForExit()
+    End Sub
+
+    ''' <summary>
+    ''' Places a stand-in program where the code finds a Windows path such as C:\Program Files\X.exe
+    ''' under Mono: its file checks read the whole path as one name in the current folder, and its
+    ''' process start reads the backslashes as folders of the current folder.
+    ''' </summary>
+    Public Shared Sub PlaceWindowsProgram(ByVal WindowsPath As String, Optional ByVal StandIn As String = "Recorder.exe")
+        Shell("mkdir -p ""$(dirname ""$2"")"" && cp ""$0"" ""$1"" && cp ""$0"" ""$2"" && chmod +x ""$1"" ""$2""", StandIn, WindowsPath, WindowsPath.Replace("\", "/"))
+    End Sub
+
+    ''' <summary>
+    ''' Places the browser stand-in for a page: Mono runs the program it finds at the URL read as a
+    ''' path (the current folder is on the PATH), and the stand-in records the URL.
+    ''' </summary>
+    Public Shared Sub ExpectBrowser(ByVal Url As String)
+        Shell("mkdir -p ""$(dirname ""./$1"")"" && cp ""$0"" ""./$1"" && chmod +x ""./$1""", "Recorder.exe", Url)
+    End Sub
+
+    ''' <summary>What the stand-ins recorded in the current folder, a line each.</summary>
+    Public Shared Function Recorded() As String
+        Return If(IO.File.Exists("stand-ins.log"), IO.File.ReadAllText("stand-ins.log"), "")
+    End Function
+
+    Private Shared Sub Shell(ByVal Script As String, ByVal StandIn As String, ByVal ParamArray Args() As String)
+        Dim Start As New ProcessStartInfo("sh", "-c '" & Script & "' '" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, StandIn) & "' '" & String.Join("' '", Args) & "'")
+        Start.UseShellExecute = False
+        Process.Start(Start).WaitForExit()
     End Sub
 
     ''' <summary>Writes a file of the given size, making its folder.</summary>
