@@ -74,6 +74,7 @@ Partial Public Class Form1
             End Select
             ToolStripStatusLabel1.Text = WelcomeText
         End If
+        myWebResponse.Close()
     End Sub
 
     Public Sub CheckForUpdatesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click

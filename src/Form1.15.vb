@@ -399,6 +399,70 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' The website, forum and help links: each opens its page in the browser, as the Chat Box does.
+    ''' </summary>
+    Private Sub WebPage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoToWebsiteToolStripMenuItem.Click, HomeToolStripMenuItem.Click, DownloadsToolStripMenuItem.Click, ForumsToolStripMenuItem.Click, HelpCenterToolStripMenuItem.Click, StoreToolStripMenuItem.Click, SignUpToolStripMenuItem.Click, BlackBerryOSToolStripMenuItem.Click, BerryAddictedToolStripMenuItem.Click, CrackBerryToolStripMenuItem.Click, TheMobiZoneToolStripMenuItem.Click, TwitterToolStripMenuItem.Click, Donation.Click, LinkLabel1.LinkClicked, LinkLabel2.LinkClicked, LinkLabel3.LinkClicked, LinkLabel4.LinkClicked, LinkLabel5.LinkClicked, LinkLabel6.LinkClicked
+        Dim Page As String
+        If sender Is DownloadsToolStripMenuItem Then
+            Page = "http://www.osbuilds.example/downloads.php"
+        ElseIf sender Is ForumsToolStripMenuItem Then
+            Page = "http://forum.example/forum.php"
+        ElseIf sender Is HelpCenterToolStripMenuItem Then
+            Page = "http://forum.example/faq.php"
+        ElseIf sender Is StoreToolStripMenuItem Then
+            Page = "http://www.osbuilds.example/store.php"
+        ElseIf sender Is SignUpToolStripMenuItem Then
+            Page = "http://www.osbuilds.example/vip.php"
+        ElseIf sender Is BlackBerryOSToolStripMenuItem Then
+            Page = "http://www.blackberryos.example/forums/alvivex"
+        ElseIf sender Is BerryAddictedToolStripMenuItem Then
+            Page = "http://www.berryaddicted.example/forums/alvivex"
+        ElseIf sender Is CrackBerryToolStripMenuItem Then
+            Page = "http://forums.crackberry.example/alvivex"
+        ElseIf sender Is TheMobiZoneToolStripMenuItem Then
+            Page = "http://www.themobizone.example/forums/alvivex"
+        ElseIf sender Is TwitterToolStripMenuItem Then
+            Page = "http://www.twitter.com/WelsaZa"
+        ElseIf sender Is Donation Then
+            Page = "http://www.osbuilds.example/donate.php"
+        ElseIf TypeOf sender Is LinkLabel Then
+            Page = "http://forum.example/help/" & TabControl1.SelectedTab.Name
+        Else
+            Page = "http://www.osbuilds.example/index.php"
+        End If
+        ToolStripStatusLabel1.Text = "Showing " & Page & "..."
+        Process.Start(Page)
+        ToolStripStatusLabel1.Text = WelcomeText
+    End Sub
+
+    ''' <summary>
+    ''' The Start tab's buttons go to their tab.
+    ''' </summary>
+    Private Sub StartButtons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartShrink.Click, StartCAJ.Click, StartOTA.Click, StartBaH.Click, StartTools.Click, StartOther.Click
+        If sender Is StartShrink Then
+            TabControl1.SelectedTab = ShrinkTab
+        ElseIf sender Is StartCAJ Then
+            TabControl1.SelectedTab = CaJTab
+        ElseIf sender Is StartOTA Then
+            TabControl1.SelectedTab = OTADownloader
+        ElseIf sender Is StartBaH Then
+            TabControl1.SelectedTab = BaHTab
+        ElseIf sender Is StartTools Then
+            TabControl1.SelectedTab = ToolsTab
+        Else
+            TabControl1.SelectedTab = OtherTab
+        End If
+    End Sub
+
+    Private Sub HowToToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HowToToolStripMenuItem1.Click
+        HowTo.Show()
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        MsgBox("AlviVex" & vbNewLine & "Version " & My.Settings.VersionNumber & vbNewLine & "Tools for your BlackBerry OS installs and handsets.", MsgBoxStyle.Information, "About AlviVex")
+    End Sub
+
 #Region "Add Hybrid Files"
 
     Private Sub AddHybridFiles_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddHybridFiles.Click

@@ -91,6 +91,9 @@ Friend Class Program
                     Form = Application.OpenForms.OfType(Of Form1)().FirstOrDefault(Function(f) Not f.IsDisposed)
                     Return Form IsNot Nothing AndAlso Form.IsHandleCreated
                 End Function)
+        ' Shown follows the whole of Form1_Load, dialogs and update check included.
+        Dim Shown = GetType(Form).GetField("shown_raised", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        WaitFor(Function() CBool(Shown.GetValue(Form)))
         Idle()
     End Sub
 
@@ -154,6 +157,14 @@ Friend Class Program
         Run(Sub()
                 GoToTab(Target)
                 GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
+            End Sub)
+    End Sub
+
+    ''' <summary>Clicks a link label's link.</summary>
+    Public Sub ClickLink(ByVal Label As LinkLabel)
+        Run(Sub()
+                GoToTab(Label)
+                GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Label, {New LinkLabelLinkClickedEventArgs(Label.Links(0))})
             End Sub)
     End Sub
 
@@ -299,10 +310,9 @@ Friend Class Program
     Public Sub Dispose() Implements IDisposable.Dispose
         Running = False
         Answerer?.Join()
-        Dim Main = Application.OpenForms.OfType(Of Form1)().FirstOrDefault()
-        If Main Is Nothing Then Return
+        If Form Is Nothing OrElse Form.IsDisposed Then Return
         Ended.Reset()
-        Main.BeginInvoke(Sub()
+        Form.BeginInvoke(Sub()
                              For Each Open In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
                                  Open.Close()
                              Next
