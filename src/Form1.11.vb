@@ -276,7 +276,7 @@ Partial Public Class Form1
     End Sub
     Public Sub DownloadOTA_Click(sender As System.Object, e As System.EventArgs) Handles DownloadOTA.Click
         ' The link only has to contain ".jad" somewhere, and the match is case sensitive, so
-        ' ".JAD" fails. In that case the click does nothing and shows no message.
+        ' ".JAD" fails. In that case the link is refused with the worker's message.
         If OTALink.Text.Contains(".jad") Then
             ' Only an empty box is rejected here.
             If OTASave.Text = "" Then
@@ -294,6 +294,8 @@ Partial Public Class Form1
             If OTAProgressBar.Value >= 100 Then
                 OTAProgressBar.Value = 0
             End If
+        Else
+            MsgBox("Your URL must end in .jad for the OTA to be downloaded.", MsgBoxStyle.OkOnly)
         End If
     End Sub
     Public Sub OTALink_Click(sender As System.Object, e As System.EventArgs) Handles OTALink.Click

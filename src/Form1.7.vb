@@ -721,6 +721,37 @@ Partial Public Class Form1
     End Sub
 #End Region
 
+#Region "Create-A-JAD Browse and hints"
+    ''' <summary>
+    ''' Picks .cod files, or an .alx/.jad to enter the info, and takes them as a drop onto the file
+    ''' box would take them.
+    ''' </summary>
+    Public Sub CaJBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaJBrowse.Click
+        ToolStripStatusLabel1.Text = "Browsing... (Select your .cod files, or an .alx/.jad to enter the info)"
+        OpenFileDialog1.Filter = "COD Files (*.cod)|*.cod|ALX Files (*.alx)|*.alx|JAD Files (*.jad)|*.jad"
+        OpenFileDialog1.FilterIndex = 1
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.Multiselect = True
+        If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            FileBox_DragDrop(FileBox, New DragEventArgs(New DataObject(DataFormats.FileDrop, OpenFileDialog1.FileNames), 0, 0, 0, DragDropEffects.All, DragDropEffects.None))
+        Else
+            ToolStripStatusLabel1.Text = WelcomeText
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Clears a box's hint text when it is clicked, as OTALink_Click does; typed text stays.
+    ''' </summary>
+    Public Sub CaJHint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AppText.Click, Description.Click, VersionText.Click, VendorText.Click, FileText.Click, SaveTo.Click
+        If sender Is AppText And AppText.Text = "Application Name" Then AppText.Text = ""
+        If sender Is Description And Description.Text = "Description" Then Description.Text = ""
+        If sender Is VersionText And VersionText.Text = "Version" Then VersionText.Text = ""
+        If sender Is VendorText And VendorText.Text = "Vendor" Then VendorText.Text = ""
+        If sender Is FileText And FileText.Text = "File Name" Then FileText.Text = ""
+        If sender Is SaveTo And SaveTo.Text = "Browse for Save To folder..." Then SaveTo.Text = ""
+    End Sub
+#End Region
+
 #Region "SaveTo Browse"
     Public Sub Browse1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Browse1.Click
         ToolStripStatusLabel1.Text = "Browsing... (Select where to save your files)"

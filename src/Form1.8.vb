@@ -180,6 +180,9 @@ Partial Public Class Form1
     ''' The relative path resolves against the process's current directory, not CaJDir. An existing
     ''' file there is left untouched.
     ''' </summary>
+    Sub UploadIt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UploadIt.Click
+        UploadAJad()
+    End Sub
     Sub WriteHTAccess()
         'create a .htaccess file to be added to the OTA upload to force download of the apps instead of running within the browser.
         If File.Exists(".htaccess") Then
@@ -265,7 +268,7 @@ Partial Public Class Form1
                         FileBox.SelectedIndex = j
                         FilePathBox.SelectedIndex = j
                         ToolStripStatusLabel1.Text = "Copying .cod files to the save directory..."
-                        My.Computer.FileSystem.CopyFile(FilePathBox.SelectedItem.ToString, My.Settings.CaJDir & FileBox.SelectedItem.ToString, True)
+                        If FilePathBox.SelectedItem.ToString <> My.Settings.CaJDir & FileBox.SelectedItem.ToString Then My.Computer.FileSystem.CopyFile(FilePathBox.SelectedItem.ToString, My.Settings.CaJDir & FileBox.SelectedItem.ToString, True)
                     Next
                 End If
             End If
@@ -323,7 +326,7 @@ Partial Public Class Form1
                     FileBox.SelectedIndex = j
                     FilePathBox.SelectedIndex = j
                     ToolStripStatusLabel1.Text = "Copying .cod files to the save directory..."
-                    My.Computer.FileSystem.CopyFile(FilePathBox.SelectedItem.ToString, My.Settings.CaJDir & FileBox.SelectedItem.ToString, True)
+                    If FilePathBox.SelectedItem.ToString <> My.Settings.CaJDir & FileBox.SelectedItem.ToString Then My.Computer.FileSystem.CopyFile(FilePathBox.SelectedItem.ToString, My.Settings.CaJDir & FileBox.SelectedItem.ToString, True)
                 Next
             End If
             ToolStripStatusLabel1.Text = "Your " & FileText.Text & ".jad has been created!"
@@ -361,7 +364,7 @@ Partial Public Class Form1
                 FileBox.SelectedIndex = j
                 FilePathBox.SelectedIndex = j
                 ToolStripStatusLabel1.Text = "Copying .cod files to the save directory..."
-                My.Computer.FileSystem.CopyFile(FilePathBox.SelectedItem.ToString, My.Settings.CaJDir & FileBox.SelectedItem.ToString, True)
+                If FilePathBox.SelectedItem.ToString <> My.Settings.CaJDir & FileBox.SelectedItem.ToString Then My.Computer.FileSystem.CopyFile(FilePathBox.SelectedItem.ToString, My.Settings.CaJDir & FileBox.SelectedItem.ToString, True)
             Next
 
         End If

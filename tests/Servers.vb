@@ -13,12 +13,22 @@ Friend Class Servers
     Private Shared Http As Process
     Private Shared Ftp As Process
 
-    ''' <summary>Starts the HTTP stand-in and points the program's requests at it.</summary>
+    ''' <summary>
+    ''' Starts the HTTP stand-in and points the program's requests at it. For https:// it is given
+    ''' a certificate made here, which Mono is told to trust (cert-sync, in the test run's own
+    ''' configuration folder).
+    ''' </summary>
     Public Shared Sub StartHttp()
         If Http IsNot Nothing Then Return
         Directory.CreateDirectory(Site)
+        Dim Certificate = Site & ".pfx"
+        For Each Script In {"openssl req -x509 -newkey rsa:2048 -nodes -days 30 -subj /CN=www.otahost.example -addext subjectAltName=DNS:www.otahost.example -keyout '" & Site & ".key' -out '" & Site & ".pem'",
+                             "openssl pkcs12 -export -passout pass: -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1 -inkey '" & Site & ".key' -in '" & Site & ".pem' -out '" & Certificate & "'",
+                             "cert-sync --quiet --user '" & Site & ".pem'"}
+            Process.Start("sh", "-c """ & Script & """").WaitForExit()
+        Next
         Dim Port = FreePort()
-        Dim Start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "HttpStandIn.exe") & """ " & Port & " """ & Site & """")
+        Dim Start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "HttpStandIn.exe") & """ " & Port & " """ & Site & """ """ & Certificate & """")
         Start.UseShellExecute = False
         Start.RedirectStandardOutput = True
         Http = Process.Start(Start)
