@@ -74,6 +74,7 @@ Partial Public Class Form1
         RemoveCOD.Enabled = True
         SaveCOD.Enabled = True
         SaveApps.Enabled = True
+        RestoreApps.Enabled = True
         SaveAllCods.Enabled = True
 
         ReadEventLog.Enabled = True
@@ -309,6 +310,8 @@ Partial Public Class Form1
             CodRemove.StartInfo = Parameters
             CodRemove.Start()
 
+            ' The modules must be saved before they can be moved into Dump.
+            CodRemove.WaitForExit()
             CodRemove.Close()
 
             My.MySettings.Default.CodList = ""
@@ -508,6 +511,35 @@ Partial Public Class Form1
         SSViewer.FileName.Text = ssName
         SSViewer.Show()
         MsgBox("Screenshot saved to " + ssName)
+    End Sub
+
+    ''' <summary>
+    ''' Recovers the chosen number of MB of memory on the connected device.
+    ''' </summary>
+    Sub RecoveryMem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RecoveryMem.Click
+        ToolStripStatusLabel1.Text = "Recovering " & RecoverMemoryAmount.Value & " MB of memory on your Device..."
+
+        Dim RecoverDevice As New Process()
+        Dim Parameters As New ProcessStartInfo("JavaLoader.exe",
+                                               " -u -w" + DevicePass.Text + " recovermemory " & RecoverMemoryAmount.Value)
+        Parameters.UseShellExecute = False
+        Parameters.CreateNoWindow = True
+        Parameters.RedirectStandardOutput = True
+        RecoverDevice.StartInfo = Parameters
+        RecoverDevice.Start()
+
+        RecoverDevice.Close()
+
+        ToolStripStatusLabel1.Text = "Memory has been recovered on your Device."
+
+        MsgBox("Memory has been recovered on your Device.")
+    End Sub
+
+    ''' <summary>
+    ''' Tells how many of the listed modules are selected for Remove and Save.
+    ''' </summary>
+    Sub JavaLoaderBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JavaLoaderBox.SelectedIndexChanged
+        ToolStripStatusLabel1.Text = JavaLoaderBox.SelectedItems.Count & " of " & JavaLoaderBox.Items.Count & " selected."
     End Sub
 
     Sub SyncTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SyncTime.Click

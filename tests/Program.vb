@@ -272,6 +272,11 @@ Friend Class Program
         Shell("mkdir -p ""$(dirname ""$2"")"" && cp ""$0"" ""$1"" && cp ""$0"" ""$2"" && chmod +x ""$1"" ""$2""", StandIn, WindowsPath, WindowsPath.Replace("\", "/"))
     End Sub
 
+    ''' <summary>Places a stand-in program in the current folder, where the program runs it from.</summary>
+    Public Shared Sub PlaceProgram(ByVal StandIn As String)
+        Shell("cp ""$0"" . && chmod +x ""./$(basename ""$0"")""", StandIn)
+    End Sub
+
     ''' <summary>
     ''' Places the browser stand-in for a page: Mono runs the program it finds at the URL read as a
     ''' path (the current folder is on the PATH), and the stand-in records the URL.

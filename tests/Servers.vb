@@ -21,12 +21,16 @@ Friend Class Servers
     Public Shared Sub StartHttp()
         If Http IsNot Nothing Then Return
         Directory.CreateDirectory(Site)
-        Dim Certificate = Site & ".pfx"
-        For Each Script In {"openssl req -x509 -newkey rsa:2048 -nodes -days 30 -subj /CN=www.otahost.example -addext subjectAltName=DNS:www.otahost.example -keyout '" & Site & ".key' -out '" & Site & ".pem'",
-                             "openssl pkcs12 -export -passout pass: -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1 -inkey '" & Site & ".key' -in '" & Site & ".pem' -out '" & Certificate & "'",
-                             "cert-sync --quiet --user '" & Site & ".pem'"}
-            Process.Start("sh", "-c """ & Script & """").WaitForExit()
-        Next
+        ' One certificate for every run, so that Mono's trust store holds no stale one for the host.
+        Dim Made = Path.Combine(Path.GetTempPath(), "alvivex-otahost")
+        Dim Certificate = Made & ".pfx"
+        If Not File.Exists(Certificate) Then
+            For Each Script In {"openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=www.otahost.example -addext subjectAltName=DNS:www.otahost.example -keyout '" & Made & ".key' -out '" & Made & ".pem'",
+                                 "openssl pkcs12 -export -passout pass: -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1 -inkey '" & Made & ".key' -in '" & Made & ".pem' -out '" & Certificate & "'"}
+                Process.Start("sh", "-c """ & Script & """").WaitForExit()
+            Next
+        End If
+        Process.Start("sh", "-c ""cert-sync --quiet --user '" & Made & ".pem'""").WaitForExit()
         Dim Port = FreePort()
         Dim Start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "HttpStandIn.exe") & """ " & Port & " """ & Site & """ """ & Certificate & """")
         Start.UseShellExecute = False

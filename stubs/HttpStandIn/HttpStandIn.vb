@@ -28,7 +28,14 @@ Module HttpStandIn
         Console.WriteLine("Serving " & Folder & " on 127.0.0.1:" & Args(0))
         Do
             Dim Client = Listener.AcceptTcpClient()
-            Dim Worker As New Thread(Sub() Answer(Client))
+            Dim Worker As New Thread(Sub()
+                                         Try
+                                             Answer(Client)
+                                         Catch ex As Exception
+                                             ' A client that goes away, or refuses the certificate, ends only its own request.
+                                             Console.WriteLine("Failed: " & ex.Message)
+                                         End Try
+                                     End Sub)
             Worker.IsBackground = True
             Worker.Start()
         Loop
