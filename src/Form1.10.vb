@@ -350,7 +350,7 @@ Partial Public Class Form1
     End Sub
 
     Public Sub UrlShrinkText_Click(sender As Object, e As EventArgs) Handles UrlShrinkText.Click
-        If UrlShrinkText.Text = "Enter your URL to shrink here..." Then
+        If UrlShrinkText.Text = "Enter your URL to shorten here..." Then
             UrlShrinkText.Text = ""
         End If
     End Sub

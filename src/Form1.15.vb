@@ -463,6 +463,111 @@ Partial Public Class Form1
         MsgBox("AlviVex" & vbNewLine & "Version " & My.Settings.VersionNumber & vbNewLine & "Tools for your BlackBerry OS installs and handsets.", MsgBoxStyle.Information, "About AlviVex")
     End Sub
 
+#Region "Other Tab"
+    ''' <summary>
+    ''' Only the chosen model's radio list shows in the Radio Swap box.
+    ''' </summary>
+    Private Sub DeviceComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeviceComboBox.SelectedIndexChanged
+        For Each RadioList In {ComboBox8330, ComboBox8520, ComboBox8900, ComboBox9000, ComboBox9500, ComboBox9520, ComboBox9530, ComboBox9550, ComboBox9630, ComboBox9700}
+            RadioList.Visible = DeviceComboBox.Text.StartsWith(RadioList.Name.Replace("ComboBox", ""))
+        Next
+    End Sub
+
+    Private Sub Swap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Swap.Click
+        If SwapWorker.IsBusy Then Return
+        SwapWorker.RunWorkerAsync()
+    End Sub
+
+    ''' <summary>
+    ''' Swaps the radio in the install's GSM or CDMA folder for the version chosen, fetched as the
+    ''' hybrid parts are; the install's own radio is kept in that folder's Backup.
+    ''' </summary>
+    Private Sub SwapWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SwapWorker.DoWork
+        Dim installDir As String = My.Settings.InstallDir
+        Dim RadioDir As String = installDir & "\GSM\"
+        If My.Computer.FileSystem.DirectoryExists(installDir & "\CDMA\") Then
+            RadioDir = installDir & "\CDMA\"
+        End If
+        If Radio.Text = "" Or Radio.Text = "Leave It!" Then
+            ToolStripStatusLabel1.Text = "Your radio has been left as it is."
+            MsgBox("Your radio has been left as it is.")
+        ElseIf My.Computer.FileSystem.DirectoryExists(RadioDir) = False Then
+            MsgBox("No radio (GSM or CDMA folder) was found in your OS folder. Make sure you have selected the right OS folder.")
+        Else
+            Me.UseWaitCursor = True
+            My.Computer.FileSystem.CreateDirectory(RadioDir & "Backup\")
+            For Each RadioFile As String In My.Computer.FileSystem.GetFiles(RadioDir, FileIO.SearchOption.SearchTopLevelOnly)
+                Dim RadioName As String = System.IO.Path.GetFileName(RadioFile)
+                System.IO.File.Copy(RadioFile, RadioDir & "Backup\" & RadioName, True)
+                System.IO.File.Delete(RadioFile)
+                ToolStripStatusLabel1.Text = "Downloading the " & Radio.Text & " radio for your " & DeviceComboBox.Text & "..."
+                My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/Radio/" & DeviceComboBox.Text.Substring(0, 4) & "/" & Radio.Text & "/" & RadioName, RadioDir & RadioName)
+            Next
+            Me.UseWaitCursor = False
+            ToolStripStatusLabel1.Text = "Your radio has been swapped to " & Radio.Text & "! Launch Loader to load it to your phone."
+            MsgBox("Your radio has been swapped to " & Radio.Text & "! Launch Loader to load it to your phone.")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shortens the link with the chosen service, with the custom name where the service takes one;
+    ''' then copies and tweets it when those boxes are ticked.
+    ''' </summary>
+    Private Sub URLShortenWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles URLShortenWorker.DoWork
+        If UrlShrinkText.Text = "Enter your URL to shorten here..." Or UrlShrinkText.Text = "" Then
+            MsgBox("Please enter the link you would like to shorten.")
+        ElseIf Shortener.SelectedItem Is Nothing Then
+            MsgBox("Please choose a service to shorten your link with.")
+        Else
+            ToolStripStatusLabel1.Text = "Shortening your link with " & Shortener.SelectedItem & "..."
+            Dim ShortenLink As String = "http://" & Shortener.SelectedItem & "/yourls-api.php?action=shorturl&format=simple&url=" & Uri.EscapeDataString(UrlShrinkText.Text)
+            If CustomURL.Enabled And CustomURL.Text <> "Custom Name" And CustomURL.Text <> "" Then
+                ShortenLink = ShortenLink & "&keyword=" & Uri.EscapeDataString(CustomURL.Text)
+            End If
+            ShrunkUrl.Text = New Net.WebClient().DownloadString(ShortenLink).Trim()
+            If Autocopy.Checked = True Then
+                Me.Invoke(Sub() Clipboard.SetText(ShrunkUrl.Text))
+            End If
+            If AutoTweetLink.Checked = True Then
+                TweetLink_Click(TweetLink, EventArgs.Empty)
+            End If
+            ToolStripStatusLabel1.Text = "Your link has been shortened to " & ShrunkUrl.Text
+        End If
+    End Sub
+
+    Private Sub FindLatestHybrid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindLatestHybrid.Click
+        ToolStripStatusLabel1.Text = "Checking for Latest " & DeviceComboBox.SelectedItem & " Hybrid..."
+        If IsNumeric(DeviceComboBox.Text.Substring(0, 4)) Then
+            GrabLatest(DeviceComboBox.Text.Substring(0, 4), "LatestHybrid.txt")
+        End If
+    End Sub
+
+    Private Sub BBSAK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BBSAK.Click
+        ToolStripStatusLabel1.Text = "Launching BlackBerry Swiss Army Knife"
+        LaunchProgram("BBSAK\BBSAK.exe")
+        ToolStripStatusLabel1.Text = WelcomeText
+    End Sub
+
+    Private Sub BBDM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BBDM.Click
+        ToolStripStatusLabel1.Text = "Launching BlackBerry Desktop Manager"
+        LaunchProgram("Research In Motion\BlackBerry\DesktopMgr.exe")
+        ToolStripStatusLabel1.Text = WelcomeText
+    End Sub
+
+    ''' <summary>
+    ''' Starts the first copy of a program found in Program Files, on the drives BBMCP_Click looks
+    ''' on. If none exists, nothing is launched.
+    ''' </summary>
+    Sub LaunchProgram(ByVal ProgramPath As String)
+        For Each ProgramFiles In {"C:\Program Files (x86)\", "C:\Program Files\", "D:\Program Files (x86)\", "D:\Program Files\", "E:\Program Files\", "E:\Program Files (x86)\", "F:\Program Files\"}
+            If My.Computer.FileSystem.FileExists(ProgramFiles & ProgramPath) Then
+                Shell(ProgramFiles & ProgramPath, AppWinStyle.NormalFocus)
+                Exit Sub
+            End If
+        Next
+    End Sub
+#End Region
+
 #Region "Add Hybrid Files"
 
     Private Sub AddHybridFiles_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddHybridFiles.Click

@@ -49,7 +49,7 @@ Partial Public Class Form1
             GrabLatest(9300, "LatestOS.txt")
         End If
         ' This entry covers two models, but only the first number, 9105, is passed on.
-        If DeviceComboBox.SelectedItem Is "9105/9100 (Pearl 3G)" Then
+        If DeviceComboBox.SelectedItem Is "9100/9105 (Pearl 3G)" Then
             GrabLatest(9105, "LatestOS.txt")
         End If
         If DeviceComboBox.SelectedItem Is "9000 (Bold)" Then
@@ -58,10 +58,10 @@ Partial Public Class Form1
         If DeviceComboBox.SelectedItem Is "8900 (Curve)" Then
             GrabLatest(8900, "LatestOS.txt")
         End If
-        If DeviceComboBox.SelectedItem Is "8530 (Curve)" Then
+        If DeviceComboBox.SelectedItem Is "8530 (Gemini)" Then
             GrabLatest(8530, "LatestOS.txt")
         End If
-        If DeviceComboBox.SelectedItem Is "8520 (Curve)" Then
+        If DeviceComboBox.SelectedItem Is "8520 (Gemini)" Then
             GrabLatest(8520, "LatestOS.txt")
         End If
         If DeviceComboBox.SelectedItem Is "8330 (Curve)" Then

@@ -15,7 +15,8 @@ Module Recorder
         If Page >= 0 Then
             Name = "browser " & Name.Substring(Page + 1).Replace(":/", "://").Replace(":///", "://")
         Else
-            Name = Path.GetFileName(Name)
+            ' Mono may hand over a Windows path as it was written, with backslashes.
+            Name = Name.Substring(Math.Max(Name.LastIndexOf("/"c), Name.LastIndexOf("\"c)) + 1)
         End If
         File.AppendAllText("stand-ins.log", Name & " " & String.Join(" ", Args) & vbLf)
     End Sub
