@@ -205,6 +205,62 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Offline, each part comes from one of the OS folders in LoaderDir (BuildAHybrid copies it from
+    ''' there); online, from an OS version on the server. Each list keeps its versions in its Tag.
+    ''' </summary>
+    Public Sub OfflineMode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OfflineMode.CheckedChanged
+        For Each Part In {AppManager, Bluetooth, Browser, Camera, Fonts, GPS, Keyboard, Media, Plazmic, PLauncher, VideoCamera}
+            If Part.Tag Is Nothing Then Part.Tag = Part.Items.Cast(Of Object)().ToArray()
+            Part.Items.Clear()
+            If OfflineMode.Checked = True Then
+                Part.Items.AddRange(OSFolderBox.Items.Cast(Of Object)().ToArray())
+            Else
+                Part.Items.AddRange(CType(Part.Tag, Object()))
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Puts the install's Java folder back from the JavaBackup a build made.
+    ''' </summary>
+    Public Sub RestoreJava_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestoreJava.Click
+        If My.Computer.FileSystem.DirectoryExists(My.Settings.InstallDir + "JavaBackup\") = True Then
+            My.Computer.FileSystem.DeleteDirectory(My.Settings.InstallDir + "Java\", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.MoveDirectory(My.Settings.InstallDir + "JavaBackup\", My.Settings.InstallDir + "Java\")
+            ToolStripStatusLabel1.Text = "Your Java folder has been restored from JavaBackup."
+            MsgBox("Your Java folder has been restored from JavaBackup.")
+        Else
+            MsgBox("There is no JavaBackup folder to restore.")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The File Swapper: the .cod files picked go into the install's Java folder, as BuildAHybrid
+    ''' swaps a part in, after the install's own files of those names are backed up to Java\Backup.
+    ''' </summary>
+    Public Sub SwapList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SwapList.Click
+        ToolStripStatusLabel1.Text = "Browsing... (Select the .cod files to swap into your OS)"
+        OpenFileDialog1.Filter = "COD Files (*.cod)|*.cod"
+        OpenFileDialog1.FilterIndex = 1
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.Multiselect = True
+        If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Dim sInstall As String = My.Settings.InstallDir
+            For Each sSwap As String In OpenFileDialog1.FileNames
+                Dim fSwap As New FileInfo(sSwap)
+                If My.Computer.FileSystem.FileExists(sInstall & "\Java\" & fSwap.Name) Then
+                    My.Computer.FileSystem.CopyFile(sInstall & "\Java\" & fSwap.Name, sInstall & "\Java\Backup\" & fSwap.Name, True)
+                End If
+                My.Computer.FileSystem.CopyFile(sSwap, sInstall & "\Java\" & fSwap.Name, True)
+            Next
+            ToolStripStatusLabel1.Text = OpenFileDialog1.FileNames.Length & " file(s) swapped into your OS; the originals are in Java\Backup."
+            MsgBox(OpenFileDialog1.FileNames.Length & " file(s) swapped into your OS; the originals are in Java\Backup.")
+        Else
+            ToolStripStatusLabel1.Text = WelcomeText
+        End If
+    End Sub
+
 #End Region
 
 End Class

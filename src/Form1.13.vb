@@ -13,9 +13,10 @@ Partial Public Class Form1
         BaHProgressBar.Value = 1
         BaHProgressBar.Step = 1
 
+        ' With no backup yet the build goes ahead; an existing one is only overwritten when the user says so.
+        Dim Result As MsgBoxResult = MsgBoxResult.Yes
         If My.Computer.FileSystem.DirectoryExists(My.Settings.InstallDir + "JavaBackup\") = True Then
             Dim ExistsMessage As String = "There is currently already a back up of your Java folder at " + My.Settings.InstallDir + "JavaBackup\" + " - Would you like to continue anyways?"
-            Dim Result As MsgBoxResult
             Dim Style As MsgBoxStyle
             Dim Title As String
 
@@ -24,6 +25,7 @@ Partial Public Class Form1
             Style = vbYesNo + vbCritical + vbDefaultButton2
             ' Display message.
             Result = MsgBox(ExistsMessage, Style, Title)
+        End If
 
             If Result = MsgBoxResult.Yes Then
                 ToolStripStatusLabel1.Text = "Building your Hybrid..."
@@ -347,9 +349,6 @@ Partial Public Class Form1
 
                     BaHProgressBar.PerformStep()
                 End If
-
-            Else
-            End If
 
             If BaHProgressBar.Value <> 11 Then
                 BaHProgressBar.Value = 11
