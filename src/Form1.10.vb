@@ -155,6 +155,8 @@ Partial Public Class Form1
                     ElseIf line = "Spanish" Then
                         Spanish.Checked = True
                     ElseIf line = "" Then
+                        ' A blank line, or the end of the file (Nothing), names no setting.
+                    ElseIf line = "Swedish" Then
                         Swedish.Checked = True
                     ElseIf line = "Thai" Then
                         Thai.Checked = True

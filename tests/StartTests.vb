@@ -92,6 +92,7 @@ Public Class StartTests
             p.Click(p.Form.LoadShrink)
             Assert.True(p.Read(Function() p.Form.AppWorld.Checked))
             Assert.True(p.Read(Function() p.Form.Tetris.Checked))
+            Assert.False(p.Read(Function() p.Form.Swedish.Checked))
             p.AssertSaid("Shrink settings have been loaded.")
         End Using
     End Sub
