@@ -18,6 +18,14 @@ Module Recorder
             ' Mono may hand over a Windows path as it was written, with backslashes.
             Name = Name.Substring(Math.Max(Name.LastIndexOf("/"c), Name.LastIndexOf("\"c)) + 1)
         End If
-        File.AppendAllText("stand-ins.log", Name & " " & String.Join(" ", Args) & vbLf)
+        ' Programs started together take turns at the log.
+        For Attempt = 1 To 50
+            Try
+                File.AppendAllText("stand-ins.log", Name & " " & String.Join(" ", Args) & vbLf)
+                Return
+            Catch ex As IOException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
     End Sub
 End Module
