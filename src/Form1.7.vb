@@ -48,7 +48,7 @@ Partial Public Class Form1
         If DeviceComboBox.SelectedItem Is "9300 (Curve 3G)" Then
             GrabLatest(9300, "LatestOS.txt")
         End If
-        ' This entry covers two models, but only the first number, 9105, is passed on.
+        ' This entry covers two models, but only one number, 9105, is passed on.
         If DeviceComboBox.SelectedItem Is "9100/9105 (Pearl 3G)" Then
             GrabLatest(9105, "LatestOS.txt")
         End If

@@ -55,6 +55,10 @@ Public Class CaJTests
             p.Drop(p.Form.FileBox, Path.Combine(Mods, "Chat.jad"))
             Assert.Equal({"Chat", "Chatting", "3.0", "Talkers"}, p.Read(Function() {p.Form.AppText.Text, p.Form.Description.Text, p.Form.VersionText.Text, p.Form.VendorText.Text}))
             Assert.Equal("Chat.cod,Chat-1.cod|1200,800|Total Files: 2", Listed(p))
+            p.Click(p.Form.ClearAll)
+            p.Drop(p.Form.DragCOD, Path.Combine(Mods, "Chat.jad"))
+            Assert.Equal({"Chat", "3.0"}, p.Read(Function() {p.Form.AppText.Text, p.Form.VersionText.Text}))
+            Assert.Equal("Chat.cod,Chat-1.cod|1200,800|Total Files: 2", Listed(p))
             p.Drop(p.Form.FileBox, Path.Combine(Mods, "notes.txt"))
             p.AssertSaid("Files must be .cod to create an Install OR an .alx/.jad to auto-enter the info!")
         End Using
