@@ -20,6 +20,9 @@ Partial Public Class Form1
     End Function
 
     Public Sub OTAWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles OTAWorker.DoWork
+        ' The work runs on the form's own thread: it sets the form's controls, which only that thread
+        ' may touch (under Mono, another thread's touch corrupts or crashes the drawing).
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf OTAWorker_DoWork), sender, e) : Exit Sub
         ' Declare variables
         Dim OTAPathD As String = My.Settings.OTADir
         Dim OTAFolder As String

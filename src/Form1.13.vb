@@ -6,6 +6,9 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Sub BaHWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BaHWorker.DoWork
+        ' The work runs on the form's own thread: it sets the form's controls, which only that thread
+        ' may touch (under Mono, another thread's touch corrupts or crashes the drawing).
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf BaHWorker_DoWork), sender, e) : Exit Sub
         Dim InputDir As String = My.Settings.InstallDir
 
         BaHProgressBar.Minimum = 0

@@ -20,6 +20,9 @@ Partial Public Class Form1
     End Sub
 
     Sub ReadFilesWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ReadFilesWorker.DoWork
+        ' The work runs on the form's own thread: it sets the form's controls, which only that thread
+        ' may touch (under Mono, another thread's touch corrupts or crashes the drawing).
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf ReadFilesWorker_DoWork), sender, e) : Exit Sub
         ReadDeviceFiles()
     End Sub
 
@@ -98,6 +101,7 @@ Partial Public Class Form1
         SaveReadWorker.RunWorkerAsync()
     End Sub
     Sub SaveReadWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SaveReadWorker.DoWork
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf SaveReadWorker_DoWork), sender, e) : Exit Sub
 
         If JavaLoaderBox.Items.Count = 0 Then
             MsgBox("Please Read your file system first before trying to save the read.")
@@ -147,6 +151,7 @@ Partial Public Class Form1
     End Sub
 
     Sub ReadLogWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ReadLogWorker.DoWork
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf ReadLogWorker_DoWork), sender, e) : Exit Sub
         ToolStripStatusLabel1.Text = "Reading Event Log..."
         Dim ReadDeviceLog As New Process()
         Dim Parameters As New ProcessStartInfo("JavaLoader.exe",
@@ -184,6 +189,7 @@ Partial Public Class Form1
     End Sub
 
     Sub RemoveFilesWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles RemoveFilesWorker.DoWork
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf RemoveFilesWorker_DoWork), sender, e) : Exit Sub
 
         If JavaLoaderBox.Items.Count = 0 Then
             MsgBox("Please Read your file system first before removing any files.")
@@ -235,6 +241,7 @@ Partial Public Class Form1
     End Sub
 
     Sub SaveFilesWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SaveFilesWorker.DoWork
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf SaveFilesWorker_DoWork), sender, e) : Exit Sub
 
         If JavaLoaderBox.Items.Count = 0 Then
             MsgBox("Please Read your file system first before saving any files.")
@@ -280,6 +287,7 @@ Partial Public Class Form1
     End Sub
 
     Sub SaveAllWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SaveAllWorker.DoWork
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf SaveAllWorker_DoWork), sender, e) : Exit Sub
 
         If JavaLoaderBox.Items.Count = 0 Then
             MsgBox("Please Read your file system first before saving any files.")
@@ -339,6 +347,7 @@ Partial Public Class Form1
 
 
     Sub SaveLogWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SaveLogWorker.DoWork
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf SaveLogWorker_DoWork), sender, e) : Exit Sub
 
         If JavaLoaderBox.Items.Count = 0 Then
             MsgBox("Please Read your file system Event Log first before trying to save it.")
@@ -750,6 +759,7 @@ Partial Public Class Form1
     ''' list only has to be non-empty.
     ''' </summary>
     Sub SaveAppsWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SaveAppsWorker.DoWork
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf SaveAppsWorker_DoWork), sender, e) : Exit Sub
 
         If JavaLoaderBox.Items.Count = 0 Then
             MsgBox("Please Read your file system first before saving any files.")

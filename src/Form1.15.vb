@@ -8,6 +8,9 @@ Partial Public Class Form1
 
 
     Public Sub RestoreAppsWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles RestoreAppsWorker.DoWork
+        ' The work runs on the form's own thread: it sets the form's controls, which only that thread
+        ' may touch (under Mono, another thread's touch corrupts or crashes the drawing).
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf RestoreAppsWorker_DoWork), sender, e) : Exit Sub
 
         If JavaLoaderBox.Items.Count = 0 Then
             MsgBox("Please Read your file system first before saving any files.")
@@ -483,6 +486,7 @@ Partial Public Class Form1
     ''' hybrid parts are; the install's own radio is kept in that folder's Backup.
     ''' </summary>
     Private Sub SwapWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SwapWorker.DoWork
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf SwapWorker_DoWork), sender, e) : Exit Sub
         Dim installDir As String = My.Settings.InstallDir
         Dim RadioDir As String = installDir & "\GSM\"
         If My.Computer.FileSystem.DirectoryExists(installDir & "\CDMA\") Then
@@ -514,6 +518,7 @@ Partial Public Class Form1
     ''' then copies and tweets it when those boxes are ticked.
     ''' </summary>
     Private Sub URLShortenWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles URLShortenWorker.DoWork
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf URLShortenWorker_DoWork), sender, e) : Exit Sub
         If UrlShrinkText.Text = "Enter your URL to shorten here..." Or UrlShrinkText.Text = "" Then
             MsgBox("Please enter the link you would like to shorten.")
         ElseIf Shortener.SelectedItem Is Nothing Then
@@ -579,6 +584,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub AddHybridFileWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles AddHybridFileWorker.DoWork
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf AddHybridFileWorker_DoWork), sender, e) : Exit Sub
         Dim installDir As String = My.Settings.InstallDir
 
         If OS6Files.Checked Then
@@ -679,6 +685,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PullTweetWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles PullTweetWorker.DoWork
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf PullTweetWorker_DoWork), sender, e) : Exit Sub
         ToolStripStatusLabel1.Text = "Grabbing latest tweets..."
         TweetBox.Clear()
         Me.UseWaitCursor = True

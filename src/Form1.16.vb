@@ -7,6 +7,9 @@ Partial Public Class Form1
     ''' checkbox states are read from this worker thread.
     ''' </summary>
     Private Sub LiveShrinkWorker_DoWork(ByVal sender As System.Object, ByVal e As ComponentModel.DoWorkEventArgs) Handles LiveShrinkWorker.DoWork
+        ' The work runs on the form's own thread: it sets the form's controls, which only that thread
+        ' may touch (under Mono, another thread's touch corrupts or crashes the drawing).
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf LiveShrinkWorker_DoWork), sender, e) : Exit Sub
         ReadDeviceFiles()
         ' CodList is a persisted setting used as the accumulator, so it is emptied first.
         ' Otherwise names collected by an earlier run would be erased again.

@@ -8,6 +8,9 @@ Partial Public Class Form1
     ''' the install's root for the same folder, by the name patterns that Putitback_Click puts back.
     ''' </summary>
     Private Sub ShrinkOSWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ShrinkOSWorker.DoWork
+        ' The work runs on the form's own thread: it sets the form's controls, which only that thread
+        ' may touch (under Mono, another thread's touch corrupts or crashes the drawing).
+        If InvokeRequired Then Invoke(New ComponentModel.DoWorkEventHandler(AddressOf ShrinkOSWorker_DoWork), sender, e) : Exit Sub
         ToolStripStatusLabel1.Text = "Your OS is being shrunk..."
         Dim OSfolderPath As String = My.Settings.InstallDir
         ShrinkProgressBar.Value = 0

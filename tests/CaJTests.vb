@@ -181,6 +181,17 @@ Public Class CaJTests
         End Using
     End Sub
 
+    ''' <summary>The number of files in an archive, or 0 while it is missing or a Rar writes it.</summary>
+    Private Shared Function Zipped(ByVal Archive As String) As Integer
+        Try
+            Using Zip = Compression.ZipFile.OpenRead(Archive)
+                Return Zip.Entries.Count
+            End Using
+        Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is InvalidDataException
+            Return 0
+        End Try
+    End Function
+
     <Fact>
     Public Sub UploadTweetAndZipWorkBehindTheVIPGate()
         Servers.StartFtp()
@@ -195,7 +206,7 @@ Public Class CaJTests
             p.AssertSaid("You're OTA has been uploaded to: http://www.otahost.example/OTA/Up.jad")
             p.Run(Sub() p.Form.FileText.Text = "My App")
             p.ClickOn(p.Form.ZipIt)
-            p.WaitFor(Function() File.Exists("MyApp.zip") AndAlso Compression.ZipFile.OpenRead("MyApp.zip").Entries.Count = 2)
+            p.WaitFor(Function() Zipped("MyApp.zip") = 2)
         End Using
         Assert.Equal(500, New FileInfo(Path.Combine(Servers.FtpRoot, "html", "OTA", "App-1.cod")).Length)
         Assert.Contains("browser http://www.twitter.com?status=Download My OTA for Up at http://www.otahost.example/OTA/Up.jad", Program.Recorded())

@@ -26,6 +26,7 @@ Friend Class Program
     ''' </summary>
     Private Shared Sub StartUIThread()
         If UIThread IsNot Nothing Then Return
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub(s, e) IO.File.WriteAllText("/tmp/pe.txt", "fired")
         ' Programs are looked up in the current folder too, where the tests place their stand-ins.
         Environment.SetEnvironmentVariable("PATH", ".:" & Environment.GetEnvironmentVariable("PATH"))
         UIThread = New Thread(Sub()
@@ -192,14 +193,11 @@ Friend Class Program
         Do
             Thread.Sleep(100)
             If Not Running Then Return
-            Dim Dialog As Form = Nothing
+            ' The forms change meanwhile on the threads that show them: a dialog shown by a worker
+            ' may be gone with its thread, so its answer is not waited for without end.
             Try
-                Dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-            Catch ex As InvalidOperationException
-            End Try
-            If Dialog Is Nothing Then Continue Do
-            Try
-                Dialog.Invoke(Sub() Respond(Dialog))
+                Dim Dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f IsNot Nothing AndAlso f.Modal AndAlso f.Visible)
+                If Dialog IsNot Nothing Then Dialog.BeginInvoke(Sub() Respond(Dialog)).AsyncWaitHandle.WaitOne(5000)
             Catch ex As Exception
             End Try
         Loop
@@ -314,7 +312,7 @@ Friend Class Program
     ''' <summary>Closes every window the run left open, the main form last, and waits for the end.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         Running = False
-        Answerer?.Join()
+        Answerer?.Join(10000)
         If Form Is Nothing OrElse Form.IsDisposed Then Return
         Ended.Reset()
         Form.BeginInvoke(Sub()

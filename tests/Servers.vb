@@ -32,13 +32,9 @@ Friend Class Servers
         End If
         Process.Start("sh", "-c ""cert-sync --quiet --user '" & Made & ".pem'""").WaitForExit()
         Dim Port = FreePort()
-        Dim Start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "HttpStandIn.exe") & """ " & Port & " """ & Site & """ """ & Certificate & """")
-        Start.UseShellExecute = False
-        Start.RedirectStandardOutput = True
-        Http = Process.Start(Start)
+        Http = UntilTheTestsEnd("mono '" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "HttpStandIn.exe") & "' " & Port & " '" & Site & "' '" & Certificate & "'")
         AddHandler Http.OutputDataReceived, Sub(s, e) If e.Data IsNot Nothing Then File.AppendAllText(HttpLog, e.Data & vbLf)
         Http.BeginOutputReadLine()
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub(s, e) Http.Kill()
         WaitForPort(Port)
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & Port)
     End Sub
@@ -67,10 +63,21 @@ Friend Class Servers
         Process.Start("pkill", "-f ""pyftpdlib -i 127.0.0.1 -p 21""").WaitForExit()
         If Not File.ReadAllText("/etc/hosts").Contains("ftp.otahost.example") Then File.AppendAllText("/etc/hosts", vbLf & "127.0.0.1 ftp.otahost.example" & vbLf)
         Directory.CreateDirectory(Path.Combine(FtpRoot, "html", "OTA"))
-        Ftp = Process.Start("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 21 -w -d """ & FtpRoot & """ -u YOUR_FTP_USER -P YOUR_FTP_PASSWORD")
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub(s, e) Ftp.Kill()
+        Ftp = UntilTheTestsEnd("/usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p 21 -w -d '" & FtpRoot & "' -u YOUR_FTP_USER -P YOUR_FTP_PASSWORD")
         WaitForPort(21)
     End Sub
+
+    ''' <summary>
+    ''' Starts a server that stops when the test run ends, however it ends: the test host's end
+    ''' closes the server's input, which a shell beside it waits for.
+    ''' </summary>
+    Private Shared Function UntilTheTestsEnd(ByVal Command As String) As Process
+        Dim Start As New ProcessStartInfo("sh", "-c """ & Command & " <&- & cat >/dev/null; kill $!""")
+        Start.UseShellExecute = False
+        Start.RedirectStandardInput = True
+        Start.RedirectStandardOutput = True
+        Return Process.Start(Start)
+    End Function
 
     Private Shared Function FreePort() As Integer
         Dim Probe As New Sockets.TcpListener(IPAddress.Loopback, 0)

@@ -21,6 +21,7 @@ Module JavaLoader
         For Each Line In File.ReadAllLines(Path.Combine(Handset, "device.txt"))
             If Line.Contains(":") Then Device(Line.Substring(0, Line.IndexOf(":"c))) = Line.Substring(Line.IndexOf(":"c) + 1).Trim()
         Next
+        Dim Before = Described()
         Directory.CreateDirectory(Modules)
         Dim Words = Args.Where(Function(a) a <> "-u" AndAlso a <> "").ToList()
         Dim Given = Words.FirstOrDefault(Function(a) a.StartsWith("-w"))
@@ -58,7 +59,7 @@ Module JavaLoader
                 Next
             Case "save"
                 For Each Name In Names
-                    File.Copy(Path.Combine(Modules, Name), Name, True)
+                    If File.Exists(Path.Combine(Modules, Name)) Then File.Copy(Path.Combine(Modules, Name), Name, True) Else Console.WriteLine("Error: " & Name & " not found")
                 Next
             Case "load"
                 For Each Name In Names
@@ -95,15 +96,29 @@ Module JavaLoader
                 Dim Recovered = Math.Min(CInt(Names(0)), CInt(Setting("TotalMemory")) - CInt(Setting("FreeMemory")))
                 Device("FreeMemory") = (CInt(Setting("FreeMemory")) + Recovered).ToString()
                 ' Saved before it is told: AlviVex does not read this answer, and its pipe may be closed.
-                File.WriteAllLines(Path.Combine(Handset, "device.txt"), Device.Select(Function(d) d.Key & ": " & d.Value))
+                SaveDevice()
                 Console.WriteLine("Recovered " & Recovered & " MB")
             Case Else
                 Console.WriteLine("Error: unknown command " & Words(0))
                 Return 3
         End Select
-        File.WriteAllLines(Path.Combine(Handset, "device.txt"), Device.Select(Function(d) d.Key & ": " & d.Value))
+        If Described() <> Before Then SaveDevice()
         Return 0
     End Function
+
+    Private Function Described() As String
+        Return String.Join(vbLf, Device.Select(Function(d) d.Key & ": " & d.Value))
+    End Function
+
+    ''' <summary>
+    ''' Writes the device's settings under a name of this run's own, then puts them in place in one
+    ''' step, so that a JavaLoader started meanwhile never reads half of them.
+    ''' </summary>
+    Private Sub SaveDevice()
+        Dim Saved = Path.Combine(Handset, "device.txt")
+        File.WriteAllText(Saved & "." & Process.GetCurrentProcess().Id, Described() & vbLf)
+        File.Replace(Saved & "." & Process.GetCurrentProcess().Id, Saved, Nothing)
+    End Sub
 
     Private Function Setting(ByVal Key As String) As String
         Return If(Device.ContainsKey(Key), Device(Key), "")

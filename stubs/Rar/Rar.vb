@@ -12,10 +12,12 @@ Module Rar
         End If
         Dim Names = Args.Skip(1).ToList()
         Dim KeepFolders = Not Names.Remove("-ep")
-        ' Zip It starts one Rar for each file, a moment apart: a busy archive is waited for.
+        ' Zip It starts one Rar for each file, a moment apart: each waits for the archive's lock
+        ' file, made only when it is not there, before it opens the archive.
         For Attempt = 1 To 50
             Try
-                Using Archive = ZipFile.Open(Names(0), ZipArchiveMode.Update)
+                Using Lock As New FileStream(Names(0) & ".lock", FileMode.CreateNew, FileAccess.Write, FileShare.None, 1, FileOptions.DeleteOnClose),
+                      Archive = ZipFile.Open(Names(0), ZipArchiveMode.Update)
                     For Each Name In Names.Skip(1)
                         Dim Entry = If(KeepFolders, Name.TrimStart("/"c), Path.GetFileName(Name))
                         Archive.GetEntry(Entry)?.Delete()
