@@ -321,5 +321,9 @@ Friend Class Program
                              Next
                          End Sub)
         Ended.WaitOne(20000)
+        ' The closed windows' fonts are let go now, while nothing draws: Mono's drawing library
+        ' frees a font on the finalizer's thread unsafely against drawing on another thread.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 End Class

@@ -18,10 +18,13 @@ Module Recorder
             ' Mono may hand over a Windows path as it was written, with backslashes.
             Name = Name.Substring(Math.Max(Name.LastIndexOf("/"c), Name.LastIndexOf("\"c)) + 1)
         End If
-        ' Programs started together take turns at the log.
+        ' Programs started together take turns at the log: each waits for the log's lock file, made
+        ' only when it is not there.
         For Attempt = 1 To 50
             Try
-                File.AppendAllText("stand-ins.log", Name & " " & String.Join(" ", Args) & vbLf)
+                Using Lock As New FileStream("stand-ins.log.lock", FileMode.CreateNew, FileAccess.Write, FileShare.None, 1, FileOptions.DeleteOnClose)
+                    File.AppendAllText("stand-ins.log", Name & " " & String.Join(" ", Args) & vbLf)
+                End Using
                 Return
             Catch ex As IOException
                 Threading.Thread.Sleep(100)
