@@ -26,7 +26,6 @@ Friend Class Program
     ''' </summary>
     Private Shared Sub StartUIThread()
         If UIThread IsNot Nothing Then Return
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub(s, e) IO.File.WriteAllText("/tmp/pe.txt", "fired")
         ' Programs are looked up in the current folder too, where the tests place their stand-ins.
         Environment.SetEnvironmentVariable("PATH", ".:" & Environment.GetEnvironmentVariable("PATH"))
         UIThread = New Thread(Sub()
