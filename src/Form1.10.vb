@@ -24,7 +24,7 @@ Partial Public Class Form1
                         BBMaps.Checked = True
                     ElseIf line = "CityID" Then
                         CityID.Checked = True
-                    ElseIf line = "DODCerts" Then
+                    ElseIf line = "DoDCerts" Then
                         DoDCerts.Checked = True
                     ElseIf line = "Backgrounds" Then
                         Backgrounds.Checked = True
@@ -62,7 +62,7 @@ Partial Public Class Form1
                         OTAUpgrade.Checked = True
                     ElseIf line = "PassApps" Then
                         PassApps.Checked = True
-                    ElseIf line = "Podcasts" Then
+                    ElseIf line = "PodCasts" Then
                         Podcasts.Checked = True
                     ElseIf line = "Ringtones" Then
                         Ringtones.Checked = True
@@ -74,7 +74,7 @@ Partial Public Class Form1
                         Stock.Checked = True
                     ElseIf line = "Slacker" Then
                         Slacker.Checked = True
-                    ElseIf line = "SureTypeT12" Then
+                    ElseIf line = "SureType12" Then
                         SuretypeT12.Checked = True
                     ElseIf line = "SMime" Then
                         SMime.Checked = True

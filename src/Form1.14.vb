@@ -166,12 +166,12 @@ Partial Public Class Form1
         reader = ReadDeviceLog.StandardOutput
         Dim line As String
 
-        Do
+        Do Until ReadDeviceLog.StandardOutput.EndOfStream
             Dim count As Integer = 1
             line = reader.ReadLine()
             ' TrimEnd removes trailing whitespace from each log line before it is shown and saved.
             JavaLoaderBox.Items.Add(line.TrimEnd())
-        Loop Until ReadDeviceLog.StandardOutput.EndOfStream
+        Loop
 
         ReadDeviceLog.Close()
 
@@ -503,11 +503,10 @@ Partial Public Class Form1
         ' distinct file names.
         ms = Now.Millisecond
 
-        ssName = "Screenshot-" + Format(Now, "mm_dd_yyyy_" & ms) + ".bmp"
+        ssName = "Screenshot-" + Format(Now, "MM_dd_yyyy_" & ms) + ".bmp"
 
-        ' Shell with Wait = False returns as soon as the loader starts. This call passes no -w
-        ' password.
-        Shell("""JavaLoader.exe""  -u screenshot " + ssName, AppWinStyle.MinimizedNoFocus, False)
+        ' Shell with Wait = False returns as soon as the loader starts.
+        Shell("""JavaLoader.exe""  -u -w" + DevicePass.Text + " screenshot " + ssName, AppWinStyle.MinimizedNoFocus, False)
 
         ToolStripStatusLabel1.Text = "Screenshot saved to " + ssName
 

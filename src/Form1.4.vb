@@ -635,25 +635,27 @@ Partial Public Class Form1
             Next
 
         ElseIf Command = "PutBack" Then
-            ' Everything matching in RemovedFiles goes back into Java, including files that
-            ' ShrinkALX took from the package root.
+            ' Everything matching in RemovedFiles goes back into Java, except the .alx files that
+            ' ShrinkALX took from the package root: they go back to the root.
             For Each ToGo In My.Computer.FileSystem.GetFiles(InstallDir & "\Java\" & "RemovedFiles\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
                 Dim foo As New FileInfo(ToGo)
-                My.Computer.FileSystem.MoveFile(ToGo, InstallDir & "\Java\" & foo.Name, True)
+                My.Computer.FileSystem.MoveFile(ToGo, InstallDir & If(foo.Extension.ToLower() = ".alx", "\", "\Java\") & foo.Name, True)
             Next
 
         ElseIf Command = "LiveShrink" Then
 
-            ' Only names listed in JavaLoaderBox are recorded. CodList is space-separated with the
-            ' newest entry first, so "c" added to "b a" gives "c b a", and added to an empty list
-            ' gives "c ". Contains is a substring test, so a name that appears inside an existing
-            ' entry is not added.
-            If JavaLoaderBox.Items.Contains(SearchString) Then
-                If My.Settings.CodList.Contains(SearchString) Then
-                Else
-                    My.Settings.CodList = SearchString & " " & My.Settings.CodList
+            ' Every name listed in JavaLoaderBox that holds SearchString is recorded. CodList is
+            ' space-separated with the newest entry first, so "c" added to "b a" gives "c b a", and
+            ' added to an empty list gives "c ". Contains is a substring test, so a name that
+            ' appears inside an existing entry is not added.
+            For Each Listed As String In JavaLoaderBox.Items
+                If Listed.Contains(SearchString) Then
+                    If My.Settings.CodList.Contains(Listed) Then
+                    Else
+                        My.Settings.CodList = Listed & " " & My.Settings.CodList
+                    End If
                 End If
-            End If
+            Next
         End If
     End Sub
 

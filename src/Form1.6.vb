@@ -24,7 +24,7 @@ Partial Public Class Form1
         If Courier.CheckState = CheckState.Checked Then MovingFiles("net_rim_font_courier*", "Shrink")
         If Georgia.CheckState = CheckState.Checked Then MovingFiles("net_rim_font_georgia*", "Shrink")
         If Indic.CheckState = CheckState.Checked Then MovingFiles("net_rim_font_indic*", "Shrink")
-        If Japanese.CheckState = CheckState.Checked Then MovingFiles("net_rim_font_japanese*", "Shrink")
+        If JapaneseFont.CheckState = CheckState.Checked Then MovingFiles("net_rim_font_japanese*", "Shrink")
         If Misc.CheckState = CheckState.Checked Then MovingFiles("net_rim_font_misc*", "Shrink")
         If Tahoma.CheckState = CheckState.Checked Then MovingFiles("net_rim_font_tahoma*", "Shrink")
         If Times.CheckState = CheckState.Checked Then MovingFiles("net_rim_font_times*", "Shrink")
@@ -183,7 +183,7 @@ Partial Public Class Form1
             If Indic.CheckState = CheckState.Checked Then
                 MovingFiles("net_rim_font_indic*", "PutBack")
             End If
-            If Japanese.CheckState = CheckState.Checked Then
+            If JapaneseFont.CheckState = CheckState.Checked Then
                 MovingFiles("net_rim_font_japanese*", "PutBack")
             End If
             If Misc.CheckState = CheckState.Checked Then
@@ -287,9 +287,9 @@ Partial Public Class Form1
             End If
             If TeleNav.CheckState = CheckState.Checked Then
                 MovingFiles("TeleNav*", "PutBack")
-                For Each foundFile As String In My.Computer.FileSystem.GetFiles(OSfolderPath, Microsoft.VisualBasic.FileIO.SearchOption.SearchTopLevelOnly, "TeleNav*")
+                For Each foundFile As String In My.Computer.FileSystem.GetFiles(OSfolderPath & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchTopLevelOnly, "TeleNav*")
                     Dim objInfo As New System.IO.FileInfo(foundFile)
-                    My.Computer.FileSystem.MoveFile(foundFile, OSfolderPath & "\Java\RemovedFiles\" & objInfo.Name, True)
+                    My.Computer.FileSystem.MoveFile(foundFile, OSfolderPath & "\" & objInfo.Name, True)
                 Next
             End If
             If LunarCalendar.CheckState = CheckState.Checked Then

@@ -532,6 +532,9 @@ Partial Public Class Form1
         If European.Checked = True Then
             oWrite.WriteLine("European")
         End If
+        If Georgia.Checked = True Then
+            oWrite.WriteLine("Georgia")
+        End If
         If Indic.Checked = True Then
             oWrite.WriteLine("Indic")
         End If

@@ -119,6 +119,11 @@ Public Class PhoneToolsTests
             Assert.Equal({"a Radio on", "b Radio off"}, File.ReadAllLines(Path.Combine(Work, "EventLog.txt")))
             p.Click(p.Form.ClearEventLog)
             p.WaitFor(Function() File.ReadAllText(Path.Combine(Handset, "eventlog.txt")) = "")
+            p.Click(p.Form.ReadEventLog)
+            Await(p, p.Form.ReadLogWorker)
+            Assert.Empty(p.Read(Function() p.Form.JavaLoaderBox.Items))
+            Assert.True(p.Read(Function() p.Form.ReadFiles.Enabled))
+            Assert.Equal("Device Event Log read, Displaying Event Log above", p.Read(Function() p.Form.ToolStripStatusLabel1.Text))
         End Using
     End Sub
 
@@ -141,13 +146,11 @@ Public Class PhoneToolsTests
 
     <Fact>
     Public Sub ScreenshotIsShownTimeSyncedAndMemoryRecovered()
-        ' The program asks for a screenshot without the password, so this handset has none.
-        File.WriteAllLines(Path.Combine(Handset, "device.txt"), File.ReadAllLines(Path.Combine(Handset, "device.txt")).Where(Function(l) Not l.StartsWith("Password")))
         Using p = Connected()
             p.Click(p.Form.Screenshot)
             Assert.Equal(New Size(320, 240), p.Read(Function() AlviVex.My.Forms.SSViewer.PictureBox1.Image.Size))
             Dim Shot = p.Read(Function() AlviVex.My.Forms.SSViewer.FileName.Text)
-            Assert.StartsWith("Screenshot-", Shot)
+            Assert.StartsWith("Screenshot-" & Date.Now.ToString("MM_dd_yyyy_"), Shot)
             Assert.True(File.Exists(Path.Combine(Work, Shot)))
             p.Click(p.Form.SyncTime)
             p.WaitFor(Function() DeviceSays("Time").StartsWith(Date.Now.ToString("yyyy-MM-dd")))
@@ -183,9 +186,14 @@ Public Class PhoneToolsTests
 
     <Fact>
     Public Sub LiveShrinkErasesTheTickedModulesFromTheHandset()
+        For Each Cod In {"net_rim_bb_memo_app.cod", "net_rim_bb_task_app.cod"}
+            Program.MakeFile(Path.Combine(Handset, "cod", Cod), 100)
+        Next
         Using p = Connected()
             p.ClickOn(p.Form.AppCenter)
             p.ClickOn(p.Form.RemoveLangs)
+            p.ClickOn(p.Form.MemoPad)
+            p.ClickOn(p.Form.Tasks)
             p.Answer(MsgBoxResult.Yes)
             p.Click(p.Form.LiveShrink)
             Await(p, p.Form.LiveShrinkWorker)

@@ -70,9 +70,30 @@ Public Class ShrinkTests
             Assert.Equal({"1.25 MB", "5", "0.50 MB", "2", "0.75 MB"}, p.Read(Function() {p.Form.JavaSize.Text, p.Form.BeforeFiles.Text, p.Form.JavaSizeShrunk.Text, p.Form.AfterFiles.Text, p.Form.ShrinkTotal.Text}))
             p.AssertSaid("Your OS has been shrunk from 1.25 MB to 0.50 MB!")
             p.Click(p.Form.Putitback)
-            Assert.Subset(New HashSet(Of String)(Java()), New HashSet(Of String)({"net_rim_bb_appworld.cod", "net_rim_bb_appworld-1.cod", "Tetris.cod", "net_rim_bb_camera.cod", "net_rim_font_arial.cod"}))
+            Assert.Equal({"Tetris.cod", "net_rim_bb_appworld-1.cod", "net_rim_bb_appworld.cod", "net_rim_bb_camera.cod", "net_rim_font_arial.cod"}, Java())
             Assert.True(File.Exists(Path.Combine(Install, "Tetris.alx")))
+            Assert.True(File.Exists(Path.Combine(Install, "net_rim_bb_appworld.alx")))
             p.AssertSaid("Your OS has been put back.")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub JapaneseFontGoesWithItsFontBoxAndTeleNavsAlxComesBackToTheRoot()
+        My.Settings.InstallDir = Install & "\"
+        Program.MakeFile(Path.Combine(Install, "Java", "net_rim_font_japanese.cod"))
+        Program.MakeFile(Path.Combine(Install, "Java", "TeleNav.cod"))
+        Program.MakeFile(Path.Combine(Install, "TeleNav.alx"))
+        Using p As New Program(MsgBoxResult.No)
+            p.ClickOn(p.Form.JapaneseFont)
+            p.ClickOn(p.Form.TeleNav)
+            ShrinkAndWait(p)
+            Assert.Equal({"Camera.alx", "Tetris.alx", "net_rim_bb_appworld.alx"}, Directory.GetFiles(Install).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f, StringComparer.Ordinal))
+            Assert.DoesNotContain("net_rim_font_japanese.cod", Java())
+            p.Click(p.Form.Putitback)
+            Assert.Contains("net_rim_font_japanese.cod", Java())
+            Assert.Contains("TeleNav.cod", Java())
+            Assert.True(File.Exists(Path.Combine(Install, "TeleNav.alx")))
+            Assert.Empty(Directory.GetFiles(Path.Combine(Install, "Java", "RemovedFiles")))
         End Using
     End Sub
 
@@ -118,6 +139,9 @@ Public Class ShrinkTests
         Using p As New Program(MsgBoxResult.No)
             p.ClickOn(p.Form.AppWorld)
             p.ClickOn(p.Form.Swedish)
+            For Each Box In {p.Form.DoDCerts, p.Form.Podcasts, p.Form.SuretypeT12, p.Form.Georgia}
+                p.ClickOn(Box)
+            Next
             p.Click(p.Form.SaveShrink)
             Dim Saved = File.ReadAllLines(Path.Combine(Work, "BBHToolSettings.ini"))
             Assert.Contains("AppWorld", Saved)
@@ -126,6 +150,7 @@ Public Class ShrinkTests
             p.Click(p.Form.SelectNone)
             p.Click(p.Form.LoadAllSettingsToolStripMenuItem)
             Assert.True(p.Read(Function() p.Form.AppWorld.Checked AndAlso p.Form.Swedish.Checked AndAlso Not p.Form.Tetris.Checked AndAlso Not p.Form.Danish.Checked))
+            Assert.True(p.Read(Function() p.Form.DoDCerts.Checked AndAlso p.Form.Podcasts.Checked AndAlso p.Form.SuretypeT12.Checked AndAlso p.Form.Georgia.Checked))
             p.Answer(MsgBoxResult.No)
             p.Click(p.Form.SaveAllSettingsToolStripMenuItem)
             p.AssertSaid("BBHToolSettings.ini already exists, would you like to overwrite?")
