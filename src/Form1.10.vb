@@ -364,7 +364,7 @@ Partial Public Class Form1
     End Sub
 
     Public Sub TweetLink_Click(sender As Object, e As EventArgs) Handles TweetLink.Click
-        If ShrunkUrl.Text = "" Then
+        If ShrunkUrl.Text = "" Or ShrunkUrl.Text = "Your shortened URL..." Then
             MsgBox("There is no link to tweet! Please shrink a link before trying to tweet it.")
         Else
             System.Diagnostics.Process.Start("http://www.twitter.com?status=" + ShrunkUrl.Text)

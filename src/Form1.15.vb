@@ -474,6 +474,7 @@ Partial Public Class Form1
         For Each RadioList In {ComboBox8330, ComboBox8520, ComboBox8900, ComboBox9000, ComboBox9500, ComboBox9520, ComboBox9530, ComboBox9550, ComboBox9630, ComboBox9700}
             RadioList.Visible = DeviceComboBox.Text.StartsWith(RadioList.Name.Replace("ComboBox", ""))
         Next
+        Radio.Text = ""
     End Sub
 
     Private Sub Swap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Swap.Click
@@ -718,7 +719,11 @@ Partial Public Class Form1
             PullTweets("sellevik")
         End If
 
-        If OtherUser.Text = "Other User..." Then
+        If theiexplorers.Checked Then
+            PullTweets("theiexplorers")
+        End If
+
+        If OtherUser.Text = "Other User..." Or OtherUser.Text = "" Then
 
         Else
             If OtherUser.Text.Contains("@") Then

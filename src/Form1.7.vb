@@ -133,10 +133,9 @@ Partial Public Class Form1
 
                 ' Hiding the DragCOD label leaves FileBox to take later drops.
                 DragCOD.Hide()
-                ' Clears the path and descriptor lists but not FileBox or SizeBox. Each drop
+                ' Clears the descriptor list but not FileBox, SizeBox or FilePathBox. Each drop
                 ' therefore adds to the modules already listed, and FileCount shows the running
                 ' total.
-                FilePathBox.Items.Clear()
                 Alx2Jadbox.Items.Clear()
                 Dim I As Integer
                 For I = 0 To DragPath2.Length - 1
@@ -448,11 +447,12 @@ Partial Public Class Form1
                     Dim dfile As System.IO.FileInfo
                     dfile = My.Computer.FileSystem.GetFileInfo(DragPath2(I))
 
+                    FilePathBox.Items.Add(DragPath2(I))
                     ToolStripStatusLabel1.Text = PureFile & " is being added to the file list..."
                     FileBox.Items.Add(PureFile)
                     ToolStripStatusLabel1.Text = "Detecting size of " & PureFile & "..."
-                    ' One size per module, added right after its name so FileBox and SizeBox
-                    ' indexes stay paired.
+                    ' One size per module, added right after its name so FileBox, SizeBox and
+                    ' FilePathBox indexes stay paired.
                     SizeBox.Items.Add(dfile.Length)
 
                     FileCount.Text = "Total Files: " & I + 1

@@ -109,6 +109,27 @@ Public Class CaJTests
     End Sub
 
     <Fact>
+    Public Sub ModulesFromListDropLabelDropAndBrowseAreEachCopiedUnderTheirOwnNames()
+        For Each Name In {"App", "App-1", "Gamma"}
+            File.WriteAllText(Path.Combine(Mods, Name & ".cod"), Name & " module")
+        Next
+        Using p As New Program(MsgBoxResult.No)
+            p.Drop(p.Form.DragCOD, Path.Combine(Mods, "App.cod"))
+            p.Drop(p.Form.FileBox, Path.Combine(Mods, "App-1.cod"))
+            p.Answer(Path.Combine(Mods, "Gamma.cod"))
+            p.Click(p.Form.CaJBrowse)
+            p.Run(Sub() p.Form.MoveToDir.Checked = True)
+            Fill(p, "Mixed", "OTA (.jad)")
+            p.Click(p.Form.Create)
+            Assert.True(p.Read(Function() p.Form.Create.Enabled))
+        End Using
+        For Each Name In {"App", "App-1", "Gamma"}
+            Assert.Equal(Name & " module", File.ReadAllText(Path.Combine(Out, Name & ".cod")))
+        Next
+        Assert.Equal({"RIM-COD-URL-1: App.cod", "RIM-COD-URL-2: App-1.cod", "RIM-COD-URL-3: Gamma.cod"}, File.ReadAllLines(Path.Combine(Out, "Mixed.jad")).Where(Function(l) l.StartsWith("RIM-COD-URL")))
+    End Sub
+
+    <Fact>
     Public Sub CreateRefusesMissingFieldsAndAnExistingFile()
         Using p As New Program(MsgBoxResult.No)
             p.Run(Sub()

@@ -40,6 +40,10 @@ Public Class OtherTests
             p.Click(p.Form.Swap)
             Await(p, p.Form.SwapWorker)
             p.AssertSaid("Your radio has been swapped to 5.0.0.442!")
+            Choose(p, "8900 (Curve)")
+            p.Click(p.Form.Swap)
+            Await(p, p.Form.SwapWorker)
+            Assert.Equal(2, p.Dialogs.Where(Function(d) d.Contains("Your radio has been left as it is.")).Count)
         End Using
         Assert.Equal("new radio", File.ReadAllText(Path.Combine(Install, "GSM", "radio.sfi")))
         Assert.Equal("old radio", File.ReadAllText(Path.Combine(Install, "GSM", "Backup", "radio.sfi")))
@@ -72,6 +76,8 @@ Public Class OtherTests
     Public Sub LinkIsShortenedCopiedTweetedAndRedirects()
         Program.ExpectBrowser("http://www.twitter.com?status=http://tbz.me/mine")
         Using p As New Program(MsgBoxResult.No)
+            p.Click(p.Form.TweetLink)
+            p.AssertSaid("There is no link to tweet!")
             p.Click(p.Form.ShrinkLink)
             Await(p, p.Form.URLShortenWorker)
             p.AssertSaid("Please enter the link you would like to shorten.")
@@ -99,7 +105,7 @@ Public Class OtherTests
             Assert.StartsWith("http://dcom.me/", p.Read(Function() p.Form.ShrunkUrl.Text))
             Assert.NotEqual("http://dcom.me/mine", p.Read(Function() p.Form.ShrunkUrl.Text))
         End Using
-        Assert.Contains("browser http://www.twitter.com?status=http://tbz.me/mine", Program.Recorded())
+        Assert.Equal("browser http://www.twitter.com?status=http://tbz.me/mine " & vbLf, Program.Recorded())
         Dim Follow = CType(Net.WebRequest.Create("http://tbz.me/mine"), Net.HttpWebRequest)
         Follow.AllowAutoRedirect = False
         Using Answer = Follow.GetResponse()
@@ -111,9 +117,18 @@ Public Class OtherTests
     Public Sub LatestTweetsOfTheTickedUsersAndOtherUser()
         Servers.Serve("http://api.twitter.com/1/statuses/user_timeline/WelsaZa.xml", "<statuses>" & vbLf & "  <text>New build &amp; more</text>" & vbLf & "</statuses>")
         Servers.Serve("http://api.twitter.com/1/statuses/user_timeline/someone.xml", "<statuses>" & vbLf & "  <text>Say &quot;hi&quot;</text>" & vbLf & "</statuses>")
+        Servers.Serve("http://api.twitter.com/1/statuses/user_timeline/theiexplorers.xml", "<statuses>" & vbLf & "  <text>Crew news</text>" & vbLf & "</statuses>")
         Using p As New Program(MsgBoxResult.No)
             p.Run(Sub()
                       p.Form.welsazatwitter.Checked = True
+                      p.Form.theiexplorers.Checked = True
+                  End Sub)
+            p.ClickOn(p.Form.OtherUser)
+            p.Click(p.Form.ShowTweets)
+            Await(p, p.Form.PullTweetWorker)
+            Assert.Equal("@WelsaZa: New build & more" & vbLf & "@theiexplorers: Crew news" & vbLf, p.Read(Function() p.Form.TweetBox.Text.Replace(vbCr, "")))
+            p.Run(Sub()
+                      p.Form.theiexplorers.Checked = False
                       p.Form.OtherUser.Text = "@someone"
                   End Sub)
             p.Click(p.Form.ShowTweets)
