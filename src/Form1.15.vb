@@ -532,7 +532,7 @@ Partial Public Class Form1
             End If
             ShrunkUrl.Text = New Net.WebClient().DownloadString(ShortenLink).Trim()
             If Autocopy.Checked = True Then
-                Me.Invoke(Sub() Clipboard.SetText(ShrunkUrl.Text))
+                Clipboard.SetText(ShrunkUrl.Text)
             End If
             If AutoTweetLink.Checked = True Then
                 TweetLink_Click(TweetLink, EventArgs.Empty)

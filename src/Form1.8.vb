@@ -176,13 +176,13 @@ Partial Public Class Form1
             End If
         End If
     End Sub
+    Sub UploadIt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UploadIt.Click
+        UploadAJad()
+    End Sub
     ''' <summary>
     ''' The relative path resolves against the process's current directory, not CaJDir. An existing
     ''' file there is left untouched.
     ''' </summary>
-    Sub UploadIt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UploadIt.Click
-        UploadAJad()
-    End Sub
     Sub WriteHTAccess()
         'create a .htaccess file to be added to the OTA upload to force download of the apps instead of running within the browser.
         If File.Exists(".htaccess") Then
