@@ -334,9 +334,10 @@ Partial Public Class Form1
                         Shell("""E:\Program Files (x86)\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus)
                     ElseIf My.Computer.FileSystem.FileExists("F:\Program Files\WinRAR\Rar.exe") Then
                         Shell("""F:\Program Files\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus)
-                    ElseIf My.Computer.FileSystem.FileExists("C:\Program Files\WinRAR\Rar.exe") Then
-                        My.Computer.Network.DownloadFile("http://www.tooldownloads.example/BBHTool/Rar.exe", My.Settings.InstallDir + "\Rar.exe")
-                        Shell(My.Settings.InstallDir + """Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus)
+                    Else
+                        ' Found in none of those places, Rar.exe is fetched (over https) into the install folder, once, and run from there.
+                        If Not My.Computer.FileSystem.FileExists(My.Settings.InstallDir + "\Rar.exe") Then My.Computer.Network.DownloadFile("https://www.tooldownloads.example/BBHTool/Rar.exe", My.Settings.InstallDir + "\Rar.exe")
+                        Shell("""" + My.Settings.InstallDir + "\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus)
 
                     End If
 

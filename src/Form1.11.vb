@@ -37,9 +37,15 @@ Partial Public Class Form1
         Dim sr As StreamReader
 
         wrGETURL = WebRequest.Create("http://www.sellevik.com/BBHTool/bbh.txt")
-        ' GetResponse blocks the UI thread until the server answers. It throws WebException if the
-        ' request fails, and then the status line is not reset to WelcomeText.
-        Dim myWebResponse As WebResponse = wrGETURL.GetResponse()
+        ' GetResponse blocks the UI thread until the server answers. A request that fails (no
+        ' network, the server down or answering an error) is told on the status line.
+        Dim myWebResponse As WebResponse
+        Try
+            myWebResponse = wrGETURL.GetResponse()
+        Catch ex As WebException
+            ToolStripStatusLabel1.Text = "Could not check for updates: " & ex.Message
+            Exit Sub
+        End Try
 
         sr = New StreamReader(myWebResponse.GetResponseStream())
 
@@ -220,10 +226,6 @@ Partial Public Class Form1
             My.Settings.StartOtherTab = False
         End If
     End Sub
-    ''' <summary>
-    ''' This handler does not test PhoneToolsToolStripMenuItem. A checked Phone tools item therefore
-    ''' does not block it, and StartToolsTab is left as is below.
-    ''' </summary>
     Public Sub OtherToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OtherToolStripMenuItem.Click
         If OtherToolStripMenuItem.Checked = True And ShrinkAOSToolStripMenuItem.Checked = True Then
             MsgBox("You can not start on two tabs at once - please choose which one you would like and only check that one.")
@@ -237,6 +239,9 @@ Partial Public Class Form1
         ElseIf OtherToolStripMenuItem.Checked = True And OTADownloaderToolStripMenuItem.Checked = True Then
             MsgBox("You can not start on two tabs at once - please choose which one you would like and only check that one.")
             OtherToolStripMenuItem.Checked = False
+        ElseIf OtherToolStripMenuItem.Checked = True And PhoneToolsToolStripMenuItem.Checked = True Then
+            MsgBox("You can not start on two tabs at once - please choose which one you would like and only check that one.")
+            OtherToolStripMenuItem.Checked = False
         ElseIf OtherToolStripMenuItem.Checked = False Then
             My.Settings.StartOtherTab = False
         ElseIf OtherToolStripMenuItem.Checked = True Then
@@ -245,12 +250,9 @@ Partial Public Class Form1
             My.Settings.StartBaHTab = False
             My.Settings.StartShrinkTab = False
             My.Settings.StartOTATab = False
+            My.Settings.StartToolsTab = False
         End If
     End Sub
-    ''' <summary>
-    ''' Like the Other handler, this one neither tests PhoneToolsToolStripMenuItem nor clears
-    ''' StartToolsTab.
-    ''' </summary>
     Public Sub OTADownloaderToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OTADownloaderToolStripMenuItem.Click
         If OTADownloaderToolStripMenuItem.Checked = True And ShrinkAOSToolStripMenuItem.Checked = True Then
             MsgBox("You can not start on two tabs at once - please choose which one you would like and only check that one.")
@@ -264,6 +266,9 @@ Partial Public Class Form1
         ElseIf OTADownloaderToolStripMenuItem.Checked = True And OtherToolStripMenuItem.Checked = True Then
             MsgBox("You can not start on two tabs at once - please choose which one you would like and only check that one.")
             OTADownloaderToolStripMenuItem.Checked = False
+        ElseIf OTADownloaderToolStripMenuItem.Checked = True And PhoneToolsToolStripMenuItem.Checked = True Then
+            MsgBox("You can not start on two tabs at once - please choose which one you would like and only check that one.")
+            OTADownloaderToolStripMenuItem.Checked = False
         ElseIf OTADownloaderToolStripMenuItem.Checked = False Then
             My.Settings.StartOTATab = False
         ElseIf OTADownloaderToolStripMenuItem.Checked = True Then
@@ -272,6 +277,7 @@ Partial Public Class Form1
             My.Settings.StartCAJTab = False
             My.Settings.StartBaHTab = False
             My.Settings.StartShrinkTab = False
+            My.Settings.StartToolsTab = False
         End If
     End Sub
     Public Sub DownloadOTA_Click(sender As System.Object, e As System.EventArgs) Handles DownloadOTA.Click

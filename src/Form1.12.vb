@@ -107,8 +107,9 @@ Partial Public Class Form1
                                 .Close()
                             End With
                         End Using
+                        ' The descriptor is the first step, each module one more.
                         OTAProgressBar.Minimum = 1
-                        OTAProgressBar.Maximum = OTAFiles.Items.Count
+                        OTAProgressBar.Maximum = OTAFiles.Items.Count + 1
                         OTAProgressBar.Value = 1
                         OTAProgressBar.Step = 1
                         ' Each module is fetched from the base URL plus its name. It is deleted
@@ -143,11 +144,11 @@ Partial Public Class Form1
                         ToolStripStatusLabel1.Text = "Creating .alx file for your Desktop Install..."
                         Dim srwO As StreamWriter = New StreamWriter((My.Settings.OTADir & "\" & OTAFolder & FileText.Text & ".alx"))
                         srwO.WriteLine("<loader version=" & Chr(34) & "1.0" & Chr(34) & ">")
-                        srwO.WriteLine(vbTab & "<application id=" & Chr(34) & AppText.Text & Chr(34) & ">")
-                        srwO.WriteLine(vbTab & vbTab & "<name>" & AppText.Text & "</name>")
-                        srwO.WriteLine(vbTab & vbTab & "<description>" & Description.Text & "</description>")
-                        srwO.WriteLine(vbTab & vbTab & "<version>" & VersionText.Text & "</version>")
-                        srwO.WriteLine(vbTab & vbTab & "<vendor>" & VendorText.Text & "</vendor>")
+                        srwO.WriteLine(vbTab & "<application id=" & Chr(34) & System.Security.SecurityElement.Escape(AppText.Text) & Chr(34) & ">")
+                        srwO.WriteLine(vbTab & vbTab & "<name>" & System.Security.SecurityElement.Escape(AppText.Text) & "</name>")
+                        srwO.WriteLine(vbTab & vbTab & "<description>" & System.Security.SecurityElement.Escape(Description.Text) & "</description>")
+                        srwO.WriteLine(vbTab & vbTab & "<version>" & System.Security.SecurityElement.Escape(VersionText.Text) & "</version>")
+                        srwO.WriteLine(vbTab & vbTab & "<vendor>" & System.Security.SecurityElement.Escape(VendorText.Text) & "</vendor>")
                         srwO.WriteLine(vbTab & vbTab & "<fileset Java=" & Chr(34) & "1.0" & Chr(34) & ">")
                         ' The checkbox decides whether the loader points at the Java directory or
                         ' at an empty directory element.
@@ -169,7 +170,7 @@ Partial Public Class Form1
                         srwO.WriteLine("</loader>")
                         srwO.Close()
                         FileBox.Items.Add(FileText.Text & ".alx")
-                        FilePathBox.Items.Add(My.Settings.CaJDir & FileText.Text & ".alx")
+                        FilePathBox.Items.Add(My.Settings.OTADir & "\" & OTAFolder & FileText.Text & ".alx")
                         ToolStripStatusLabel1.Text = ".alx file created for your Desktop Install..."
                         ToolStripStatusLabel1.Text = "Your " & OTAName.Text & " has been downloaded " & FileText.Text & ".alx has been created!"
                         MsgBox("Your " & OTAName.Text & " has been downloaded " & FileText.Text & ".alx has been created!")
@@ -252,7 +253,7 @@ Partial Public Class Form1
             Dim sInstall As String = My.Settings.InstallDir
             For Each sSwap As String In OpenFileDialog1.FileNames
                 Dim fSwap As New FileInfo(sSwap)
-                If My.Computer.FileSystem.FileExists(sInstall & "\Java\" & fSwap.Name) Then
+                If My.Computer.FileSystem.FileExists(sInstall & "\Java\" & fSwap.Name) And Not My.Computer.FileSystem.FileExists(sInstall & "\Java\Backup\" & fSwap.Name) Then
                     My.Computer.FileSystem.CopyFile(sInstall & "\Java\" & fSwap.Name, sInstall & "\Java\Backup\" & fSwap.Name, True)
                 End If
                 My.Computer.FileSystem.CopyFile(sSwap, sInstall & "\Java\" & fSwap.Name, True)

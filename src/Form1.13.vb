@@ -43,7 +43,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_app_manager.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_app_manager.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + AppMgrBox.Text + " from OS " & AppManager.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & AppManager.SelectedItem & "/net_rim_app_manager.cod", InputDir + "\Java\net_rim_app_manager.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & AppManager.SelectedItem & "/net_rim_app_manager.cod", InputDir + "\Java\net_rim_app_manager.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_app_manager.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_app_manager.cod exists. Make sure you have selected the right OS folder.")
@@ -51,7 +51,7 @@ Partial Public Class Form1
 
                     If File.Exists(InputDir + "\Java\net_rim_app_manager_console.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_app_manager_console.cod")
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & AppManager.SelectedItem & "/net_rim_app_manager_console.cod", InputDir + "\Java\net_rim_app_manager_console.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & AppManager.SelectedItem & "/net_rim_app_manager_console.cod", InputDir + "\Java\net_rim_app_manager_console.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_app_manager_console.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_app_manager_console.cod exists. Make sure you have selected the right OS folder.")
@@ -68,7 +68,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_bluetooth.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_bluetooth.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + BTBox.Text + " from OS " & Bluetooth.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Bluetooth.SelectedItem & "/net_rim_bluetooth.cod", InputDir + "\Java\net_rim_bluetooth.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Bluetooth.SelectedItem & "/net_rim_bluetooth.cod", InputDir + "\Java\net_rim_bluetooth.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_bluetooth.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_bluetooth.cod exists. Make sure you have selected the right OS folder.")
@@ -85,7 +85,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_bb_camera.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_bb_camera.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + CamBox.Text + " from OS " & Camera.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Camera.SelectedItem & "/net_rim_bb_camera.cod", InputDir + "\Java\net_rim_bb_camera.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Camera.SelectedItem & "/net_rim_bb_camera.cod", InputDir + "\Java\net_rim_bb_camera.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_bb_camera.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_bb_camera.cod exists. Make sure you have selected the right OS folder.")
@@ -102,12 +102,12 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_font_arabic_keypad.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_font_arabic_keypad.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + FontsBox.Text + " from OS " & Fonts.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Fonts.SelectedItem & "/net_rim_font_arabic_keypad.cod", InputDir + "\Java\net_rim_font_arabic_keypad.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Fonts.SelectedItem & "/net_rim_font_arabic_keypad.cod", InputDir + "\Java\net_rim_font_arabic_keypad.cod")
                     End If
 
                     If File.Exists(InputDir + "\Java\net_rim_font_european_sff.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_font_european_sff.cod")
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Fonts.SelectedItem & "/net_rim_font_european_sff.cod", InputDir + "\Java\net_rim_font_european_sff.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Fonts.SelectedItem & "/net_rim_font_european_sff.cod", InputDir + "\Java\net_rim_font_european_sff.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_font_european_sff.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_font_european_sff.cod exists. Make sure you have selected the right OS folder.")
@@ -115,7 +115,7 @@ Partial Public Class Form1
 
                     If File.Exists(InputDir + "\Java\net_rim_font_latin_truetype.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_font_latin_truetype.cod")
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Fonts.SelectedItem & "/net_rim_font_latin_truetype.cod", InputDir + "\Java\net_rim_font_latin_truetype.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Fonts.SelectedItem & "/net_rim_font_latin_truetype.cod", InputDir + "\Java\net_rim_font_latin_truetype.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_font_latin_truetype.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_font_latin_truetype.cod exists. Make sure you have selected the right OS folder.")
@@ -133,7 +133,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_bb_gps_ee.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_bb_gps_ee.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + GPSBox.Text + " from OS " & GPS.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & GPS.SelectedItem & "/net_rim_bb_gps_ee.cod", InputDir + "\Java\net_rim_bb_gps_ee.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & GPS.SelectedItem & "/net_rim_bb_gps_ee.cod", InputDir + "\Java\net_rim_bb_gps_ee.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_bb_gps_ee.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_bb_gps_ee.cod exists. Make sure you have selected the right OS folder.")
@@ -141,7 +141,7 @@ Partial Public Class Form1
 
                     If File.Exists(InputDir + "\Java\net_rim_bb_gas.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_bb_gas.cod")
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & GPS.SelectedItem & "/net_rim_bb_gas.cod", InputDir + "\Java\net_rim_bb_gas.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & GPS.SelectedItem & "/net_rim_bb_gas.cod", InputDir + "\Java\net_rim_bb_gas.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_bb_gas.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_bb_gas.cod exists. Make sure you have selected the right OS folder.")
@@ -159,7 +159,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_bb_medialibrary.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_bb_medialibrary.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + MediaBox.Text + " from OS " & Media.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_bb_medialibrary.cod", InputDir + "\Java\net_rim_bb_medialibrary.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_bb_medialibrary.cod", InputDir + "\Java\net_rim_bb_medialibrary.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_bb_medialibrary.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_bb_medialibrary.cod exists. Make sure you have selected the right OS folder.")
@@ -168,7 +168,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_bb_media_plugin.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_bb_media_plugin.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + MediaBox.Text + " from OS " & Media.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_bb_media_plugin.cod", InputDir + "\Java\net_rim_bb_media_plugin.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_bb_media_plugin.cod", InputDir + "\Java\net_rim_bb_media_plugin.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_bb_media_plugin.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_bb_media_plugin.cod exists. Make sure you have selected the right OS folder.")
@@ -177,7 +177,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_media_actions.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_media_actions.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + MediaBox.Text + " from OS " & Media.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_media_actions.cod", InputDir + "\Java\net_rim_media_actions.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_media_actions.cod", InputDir + "\Java\net_rim_media_actions.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_media_actions.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_media_actions.cod exists. Make sure you have selected the right OS folder.")
@@ -186,7 +186,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_media_actions_daemon.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_media_actions_daemon.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + MediaBox.Text + " from OS " & Media.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_media_actions_daemon.cod", InputDir + "\Java\net_rim_media_actions_daemon.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_media_actions_daemon.cod", InputDir + "\Java\net_rim_media_actions_daemon.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_media_actions_daemon.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_media_actions_daemon.cod exists. Make sure you have selected the right OS folder.")
@@ -195,7 +195,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_bb_medialibraryplayer.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_bb_medialibraryplayer.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + MediaBox.Text + " from OS " & Media.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_bb_medialibraryplayer.cod", InputDir + "\Java\net_rim_bb_medialibraryplayer.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_bb_medialibraryplayer.cod", InputDir + "\Java\net_rim_bb_medialibraryplayer.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_bb_medialibraryplayer.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_bb_medialibraryplayer.cod exists. Make sure you have selected the right OS folder.")
@@ -204,7 +204,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_bb_mediaapp_launcher_app.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_bb_mediaapp_launcher_app.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + MediaBox.Text + " from OS " & Media.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_bb_mediaapp_launcher_app.cod", InputDir + "\Java\net_rim_bb_mediaapp_launcher_app.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_bb_mediaapp_launcher_app.cod", InputDir + "\Java\net_rim_bb_mediaapp_launcher_app.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_bb_mediaapp_launcher_app.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_bb_mediaapp_launcher_app.cod exists. Make sure you have selected the right OS folder.")
@@ -213,7 +213,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_bb_mediacontenthandler.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_bb_mediacontenthandler.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + MediaBox.Text + " from OS " & Media.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_bb_mediacontenthandler.cod", InputDir + "\Java\net_rim_bb_mediacontenthandler.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_bb_mediacontenthandler.cod", InputDir + "\Java\net_rim_bb_mediacontenthandler.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_bb_mediacontenthandler.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_bb_mediacontenthandler.cod exists. Make sure you have selected the right OS folder.")
@@ -222,7 +222,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_media.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_media.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + MediaBox.Text + " from OS " & Media.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_media.cod", InputDir + "\Java\net_rim_media.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_media.cod", InputDir + "\Java\net_rim_media.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_media.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_media.cod exists. Make sure you have selected the right OS folder.")
@@ -231,7 +231,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_media_api.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_media_api.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + MediaBox.Text + " from OS " & Media.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_media_api.cod", InputDir + "\Java\net_rim_media_api.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_media_api.cod", InputDir + "\Java\net_rim_media_api.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_media_api.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_media_api.cod exists. Make sure you have selected the right OS folder.")
@@ -240,7 +240,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_plazmic_mediaengine.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_plazmic_mediaengine.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + MediaBox.Text + " from OS " & Media.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_plazmic_mediaengine.cod", InputDir + "\Java\net_rim_plazmic_mediaengine.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Media.SelectedItem & "/net_rim_plazmic_mediaengine.cod", InputDir + "\Java\net_rim_plazmic_mediaengine.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_plazmic_mediaengine.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_plazmic_mediaengine.cod exists. Make sure you have selected the right OS folder.")
@@ -257,7 +257,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_plazmic_mediaengine_smil_00.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_plazmic_mediaengine_smil_00.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + PlazmicBox.Text + " from OS " & Plazmic.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Plazmic.SelectedItem & "/net_rim_plazmic_mediaengine_smil_00.cod", InputDir + "\Java\net_rim_plazmic_mediaengine_smil_00.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Plazmic.SelectedItem & "/net_rim_plazmic_mediaengine_smil_00.cod", InputDir + "\Java\net_rim_plazmic_mediaengine_smil_00.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_plazmic_mediaengine_smil_00.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_plazmic_mediaengine_smil_00.cod exists. Make sure you have selected the right OS folder.")
@@ -266,7 +266,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_plazmic_mediaengine_smil_format.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_plazmic_mediaengine_smil_format.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + PlazmicBox.Text + " from OS " & Plazmic.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Plazmic.SelectedItem & "/net_rim_plazmic_mediaengine_smil_format.cod", InputDir + "\Java\net_rim_plazmic_mediaengine_smil_format.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Plazmic.SelectedItem & "/net_rim_plazmic_mediaengine_smil_format.cod", InputDir + "\Java\net_rim_plazmic_mediaengine_smil_format.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_plazmic_mediaengine_smil_format.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_plazmic_mediaengine_smil_format.cod exists. Make sure you have selected the right OS folder.")
@@ -275,7 +275,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_plazmic_mediaengine_smil_mms.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_plazmic_mediaengine_smil_mms.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + PlazmicBox.Text + " from OS " & Plazmic.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Plazmic.SelectedItem & "/net_rim_plazmic_mediaengine_smil_mms.cod", InputDir + "\Java\net_rim_plazmic_mediaengine_smil_mms.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Plazmic.SelectedItem & "/net_rim_plazmic_mediaengine_smil_mms.cod", InputDir + "\Java\net_rim_plazmic_mediaengine_smil_mms.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_plazmic_mediaengine_smil_mms.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_plazmic_mediaengine_smil_mms.cod exists. Make sure you have selected the right OS folder.")
@@ -284,7 +284,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_plazmic_pushactivator.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_plazmic_pushactivator.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + PlazmicBox.Text + " from OS " & Plazmic.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Plazmic.SelectedItem & "/net_rim_plazmic_pushactivator.cod", InputDir + "\Java\net_rim_plazmic_pushactivator.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Plazmic.SelectedItem & "/net_rim_plazmic_pushactivator.cod", InputDir + "\Java\net_rim_plazmic_pushactivator.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_plazmic_pushactivator.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_plazmic_pushactivator.cod exists. Make sure you have selected the right OS folder.")
@@ -293,7 +293,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_plazmic_themereader.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_plazmic_themereader.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + PlazmicBox.Text + " from OS " & Plazmic.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Plazmic.SelectedItem & "/net_rim_plazmic_themereader.cod", InputDir + "\Java\net_rim_plazmic_themereader.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Plazmic.SelectedItem & "/net_rim_plazmic_themereader.cod", InputDir + "\Java\net_rim_plazmic_themereader.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_plazmic_themereader.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_plazmic_themereader.cod exists. Make sure you have selected the right OS folder.")
@@ -310,7 +310,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_process_launcher.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_process_launcher.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + PLBox.Text + " from OS " & PLauncher.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & PLauncher.SelectedItem & "/net_rim_process_launcher.cod", InputDir + "\Java\net_rim_process_launcher.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & PLauncher.SelectedItem & "/net_rim_process_launcher.cod", InputDir + "\Java\net_rim_process_launcher.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_process_launcher.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_process_launcher.cod exists. Make sure you have selected the right OS folder.")
@@ -327,7 +327,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_bb_videorecorder.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_bb_videorecorder.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + VidBox.Text + " from OS " & VideoCamera.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & VideoCamera.SelectedItem & "/net_rim_bb_videorecorder.cod", InputDir + "\Java\net_rim_bb_videorecorder.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & VideoCamera.SelectedItem & "/net_rim_bb_videorecorder.cod", InputDir + "\Java\net_rim_bb_videorecorder.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_bb_videorecorder.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_bb_videorecorder.cod exists. Make sure you have selected the right OS folder.")
@@ -344,7 +344,7 @@ Partial Public Class Form1
                     If File.Exists(InputDir + "\Java\net_rim_bb_virtual_keyboard.cod") Then
                         File.Delete(InputDir + "\Java\net_rim_bb_virtual_keyboard.cod")
                         ToolStripStatusLabel1.Text = "Downloading " + KeyboardBox.Text + " from OS " & Keyboard.SelectedItem & " for your Hybrid..."
-                        My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/BaH/" & Keyboard.SelectedItem & "/net_rim_bb_virtual_keyboard.cod", InputDir + "\Java\net_rim_bb_virtual_keyboard.cod")
+                        My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/BaH/" & Keyboard.SelectedItem & "/net_rim_bb_virtual_keyboard.cod", InputDir + "\Java\net_rim_bb_virtual_keyboard.cod")
                     Else
                         ToolStripStatusLabel1.Text = "No net_rim_bb_virtual_keyboard.cod exists. Make sure you have selected the right OS folder."
                         MsgBox("No net_rim_bb_virtual_keyboard.cod exists. Make sure you have selected the right OS folder.")

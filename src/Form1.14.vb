@@ -58,15 +58,15 @@ Partial Public Class Form1
         reader = ReadFilesProcess.StandardOutput
         Dim line As String
 
-        ' The exit test comes after each read, so the body always runs at least once, even when
-        ' the loader prints nothing.
-        Do
+        ' The end of the output is tested before each read, so a loader that prints nothing
+        ' lists nothing.
+        Do Until ReadFilesProcess.StandardOutput.EndOfStream
             Dim count As Integer = 1
             line = reader.ReadLine()
             ' ".cod" is appended because the save, erase and Dump move below use each item's text
             ' as the module file name. For example, a listed line "foo" becomes "foo.cod".
             JavaLoaderBox.Items.Add(line + ".cod")
-        Loop Until ReadFilesProcess.StandardOutput.EndOfStream
+        Loop
 
         ReadFilesProcess.Close()
 
@@ -218,16 +218,24 @@ Partial Public Class Form1
                 CodRemove.Start()
 
 
-                ' Close releases this Process object only. The loader keeps running on its own,
-                ' and the status and message below are shown without waiting for it.
+                ' The loader's answer is read to its end and its exit awaited, so a refusal (a wrong
+                ' password, no device) is told as one.
+                Dim Answer As String = CodRemove.StandardOutput.ReadToEnd()
+                CodRemove.WaitForExit()
+                Dim Refused As Boolean = CodRemove.ExitCode <> 0
                 CodRemove.Close()
 
                 ' Clearing the list keeps these names out of the next save, erase or load command.
                 My.MySettings.Default.CodList = ""
 
-                ToolStripStatusLabel1.Text = ".COD file(s) were successfully removed."
+                If Refused Then
+                    ToolStripStatusLabel1.Text = "The .COD file(s) could not be removed. " & Answer
+                    MsgBox("The .COD file(s) could not be removed. " & Answer)
+                Else
+                    ToolStripStatusLabel1.Text = ".COD file(s) were successfully removed."
 
-                MsgBox(".COD file(s) were successfully removed.")
+                    MsgBox(".COD file(s) were successfully removed.")
+                End If
             End If
         End If
     End Sub
@@ -464,9 +472,9 @@ Partial Public Class Form1
             ToolStripStatusLabel1.Text = "Installing .COD(s)..."
 
             For Each codPath As String In OpenFileDialog1.FileNames
-                ' Full paths are joined with a trailing space and are not quoted. A path
-                ' containing a space would split into several arguments.
-                My.MySettings.Default.CodList = My.MySettings.Default.CodList + codPath + " "
+                ' Full paths are quoted and joined with a trailing space, so a path containing a
+                ' space stays one argument.
+                My.MySettings.Default.CodList = My.MySettings.Default.CodList + """" + codPath + """ "
             Next
 
             Dim CodInstall As New Process()
@@ -505,16 +513,16 @@ Partial Public Class Form1
 
         ssName = "Screenshot-" + Format(Now, "MM_dd_yyyy_" & ms) + ".bmp"
 
-        ' Shell with Wait = False returns as soon as the loader starts.
-        Shell("""JavaLoader.exe""  -u -w" + DevicePass.Text + " screenshot " + ssName, AppWinStyle.MinimizedNoFocus, False)
+        ' Shell with Wait = True returns once the loader has written the bitmap and ended.
+        Shell("""JavaLoader.exe""  -u -w" + DevicePass.Text + " screenshot " + ssName, AppWinStyle.MinimizedNoFocus, True)
 
         ToolStripStatusLabel1.Text = "Screenshot saved to " + ssName
 
-        ' The one-second pause gives the loader time to write the bitmap before it is opened. If
-        ' the file is not there yet, Image.FromFile throws.
         Sleep(1000)
 
-        ' Image.FromFile keeps the bitmap file locked until the image is disposed.
+        ' Image.FromFile keeps the bitmap file locked until the image is disposed, so the one shown
+        ' before is disposed first.
+        If SSViewer.PictureBox1.Image IsNot Nothing Then SSViewer.PictureBox1.Image.Dispose()
         SSViewer.PictureBox1.Image = Image.FromFile(ssName)
         SSViewer.FileName.Text = ssName
         SSViewer.Show()

@@ -24,11 +24,21 @@ Partial Public Class Form1
             restoreapps.StartInfo = restorestartInfo
             restoreapps.Start()
 
+            ' The loader's answer is read to its end and its exit awaited, so a refusal (a wrong
+            ' password, no device) is told as one.
+            Dim Answer As String = restoreapps.StandardOutput.ReadToEnd()
+            restoreapps.WaitForExit()
+            Dim Refused As Boolean = restoreapps.ExitCode <> 0
             restoreapps.Close()
             My.Settings.CodList = ""
 
-            ToolStripStatusLabel1.Text = "All Apps have been restored to the current device."
-            MsgBox("All Apps have been restored to the current device.")
+            If Refused Then
+                ToolStripStatusLabel1.Text = "The Apps could not be restored. " & Answer
+                MsgBox("The Apps could not be restored. " & Answer)
+            Else
+                ToolStripStatusLabel1.Text = "All Apps have been restored to the current device."
+                MsgBox("All Apps have been restored to the current device.")
+            End If
 
         End If
 
@@ -506,7 +516,7 @@ Partial Public Class Form1
                 System.IO.File.Copy(RadioFile, RadioDir & "Backup\" & RadioName, True)
                 System.IO.File.Delete(RadioFile)
                 ToolStripStatusLabel1.Text = "Downloading the " & Radio.Text & " radio for your " & DeviceComboBox.Text & "..."
-                My.Computer.Network.DownloadFile("http://downloads.example/BBHTool/Radio/" & DeviceComboBox.Text.Substring(0, 4) & "/" & Radio.Text & "/" & RadioName, RadioDir & RadioName)
+                My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/Radio/" & DeviceComboBox.Text.Substring(0, 4) & "/" & Radio.Text & "/" & RadioName, RadioDir & RadioName)
             Next
             Me.UseWaitCursor = False
             ToolStripStatusLabel1.Text = "Your radio has been swapped to " & Radio.Text & "! Launch Loader to load it to your phone."
@@ -655,7 +665,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(installDir & "\Java\" & OSFiles)
                 End If
                 ToolStripStatusLabel1.Text = "Downloading/Adding OS6 Files To Your Install!"
-                My.Computer.Network.DownloadFile("http://files.example/tool/OS6Files/" & OSFiles, installDir & "\Java\" & OSFiles)
+                My.Computer.Network.DownloadFile("https://files.example/tool/OS6Files/" & OSFiles, installDir & "\Java\" & OSFiles)
 
             Next
         Else
@@ -666,7 +676,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(installDir & "\Java\" & OSFiles)
                 End If
                 ToolStripStatusLabel1.Text = "Downloading/Adding WelsaZa' OS 5.2 Files To Your Install!"
-                My.Computer.Network.DownloadFile("http://files.example/tool/OS52Files/" & OSFiles, installDir & "\Java\" & OSFiles)
+                My.Computer.Network.DownloadFile("https://files.example/tool/OS52Files/" & OSFiles, installDir & "\Java\" & OSFiles)
 
             Next
 
@@ -742,7 +752,7 @@ Partial Public Class Form1
         Dim Response As WebResponse = Web.GetResponse
         Try
             Using responseReader As StreamReader = New StreamReader(Response.GetResponseStream())
-                While True
+                While Not responseReader.EndOfStream
                     Dim text As String = responseReader.ReadLine
                     If text.Contains("  <text>") Then
                         Dim ReplaceString1 As String = text.Replace("  <text>", "@" & User & ": ")

@@ -3,8 +3,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Background worker body. It gathers module names into My.Settings.CodList, hands the whole
-    ''' list to JavaLoader.exe in one erase command, then reports whether anything was queued. The
-    ''' checkbox states are read from this worker thread.
+    ''' list to JavaLoader.exe in one erase command, then reports whether anything was queued and
+    ''' whether the loader refused. The checkbox states are read on the form's thread.
     ''' </summary>
     Private Sub LiveShrinkWorker_DoWork(ByVal sender As System.Object, ByVal e As ComponentModel.DoWorkEventArgs) Handles LiveShrinkWorker.DoWork
         ' The work runs on the form's own thread: it sets the form's controls, which only that thread
@@ -88,9 +88,9 @@ Partial Public Class Form1
             If Catalan.CheckState = CheckState.Checked Then MovingFiles("_ca.cod", "LiveShrink") : MovingFiles("catalan", "LiveShrink")
             If French.CheckState = CheckState.Checked Then MovingFiles("_fr.cod", "LiveShrink") : MovingFiles("french", "LiveShrink")
             If Spanish.CheckState = CheckState.Checked Then MovingFiles("_es.cod", "LiveShrink") : MovingFiles("_es_MX.cod", "LiveShrink") : MovingFiles("spanish", "LiveShrink")
-            If Portuguese.CheckState = CheckState.Checked Then MovingFiles("_pt.cod", "LiveShrink") : MovingFiles("portuguese", "LiveShrink") : MovingFiles("_pl_br.cod", "LiveShrink")
+            If Portuguese.CheckState = CheckState.Checked Then MovingFiles("_pt.cod", "LiveShrink") : MovingFiles("portuguese", "LiveShrink") : MovingFiles("_pt_br.cod", "LiveShrink")
             If Dutch.CheckState = CheckState.Checked Then MovingFiles("_du.cod", "LiveShrink") : MovingFiles("dutch", "LiveShrink") : MovingFiles("_nl.cod", "LiveShrink")
-            If Danish.CheckState = CheckState.Checked Then MovingFiles("_dal.cod", "LiveShrink") : MovingFiles("danish", "LiveShrink")
+            If Danish.CheckState = CheckState.Checked Then MovingFiles("_da.cod", "LiveShrink") : MovingFiles("danish", "LiveShrink")
             If Galician.CheckState = CheckState.Checked Then MovingFiles("_gl.cod", "LiveShrink") : MovingFiles("galician", "LiveShrink")
             If Italian.CheckState = CheckState.Checked Then MovingFiles("_it.cod", "LiveShrink") : MovingFiles("italian", "LiveShrink")
             If Japanese.CheckState = CheckState.Checked Then MovingFiles("_ja.cod", "LiveShrink") : MovingFiles("japanese", "LiveShrink") : MovingFiles("net_rim_tid_dynamic_transcoding_data_Shift_JIS.cod", "LiveShrink") : MovingFiles("net_rim_tid_dynamic_transcoding_data_EUC_JP.cod", "LiveShrink") : MovingFiles("net_rim_tid_dynamic_transcoding_data_ISO_2022_JP.cod", "LiveShrink")
@@ -202,14 +202,16 @@ Partial Public Class Form1
         ' line. The loader is started whether or not CodList is empty.
         Dim loaderInfo As New ProcessStartInfo("JavaLoader.exe", " -u -w" + DevicePass.Text + " erase -f " + My.Settings.CodList)
         ' UseShellExecute must be False for RedirectStandardOutput and CreateNoWindow to apply.
-        ' The process is never waited on. Close only releases this Process object, so the loader
-        ' keeps running on its own while execution moves on. Its output and exit code are not read
-        ' here.
-        loaderInfo.UseShellExecute = False : loaderInfo.CreateNoWindow = True : loaderInfo.RedirectStandardOutput = True : loaderProcess.StartInfo = loaderInfo : loaderProcess.Start() : loaderProcess.Close()
-        ' This branch chooses the message only from whether any name was queued. An empty list
-        ' means no ticked option added anything during the loop.
+        ' The loader's answer is read to its end and its exit awaited, so a refusal (a wrong
+        ' password, no device) is told as one.
+        loaderInfo.UseShellExecute = False : loaderInfo.CreateNoWindow = True : loaderInfo.RedirectStandardOutput = True : loaderProcess.StartInfo = loaderInfo : loaderProcess.Start()
+        Dim Answer As String = loaderProcess.StandardOutput.ReadToEnd() : loaderProcess.WaitForExit()
+        Dim Refused As Boolean = loaderProcess.ExitCode <> 0 : loaderProcess.Close()
+        ' An empty list means no ticked option added anything during the loop.
         If My.Settings.CodList = "" Then
             ToolStripStatusLabel1.Text = "No .COD file(s) to remove... Your OS has already been shrunk!" : MsgBox("No .COD file(s) to remove... Your OS has already been shrunk!")
+        ElseIf Refused Then
+            ToolStripStatusLabel1.Text = "The .COD file(s) could not be removed. " & Answer : MsgBox("The .COD file(s) could not be removed. " & Answer)
         Else
             ToolStripStatusLabel1.Text = ".COD file(s) were successfully removed." : MsgBox(".COD file(s) were successfully removed.")
         End If

@@ -23,9 +23,9 @@ Partial Public Class Form1
         For Each sCheck1 In My.Computer.FileSystem.GetFiles(sInstall & "\Java\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
             fCheck1 = New FileInfo(sCheck1)
             ' Runs before the loader copy so the backup holds the install's own files. An existing
-            ' backup with the same name is overwritten, so a second run backs up the files the
-            ' first run copied in.
-            My.Computer.FileSystem.CopyFile(sCheck1, sInstall & ("\Java\Backup\") & fCheck1.Name, True)
+            ' backup with the same name is kept, so a second run does not back up the files the
+            ' first run copied in over the originals.
+            If Not My.Computer.FileSystem.FileExists(sInstall & ("\Java\Backup\") & fCheck1.Name) Then My.Computer.FileSystem.CopyFile(sCheck1, sInstall & ("\Java\Backup\") & fCheck1.Name, True)
         Next
 
         ' LoaderDir is joined to the selected variant with no separator, so it must end in a

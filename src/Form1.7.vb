@@ -211,6 +211,7 @@ Partial Public Class Form1
                             Case XmlNodeType.EndElement
                         End Select
                     End While
+                    reader.Close()
                     ' Taken by position: the first four text nodes fill name, description, version
                     ' and vendor. A file with fewer than four text nodes makes Items(n) throw
                     ' ArgumentOutOfRangeException.
@@ -239,7 +240,7 @@ Partial Public Class Form1
                             DragCOD.Hide()
 
                             Dim L As Integer
-                            For L = 0 To DragPath3.Length - 1
+                            For L = j To j ' once, for the descriptor being read
                                 Dim dfile00 As System.IO.FileInfo
                                 dfile00 = My.Computer.FileSystem.GetFileInfo(DragPath3(L))
 
@@ -327,12 +328,12 @@ Partial Public Class Form1
 
                         End If
 
-                        ' Only indexed size lines ("RIM-COD-Size-N: value") match here, because
-                        ' the test requires the hyphen after "Size".
-                        If linestring.StartsWith("RIM-COD-Size-") Then
+                        ' Indexed size lines ("RIM-COD-Size-N: value") and the one unindexed line
+                        ' of a single-module descriptor ("RIM-COD-Size: value") match here.
+                        If linestring.StartsWith("RIM-COD-Size-") Or linestring.StartsWith("RIM-COD-Size:") Then
 
                             Dim newstring As String
-                            newstring = linestring.Replace("RIM-COD-Size-", "")
+                            newstring = linestring.Replace("RIM-COD-Size-", "").Replace("RIM-COD-Size:", "")
                             newstring = newstring.TrimStart
 
                             Dim i As Integer
@@ -356,10 +357,10 @@ Partial Public Class Form1
 
                         ' Same prefix stripping as for sizes, but starting from 0. The remaining
                         ' text, the module file name, is what goes into FileBox.
-                        If linestring.StartsWith("RIM-COD-URL-") Then
+                        If linestring.StartsWith("RIM-COD-URL-") Or linestring.StartsWith("RIM-COD-URL:") Then
 
                             Dim newstring00 As String
-                            newstring00 = linestring.Replace("RIM-COD-URL-", "")
+                            newstring00 = linestring.Replace("RIM-COD-URL-", "").Replace("RIM-COD-URL:", "")
                             newstring00 = newstring00.TrimStart
 
                             Dim b As Integer
@@ -376,7 +377,7 @@ Partial Public Class Form1
                             DragCOD.Hide()
 
                             Dim ba As Integer
-                            For ba = 0 To Dragpath4.Length - 1
+                            For ba = z To z ' once, for the descriptor being read
                                 Dim dfile00 As System.IO.FileInfo
                                 dfile00 = My.Computer.FileSystem.GetFileInfo(Dragpath4(ba))
 
@@ -490,10 +491,8 @@ Partial Public Class Form1
                                 If reader.HasAttributes Then
                                 End If
                             Case XmlNodeType.Text
-                                ' Values are kept untrimmed here, so fields filled from these
-                                ' items can carry surrounding whitespace and line breaks from the
-                                ' .alx file.
-                                Alx2Jadbox.Items.Add(reader.Value)
+                                ' Only text nodes are kept, trimmed, as in FileBox_DragDrop.
+                                Alx2Jadbox.Items.Add(reader.Value.Trim)
                             Case XmlNodeType.CDATA
                             Case XmlNodeType.EntityReference
                             Case XmlNodeType.Entity
@@ -508,6 +507,7 @@ Partial Public Class Form1
                             Case XmlNodeType.EndElement
                         End Select
                     End While
+                    reader.Close()
                     ' Fewer than four text nodes in the file makes this throw
                     ' ArgumentOutOfRangeException.
                     AppText.Text = Alx2Jadbox.Items(0)
@@ -570,7 +570,7 @@ Partial Public Class Form1
                             DragCOD.Hide()
 
                             Dim L As Integer
-                            For L = 0 To DragPath3.Length - 1
+                            For L = j To j ' once, for the descriptor being read
                                 Dim dfile00 As System.IO.FileInfo
                                 dfile00 = My.Computer.FileSystem.GetFileInfo(DragPath3(L))
 
@@ -653,12 +653,12 @@ Partial Public Class Form1
 
                         End If
 
-                        ' Only indexed "RIM-COD-Size-N:" lines are read. See the worked examples
-                        ' in FileBox_DragDrop.
-                        If linestring.StartsWith("RIM-COD-Size-") Then
+                        ' Indexed "RIM-COD-Size-N:" lines and an unindexed "RIM-COD-Size:" line are
+                        ' read. See the worked examples in FileBox_DragDrop.
+                        If linestring.StartsWith("RIM-COD-Size-") Or linestring.StartsWith("RIM-COD-Size:") Then
 
                             Dim newstring As String
-                            newstring = linestring.Replace("RIM-COD-Size-", "")
+                            newstring = linestring.Replace("RIM-COD-Size-", "").Replace("RIM-COD-Size:", "")
                             newstring = newstring.TrimStart
 
                             Dim i As Integer
@@ -674,10 +674,10 @@ Partial Public Class Form1
                             SizeBox.Items.Add(newstring)
                         End If
 
-                        If linestring.StartsWith("RIM-COD-URL-") Then
+                        If linestring.StartsWith("RIM-COD-URL-") Or linestring.StartsWith("RIM-COD-URL:") Then
 
                             Dim newstring00 As String
-                            newstring00 = linestring.Replace("RIM-COD-URL-", "")
+                            newstring00 = linestring.Replace("RIM-COD-URL-", "").Replace("RIM-COD-URL:", "")
                             newstring00 = newstring00.TrimStart
 
                             Dim b As Integer
@@ -693,7 +693,7 @@ Partial Public Class Form1
                             DragCOD.Hide()
 
                             Dim ba As Integer
-                            For ba = 0 To DragPath4.Length - 1
+                            For ba = z To z ' once, for the descriptor being read
                                 Dim dfile00 As System.IO.FileInfo
                                 dfile00 = My.Computer.FileSystem.GetFileInfo(DragPath4(ba))
 

@@ -6,16 +6,15 @@ Partial Public Class Form1
 #Region "Create Files"
     Sub Create_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Create.Click
         ' Disabled while the run blocks the UI thread, so a second click cannot start another run;
-        ' it is enabled again at the end. Only one branch of the If below runs per click: if
-        ' SaveTo already ends in "\" the .jad on FileText is left in place, and if .jad is
-        ' stripped no "\" is appended. Replace removes every ".jad" in the name, not just a
+        ' it is enabled again at the end. Replace removes every ".jad" in the name, not just a
         ' trailing one.
         Create.Enabled = False
-        'The first line of code adds \ to the saveto.text if it ends without one.
-        If SaveTo.Text.EndsWith("\") Then
-        ElseIf FileText.Text.EndsWith(".jad") Then
+        If FileText.Text.EndsWith(".jad") Then
             'Replace .jad with nothing if the user adds .jad onto the end
             FileText.Text = FileText.Text.Replace(".jad", "")
+        End If
+        'Adds \ to the saveto.text if it ends without one.
+        If SaveTo.Text.EndsWith("\") Then
         Else : SaveTo.Text = SaveTo.Text & "\"
         End If
 
@@ -210,16 +209,17 @@ Partial Public Class Form1
         If File.Exists(My.Settings.CaJDir & FileText.Text & ".alx") Then
             ToolStripStatusLabel1.Text = FileText.Text & ".alx" & " already exists, delete or rename it..."
             MsgBox(FileText.Text & ".alx already exists, delete or rename it!", )
+            CreateSuccessful.Checked = False
         Else : ToolStripStatusLabel1.Text = "Creating .alx file for your Desktop Install..."
             'Begin creating the .alx file.
             Sleep(1000) 'waits 1 second before creating the file.
             Dim sellevik As StreamWriter = New StreamWriter(My.Settings.CaJDir & FileText.Text & ".alx")
             sellevik.WriteLine("<loader version=" & Chr(34) & "1.0" & Chr(34) & ">") 'writes first line Chr34 is quotes.
-            sellevik.WriteLine(vbTab & "<application id=" & Chr(34) & AppText.Text & Chr(34) & ">")
-            sellevik.WriteLine(vbTab & vbTab & "<name>" & AppText.Text & "</name>")
-            sellevik.WriteLine(vbTab & vbTab & "<description>" & Description.Text & "</description>")
-            sellevik.WriteLine(vbTab & vbTab & "<version>" & VersionText.Text & "</version>")
-            sellevik.WriteLine(vbTab & vbTab & "<vendor>" & VendorText.Text & "</vendor>")
+            sellevik.WriteLine(vbTab & "<application id=" & Chr(34) & System.Security.SecurityElement.Escape(AppText.Text) & Chr(34) & ">")
+            sellevik.WriteLine(vbTab & vbTab & "<name>" & System.Security.SecurityElement.Escape(AppText.Text) & "</name>")
+            sellevik.WriteLine(vbTab & vbTab & "<description>" & System.Security.SecurityElement.Escape(Description.Text) & "</description>")
+            sellevik.WriteLine(vbTab & vbTab & "<version>" & System.Security.SecurityElement.Escape(VersionText.Text) & "</version>")
+            sellevik.WriteLine(vbTab & vbTab & "<vendor>" & System.Security.SecurityElement.Escape(VendorText.Text) & "</vendor>")
             sellevik.WriteLine(vbTab & vbTab & "<fileset Java=" & Chr(34) & "1.0" & Chr(34) & ">")
             If JavaBox.Checked = True Then
                 sellevik.WriteLine(vbTab & vbTab & vbTab & "<directory>" & "Java" & "</directory>")
@@ -312,10 +312,10 @@ Partial Public Class Form1
             'writes the cod size listings
             Conti = 1
             ' SizeBox must hold the sizes in the same order as FileBox, or RIM-COD-Size-n pairs
-            ' with the wrong module. For example, the first size is written as "RIM-COD-Size-1 : "
+            ' with the wrong module. For example, the first size is written as "RIM-COD-Size-1: "
             ' followed by that entry.
             For Each File As String In SizeBox.Items
-                sellevik.WriteLine("RIM-COD-Size-" & Conti & " " & ": " & File)
+                sellevik.WriteLine("RIM-COD-Size-" & Conti & ": " & File)
                 Conti += 1
             Next
             sellevik.Close() 'close writing file.
@@ -337,6 +337,8 @@ Partial Public Class Form1
         If File.Exists(My.Settings.CaJDir & FileText.Text & ".bat") Then
             ToolStripStatusLabel1.Text = FileText.Text & ".bat" & " already exists, delete or rename it..."
             MsgBox(".bat already exists, delete or rename it!", )
+            CreateSuccessful.Checked = False
+            Exit Sub
         Else
             ' JavaLoader.exe is downloaded into CaJDir only when absent. A failed download throws
             ' out of Create_Click.
@@ -355,8 +357,7 @@ Partial Public Class Form1
             Next
             sellevik.Close() 'close writing file.
         End If
-        ' This block is outside the exists check. When the .bat already existed, the copy still
-        ' runs and CreateSuccessful is still set True.
+        ' An existing .bat ends the sub above, so only a .bat written here is copied and told.
         If MoveToDir.Checked Then
             FileBox.Items.Add(FileText.Text & ".bat")
             FilePathBox.Items.Add(My.Settings.CaJDir & FileText.Text & ".bat")
@@ -514,10 +515,13 @@ Partial Public Class Form1
             My.Settings.OSFolderBox = "Current OS Folder"
         End If
 
-        ' GetFiles throws if InstallDir has no Java subfolder. For example, with InstallDir
-        ' "C:\L\9700\" it lists "C:\L\9700\Java". The count is stored as text.
-        Dim files As ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(My.Settings.InstallDir & "Java")
-        BeforeFiles.Text = files.Count
+        ' With InstallDir "C:\L\9700\" it lists "C:\L\9700\Java"; a folder without one counts
+        ' no files. The count is stored as text.
+        If My.Computer.FileSystem.DirectoryExists(My.Settings.InstallDir & "Java") Then
+            Dim files As ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(My.Settings.InstallDir & "Java")
+            BeforeFiles.Text = files.Count
+        Else : BeforeFiles.Text = 0
+        End If
         If OSFolderBox.SelectedItem.ToString.Contains("6.0.0") Then
 
         End If

@@ -28,7 +28,7 @@ Partial Public Class Form1
     ''' SetLastError lets Marshal.GetLastWin32Error read the error code right after the call.
     ''' </summary>
     <DllImport("kernel32", CharSet:=System.Runtime.InteropServices.CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Private Shared Sub Sleep(ByVal dwMilliseconds As Long)
+    Private Shared Sub Sleep(ByVal dwMilliseconds As Integer)
     End Sub 'Sleep
 #Region " Windows Form Designer generated code "
 

@@ -59,6 +59,17 @@ Public Class CaJTests
             p.Drop(p.Form.DragCOD, Path.Combine(Mods, "Chat.jad"))
             Assert.Equal({"Chat", "3.0"}, p.Read(Function() {p.Form.AppText.Text, p.Form.VersionText.Text}))
             Assert.Equal("Chat.cod,Chat-1.cod|1200,800|Total Files: 2", Listed(p))
+            ' Several descriptors at once list each module once; a single-module .jad's lines carry no index.
+            File.WriteAllText(Path.Combine(Mods, "Tool.alx"), File.ReadAllText(Path.Combine(Mods, "Game.alx")).Replace("Game", "Tool"))
+            File.WriteAllLines(Path.Combine(Mods, "One.jad"), {"MIDlet-Name: One", "RIM-COD-URL: One.cod", "RIM-COD-Size: 700"})
+            For Each Target As Control In {p.Form.FileBox, p.Form.DragCOD}
+                p.Click(p.Form.ClearAll)
+                p.Drop(Target, Path.Combine(Mods, "Game.alx"), Path.Combine(Mods, "Tool.alx"))
+                Assert.Equal("Game.cod,Tool.cod||Total Files: 2", Listed(p))
+                p.Click(p.Form.ClearAll)
+                p.Drop(Target, Path.Combine(Mods, "Chat.jad"), Path.Combine(Mods, "One.jad"))
+                Assert.Equal("Chat.cod,Chat-1.cod,One.cod|1200,800,700|Total Files: 3", Listed(p))
+            Next
             p.Drop(p.Form.FileBox, Path.Combine(Mods, "notes.txt"))
             p.AssertSaid("Files must be .cod to create an Install OR an .alx/.jad to auto-enter the info!")
         End Using
@@ -71,7 +82,7 @@ Public Class CaJTests
             p.Drop(p.Form.FileBox, Path.Combine(Mods, "App.cod"), Path.Combine(Mods, "App-1.cod"))
             Fill(p, "Ota", "OTA (.jad)")
             p.Click(p.Form.Create)
-            Assert.Equal({"MIDlet-Name: App", "MIDlet-Version: 1.0", "MIDlet-Vendor: Me", "MIDlet-Description: My app", "RIM-COD-URL-1: App.cod", "RIM-COD-URL-2: App-1.cod", "RIM-COD-Size-1 : 300", "RIM-COD-Size-2 : 500"}, File.ReadAllLines(Path.Combine(Out, "Ota.jad")))
+            Assert.Equal({"MIDlet-Name: App", "MIDlet-Version: 1.0", "MIDlet-Vendor: Me", "MIDlet-Description: My app", "RIM-COD-URL-1: App.cod", "RIM-COD-URL-2: App-1.cod", "RIM-COD-Size-1: 300", "RIM-COD-Size-2: 500"}, File.ReadAllLines(Path.Combine(Out, "Ota.jad")))
             Fill(p, "Desk", "Desktop (.alx)")
             p.Click(p.Form.Create)
             Dim Alx = File.ReadAllText(Path.Combine(Out, "Desk.alx"))
@@ -216,7 +227,12 @@ Public Class CaJTests
     <Fact>
     Public Sub UploadTweetAndZipWorkBehindTheVIPGate()
         Servers.StartFtp()
-        Program.PlaceWindowsProgram("C:\Program Files (x86)\WinRAR\Rar.exe", "Rar.exe")
+        ' Rar.exe is in none of the places the program looks, so it is fetched into the install.
+        Dim Install = Path.Combine(Work, "install")
+        Directory.CreateDirectory(Install)
+        My.Settings.InstallDir = Install & "\"
+        Servers.Serve("https://www.tooldownloads.example/BBHTool/Rar.exe", "")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Rar.exe"), Path.Combine(Servers.Site, "www.tooldownloads.example", "BBHTool", "Rar.exe"), True)
         Program.ExpectBrowser("http://www.twitter.com?status=Download My OTA for Up at http://www.otahost.example/OTA/Up.jad")
         Using p As New Program(MsgBoxResult.No)
             Assert.False(p.Read(Function() p.Form.BaHTab.Enabled))
@@ -229,6 +245,7 @@ Public Class CaJTests
             p.ClickOn(p.Form.ZipIt)
             p.WaitFor(Function() Zipped("MyApp.zip") = 2)
         End Using
+        Assert.Contains("CONNECT www.tooldownloads.example:443", Servers.Requests())
         Assert.Equal(500, New FileInfo(Path.Combine(Servers.FtpRoot, "html", "OTA", "App-1.cod")).Length)
         Assert.Contains("browser http://www.twitter.com?status=Download My OTA for Up at http://www.otahost.example/OTA/Up.jad", Program.Recorded())
     End Sub

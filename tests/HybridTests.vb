@@ -31,7 +31,7 @@ Public Class HybridTests
     <Fact>
     Public Sub BuildsOnlineAfterBackingUpJavaAndRestoresIt()
         For Each Cod In {"net_rim_app_manager.cod", "net_rim_app_manager_console.cod", "net_rim_bb_camera.cod"}
-            Servers.Serve("http://downloads.example/BBHTool/BaH/5.0.0.421/" & Cod, "5.0.0.421 " & Cod)
+            Servers.Serve("https://downloads.example/BBHTool/BaH/5.0.0.421/" & Cod, "5.0.0.421 " & Cod)
         Next
         Using p As New Program(MsgBoxResult.No)
             Assert.False(p.Read(Function() p.Form.BaHTab.Enabled))
@@ -51,6 +51,7 @@ Public Class HybridTests
             Assert.Equal("own net_rim_bb_camera.cod", Java("net_rim_bb_camera.cod"))
             Assert.False(Directory.Exists(Path.Combine(Install, "JavaBackup")))
         End Using
+        Assert.Contains("CONNECT downloads.example:443", Servers.Requests())
     End Sub
 
     <Fact>
@@ -61,6 +62,10 @@ Public Class HybridTests
             p.Run(Sub() p.Form.Camera.SelectedItem = "9700 v5.0.0.500")
             Build(p)
             Assert.Equal("offline camera", Java("net_rim_bb_camera.cod"))
+            Assert.Equal("own net_rim_bb_camera.cod", File.ReadAllText(Path.Combine(Install, "Java", "Backup", "net_rim_bb_camera.cod")))
+            ' A second build keeps the backup of the install's own files.
+            p.Answer(MsgBoxResult.Yes)
+            Build(p)
             Assert.Equal("own net_rim_bb_camera.cod", File.ReadAllText(Path.Combine(Install, "Java", "Backup", "net_rim_bb_camera.cod")))
             p.ClickOn(p.Form.OfflineMode)
             Assert.Contains("5.0.0.421", p.Read(Function() p.Form.Camera.Items.Cast(Of String).ToArray()))

@@ -26,6 +26,12 @@ Public Class OTATests
             Download(p, "http://ota.example/apps/Chat.jad")
             Assert.Equal({"Chat", "3.0", "Talkers", "Chatting"}, p.Read(Function() {p.Form.OTAName.Text, p.Form.OTAVersion.Text, p.Form.OTAVendor.Text, p.Form.OTADesc.Text}))
             p.AssertSaid("Your Chat has been downloaded Chat.alx has been created!")
+            Assert.Equal(Path.Combine(Work, "Chat", "Chat.alx"), Path.GetFullPath(p.Read(Function() p.Form.FilePathBox.Items(p.Form.FilePathBox.Items.Count - 1).ToString())))
+            ' A descriptor that lists no module is downloaded alone.
+            Servers.Serve("http://ota.example/apps/Empty.jad", "MIDlet-Name: Empty" & vbCrLf & "MIDlet-Version: 1.0")
+            p.Run(Sub() p.Form.Convert2Alx.Checked = False)
+            Download(p, "http://ota.example/apps/Empty.jad")
+            p.AssertSaid("Your Empty OTA has been downloaded!")
         End Using
         Dim Folder = Path.Combine(Work, "Chat")
         Assert.Equal({"Chat-1.cod", "Chat.alx", "Chat.cod", "Chat.jad"}, Directory.GetFiles(Folder).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f, StringComparer.Ordinal))

@@ -26,7 +26,7 @@ Public Class OtherTests
     <Fact>
     Public Sub ChoosingADeviceShowsItsRadioListAndTheRadioIsSwapped()
         File.WriteAllText(Path.Combine(Install, "GSM", "radio.sfi"), "old radio")
-        Servers.Serve("http://downloads.example/BBHTool/Radio/9700/5.0.0.442/radio.sfi", "new radio")
+        Servers.Serve("https://downloads.example/BBHTool/Radio/9700/5.0.0.442/radio.sfi", "new radio")
         Using p As New Program(MsgBoxResult.No)
             Choose(p, "9800 (Torch)")
             Assert.False(p.Read(Function() p.Form.ComboBox9700.Visible OrElse p.Form.ComboBox9000.Visible))
@@ -47,13 +47,14 @@ Public Class OtherTests
         End Using
         Assert.Equal("new radio", File.ReadAllText(Path.Combine(Install, "GSM", "radio.sfi")))
         Assert.Equal("old radio", File.ReadAllText(Path.Combine(Install, "GSM", "Backup", "radio.sfi")))
+        Assert.Contains("CONNECT downloads.example:443", Servers.Requests())
     End Sub
 
     <Fact>
     Public Sub HybridFilesAreFetchedAndTheOldOnesKept()
         File.WriteAllText(Path.Combine(Install, "Java", "net_rim_bb_browser_lib.cod"), "old")
         For Each Listed In {"OS52Files/net_rim_bb_browser_lib.cod", "OS52Files/net_rim_bb_maps_app.cod", "OS52Files/net_rim_bb_universalsearch.cod", "OS6Files/net_rim_bb_browser_daemon.cod", "OS6Files/net_rim_bb_social_feeds.cod", "OS6Files/net_rim_bb_universalsearch_app.cod"}
-            Servers.Serve("http://files.example/tool/" & Listed, Listed)
+            Servers.Serve("https://files.example/tool/" & Listed, Listed)
         Next
         ' The Hybrid Files box is hidden from the start (nothing shows it): its button is clicked behind it.
         Using p As New Program(MsgBoxResult.No, MsgBoxResult.Yes)
@@ -70,6 +71,7 @@ Public Class OtherTests
             p.AssertSaid("Added OS 5.2/6.0 Files To Your Install!")
         End Using
         Assert.Equal(6, Directory.GetFiles(Path.Combine(Install, "Java")).Length)
+        Assert.Contains("CONNECT files.example:443", Servers.Requests())
     End Sub
 
     <Fact>

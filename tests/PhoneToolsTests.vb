@@ -78,7 +78,7 @@ Public Class PhoneToolsTests
 
     <Fact>
     Public Sub FileSystemIsReadSavedInstalledRemovedAndSaved()
-        Program.MakeFile(Path.Combine(Work, "new", "Maps.cod"), 100)
+        Program.MakeFile(Path.Combine(Work, "new folder", "Maps.cod"), 100)
         Using p = Connected()
             Read(p)
             Assert.Equal({"App_eu.cod", "net_rim_bb_app_center.cod", "net_rim_font_arial.cod", "Tetris.cod", "Tetris-1.cod"}, p.Read(Function() p.Form.JavaLoaderBox.Items.Cast(Of String).ToArray()))
@@ -86,7 +86,7 @@ Public Class PhoneToolsTests
             p.Click(p.Form.SaveRead)
             Await(p, p.Form.SaveReadWorker)
             Assert.Equal(5, File.ReadAllLines(Path.Combine(Work, "SystemRead.txt")).Length)
-            p.Answer(Path.Combine(Work, "new", "Maps.cod"))
+            p.Answer(Path.Combine(Work, "new folder", "Maps.cod"))
             p.Click(p.Form.InstallCOD)
             p.WaitFor(Function() OnHandset().Contains("Maps.cod"))
             p.Run(Sub()
@@ -97,9 +97,15 @@ Public Class PhoneToolsTests
             p.Click(p.Form.SaveCOD)
             Await(p, p.Form.SaveFilesWorker)
             p.WaitFor(Function() File.Exists(Path.Combine(Work, "Tetris-1.cod")))
+            p.Run(Sub() p.Form.DevicePass.Text = "wrong")
             p.Click(p.Form.RemoveCOD)
             Await(p, p.Form.RemoveFilesWorker)
-            p.WaitFor(Function() Not OnHandset().Contains("Tetris.cod"))
+            p.AssertSaid("The .COD file(s) could not be removed. Error: invalid password")
+            Assert.Contains("Tetris.cod", OnHandset())
+            p.Run(Sub() p.Form.DevicePass.Text = "secret")
+            p.Click(p.Form.RemoveCOD)
+            Await(p, p.Form.RemoveFilesWorker)
+            Assert.DoesNotContain("Tetris.cod", OnHandset())
             p.Click(p.Form.SaveAllCods)
             Await(p, p.Form.SaveAllWorker)
             p.AssertSaid("All .COD(s) have been saved to the current directory.")
@@ -137,9 +143,14 @@ Public Class PhoneToolsTests
             For Each Cod In {"Tetris.cod", "Tetris-1.cod"}
                 File.Delete(Path.Combine(Handset, "cod", Cod))
             Next
+            p.Run(Sub() p.Form.DevicePass.Text = "wrong")
             p.Click(p.Form.RestoreApps)
             Await(p, p.Form.RestoreAppsWorker)
-            p.WaitFor(Function() OnHandset().Contains("Tetris-1.cod") AndAlso OnHandset().Contains("Tetris.cod"))
+            p.AssertSaid("The Apps could not be restored. Error: invalid password")
+            p.Run(Sub() p.Form.DevicePass.Text = "secret")
+            p.Click(p.Form.RestoreApps)
+            Await(p, p.Form.RestoreAppsWorker)
+            Assert.True(OnHandset().Contains("Tetris-1.cod") AndAlso OnHandset().Contains("Tetris.cod"))
             p.AssertSaid("All Apps have been restored to the current device.")
         End Using
     End Sub

@@ -12,6 +12,9 @@ Public Class ServerTests
             p.Answer(MsgBoxResult.No)
             p.Click(p.Form.CheckForUpdatesToolStripMenuItem)
             p.AssertSaid("You do not have the latest version of AlviVex")
+            File.Delete(Path.Combine(Servers.Site, "www.sellevik.com", "BBHTool", "bbh.txt"))
+            p.Click(p.Form.CheckForUpdatesToolStripMenuItem)
+            Assert.StartsWith("Could not check for updates: ", p.Read(Function() p.Form.ToolStripStatusLabel1.Text))
         End Using
         Assert.Contains("GET http://www.sellevik.com/BBHTool/bbh.txt", Servers.Requests())
     End Sub

@@ -22,10 +22,10 @@ Friend Class Servers
         If Http IsNot Nothing Then Return
         Directory.CreateDirectory(Site)
         ' One certificate for every run, so that Mono's trust store holds no stale one for the host.
-        Dim Made = Path.Combine(Path.GetTempPath(), "alvivex-otahost")
+        Dim Made = Path.Combine(Path.GetTempPath(), "alvivex-hosts")
         Dim Certificate = Made & ".pfx"
         If Not File.Exists(Certificate) Then
-            For Each Script In {"openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=www.otahost.example -addext subjectAltName=DNS:www.otahost.example -keyout '" & Made & ".key' -out '" & Made & ".pem'",
+            For Each Script In {"openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=www.otahost.example -addext subjectAltName=DNS:www.otahost.example,DNS:downloads.example,DNS:files.example,DNS:www.tooldownloads.example -keyout '" & Made & ".key' -out '" & Made & ".pem'",
                                  "openssl pkcs12 -export -passout pass: -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1 -inkey '" & Made & ".key' -in '" & Made & ".pem' -out '" & Certificate & "'"}
                 Process.Start("sh", "-c """ & Script & """").WaitForExit()
             Next

@@ -37,6 +37,9 @@ Public Class ShrinkTests
             Directory.CreateDirectory(Path.Combine(Work, "Loader Files", "9000 v4.6.1"))
             p.Click(p.Form.RefreshFolders)
             Assert.Equal(2, p.Read(Function() p.Form.OSFolderBox.Items.Count))
+            ' A folder without a Java folder has no files to count.
+            p.Run(Sub() p.Form.OSFolderBox.SelectedItem = "9000 v4.6.1")
+            Assert.Equal("0", p.Read(Function() p.Form.BeforeFiles.Text))
         End Using
     End Sub
 
