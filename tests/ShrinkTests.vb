@@ -81,20 +81,24 @@ Public Class ShrinkTests
     End Sub
 
     <Fact>
-    Public Sub JapaneseFontGoesWithItsFontBoxAndTeleNavsAlxComesBackToTheRoot()
+    Public Sub PutItBackReturnsWhatEachBoxShrank()
         My.Settings.InstallDir = Install & "\"
-        Program.MakeFile(Path.Combine(Install, "Java", "net_rim_font_japanese.cod"))
-        Program.MakeFile(Path.Combine(Install, "Java", "TeleNav.cod"))
+        For Each Cod In {"net_rim_font_japanese.cod", "TeleNav.cod", "net_rim_bb_podcasts.cod", "net_rim_bb_maps.cod"}
+            Program.MakeFile(Path.Combine(Install, "Java", Cod))
+        Next
         Program.MakeFile(Path.Combine(Install, "TeleNav.alx"))
         Using p As New Program(MsgBoxResult.No)
-            p.ClickOn(p.Form.JapaneseFont)
-            p.ClickOn(p.Form.TeleNav)
+            For Each Box In {p.Form.JapaneseFont, p.Form.TeleNav, p.Form.Podcasts, p.Form.BBMaps}
+                p.ClickOn(Box)
+            Next
             ShrinkAndWait(p)
             Assert.Equal({"Camera.alx", "Tetris.alx", "net_rim_bb_appworld.alx"}, Directory.GetFiles(Install).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f, StringComparer.Ordinal))
             Assert.DoesNotContain("net_rim_font_japanese.cod", Java())
+            Assert.DoesNotContain("net_rim_bb_podcasts.cod", Java())
             p.Click(p.Form.Putitback)
-            Assert.Contains("net_rim_font_japanese.cod", Java())
-            Assert.Contains("TeleNav.cod", Java())
+            For Each Cod In {"net_rim_font_japanese.cod", "TeleNav.cod", "net_rim_bb_podcasts.cod", "net_rim_bb_maps.cod"}
+                Assert.Contains(Cod, Java())
+            Next
             Assert.True(File.Exists(Path.Combine(Install, "TeleNav.alx")))
             Assert.Empty(Directory.GetFiles(Path.Combine(Install, "Java", "RemovedFiles")))
         End Using
@@ -157,6 +161,12 @@ Public Class ShrinkTests
             p.Answer(MsgBoxResult.No)
             p.Click(p.Form.SaveAllSettingsToolStripMenuItem)
             p.AssertSaid("BBHToolSettings.ini already exists, would you like to overwrite?")
+            ' Saved without Swedish, it is loaded without it: the file's end names no setting.
+            p.ClickOn(p.Form.Swedish)
+            p.Answer(MsgBoxResult.Yes)
+            p.Click(p.Form.SaveShrink)
+            p.Click(p.Form.LoadShrink)
+            Assert.False(p.Read(Function() p.Form.Swedish.Checked))
         End Using
     End Sub
 
