@@ -93,6 +93,18 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' Reads a started loader's answer to its end, waits for it to exit and releases it. It returns
+    ''' Nothing when the loader did the job, and what it said when it refused (a wrong password, no
+    ''' device), so that the caller tells the refusal and not a success.
+    ''' </summary>
+    Function LoaderRefusal(ByVal Loader As Process) As String
+        Dim Answer As String = Loader.StandardOutput.ReadToEnd()
+        Loader.WaitForExit()
+        If Loader.ExitCode <> 0 Then LoaderRefusal = Answer.Trim() Else LoaderRefusal = Nothing
+        Loader.Close()
+    End Function
+
     Sub SaveRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveRead.Click
         If SaveReadWorker.IsBusy = True Then
             Exit Sub
@@ -218,19 +230,14 @@ Partial Public Class Form1
                 CodRemove.Start()
 
 
-                ' The loader's answer is read to its end and its exit awaited, so a refusal (a wrong
-                ' password, no device) is told as one.
-                Dim Answer As String = CodRemove.StandardOutput.ReadToEnd()
-                CodRemove.WaitForExit()
-                Dim Refused As Boolean = CodRemove.ExitCode <> 0
-                CodRemove.Close()
+                Dim Refusal As String = LoaderRefusal(CodRemove)
 
                 ' Clearing the list keeps these names out of the next save, erase or load command.
                 My.MySettings.Default.CodList = ""
 
-                If Refused Then
-                    ToolStripStatusLabel1.Text = "The .COD file(s) could not be removed. " & Answer
-                    MsgBox("The .COD file(s) could not be removed. " & Answer)
+                If Refusal IsNot Nothing Then
+                    ToolStripStatusLabel1.Text = "The .COD file(s) could not be removed. " & Refusal
+                    MsgBox("The .COD file(s) could not be removed. " & Refusal)
                 Else
                     ToolStripStatusLabel1.Text = ".COD file(s) were successfully removed."
 
@@ -275,13 +282,18 @@ Partial Public Class Form1
                 CodRemove.Start()
 
 
-                CodRemove.Close()
+                Dim Refusal As String = LoaderRefusal(CodRemove)
 
                 My.MySettings.Default.CodList = ""
 
-                ToolStripStatusLabel1.Text = "Selected .COD(s) have been saved to the current directory."
+                If Refusal IsNot Nothing Then
+                    ToolStripStatusLabel1.Text = "The selected .COD(s) could not be saved. " & Refusal
+                    MsgBox("The selected .COD(s) could not be saved. " & Refusal)
+                Else
+                    ToolStripStatusLabel1.Text = "Selected .COD(s) have been saved to the current directory."
 
-                MsgBox("Selected .COD(s) have been saved to the current directory.")
+                    MsgBox("Selected .COD(s) have been saved to the current directory.")
+                End If
             End If
         End If
     End Sub
@@ -327,11 +339,15 @@ Partial Public Class Form1
             CodRemove.Start()
 
             ' The modules must be saved before they can be moved into Dump.
-            CodRemove.WaitForExit()
-            CodRemove.Close()
+            Dim Refusal As String = LoaderRefusal(CodRemove)
 
             My.MySettings.Default.CodList = ""
 
+            If Refusal IsNot Nothing Then
+                ToolStripStatusLabel1.Text = "The .COD(s) could not be saved. " & Refusal
+                MsgBox("The .COD(s) could not be saved. " & Refusal)
+                Exit Sub
+            End If
             For Each Selected As String In JavaLoaderBox.Items
                 ' Each module is expected in the current directory as "<name>.cod". Overwrite is
                 ' True, so a file from an earlier dump with the same name is replaced.
@@ -392,11 +408,16 @@ Partial Public Class Form1
         ClearDeviceLog.StartInfo = Parameters
         ClearDeviceLog.Start()
 
-        ClearDeviceLog.Close()
+        Dim Refusal As String = LoaderRefusal(ClearDeviceLog)
 
-        ToolStripStatusLabel1.Text = "Your Event Log has been cleared."
+        If Refusal IsNot Nothing Then
+            ToolStripStatusLabel1.Text = "Your Event Log could not be cleared. " & Refusal
+            MsgBox("Your Event Log could not be cleared. " & Refusal)
+        Else
+            ToolStripStatusLabel1.Text = "Your Event Log has been cleared."
 
-        MsgBox("Your Event Log has been cleared.")
+            MsgBox("Your Event Log has been cleared.")
+        End If
     End Sub
 
     Sub ConnectPhone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConnectPhone.Click
@@ -487,11 +508,16 @@ Partial Public Class Form1
 
             CodInstall.Start()
 
-            CodInstall.Close()
+            Dim Refusal As String = LoaderRefusal(CodInstall)
 
-            ToolStripStatusLabel1.Text = "Selected .COD(s) have been installed to the connected device. Enjoy!"
+            If Refusal IsNot Nothing Then
+                ToolStripStatusLabel1.Text = "The selected .COD(s) could not be installed. " & Refusal
+                MsgBox("The selected .COD(s) could not be installed. " & Refusal)
+            Else
+                ToolStripStatusLabel1.Text = "Selected .COD(s) have been installed to the connected device. Enjoy!"
 
-            MsgBox("Selected .COD(s) have been installed to the connected device. Enjoy!")
+                MsgBox("Selected .COD(s) have been installed to the connected device. Enjoy!")
+            End If
         Else
             ToolStripStatusLabel1.Text = "You did not choose any .COD(s). Please choose some .COD(s) to install."
             MsgBox("You did not choose any .COD(s). Please choose some .COD(s) to install.")
@@ -544,11 +570,16 @@ Partial Public Class Form1
         RecoverDevice.StartInfo = Parameters
         RecoverDevice.Start()
 
-        RecoverDevice.Close()
+        Dim Refusal As String = LoaderRefusal(RecoverDevice)
 
-        ToolStripStatusLabel1.Text = "Memory has been recovered on your Device."
+        If Refusal IsNot Nothing Then
+            ToolStripStatusLabel1.Text = "Memory could not be recovered on your Device. " & Refusal
+            MsgBox("Memory could not be recovered on your Device. " & Refusal)
+        Else
+            ToolStripStatusLabel1.Text = "Memory has been recovered on your Device."
 
-        MsgBox("Memory has been recovered on your Device.")
+            MsgBox("Memory has been recovered on your Device.")
+        End If
     End Sub
 
     ''' <summary>
@@ -570,11 +601,16 @@ Partial Public Class Form1
         SyncDevice.StartInfo = Parameters
         SyncDevice.Start()
 
-        SyncDevice.Close()
+        Dim Refusal As String = LoaderRefusal(SyncDevice)
 
-        ToolStripStatusLabel1.Text = "Your Device's time has been synced to your computer's time."
+        If Refusal IsNot Nothing Then
+            ToolStripStatusLabel1.Text = "Your Device's time could not be synced. " & Refusal
+            MsgBox("Your Device's time could not be synced. " & Refusal)
+        Else
+            ToolStripStatusLabel1.Text = "Your Device's time has been synced to your computer's time."
 
-        MsgBox("Your Device's time has been synced to your computer's time.")
+            MsgBox("Your Device's time has been synced to your computer's time.")
+        End If
     End Sub
 
     Sub FactoryReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FactoryReset.Click
@@ -613,9 +649,14 @@ Partial Public Class Form1
             If CStr(strDefault) = "reset" Then
                 ToolStripStatusLabel1.Text = "Restoring your Device's IT Policy to factory settings..."
                 ResetDevice.Start()
-                ResetDevice.Close()
-                ToolStripStatusLabel1.Text = "Your Device's IT Policy has been restored to factory settings."
-                MsgBox("Your Device's IT Policy has been restored to factory settings.")
+                Dim Refusal As String = LoaderRefusal(ResetDevice)
+                If Refusal IsNot Nothing Then
+                    ToolStripStatusLabel1.Text = "Your Device's IT Policy could not be restored to factory settings. " & Refusal
+                    MsgBox("Your Device's IT Policy could not be restored to factory settings. " & Refusal)
+                Else
+                    ToolStripStatusLabel1.Text = "Your Device's IT Policy has been restored to factory settings."
+                    MsgBox("Your Device's IT Policy has been restored to factory settings.")
+                End If
             Else
                 ToolStripStatusLabel1.Text =
                     "Your Device's IT Policy has not been restored to factory settings, as you selected."
@@ -662,9 +703,14 @@ Partial Public Class Form1
             If CStr(strDefault) = "wipe" Then
                 ToolStripStatusLabel1.Text = "Wiping your Device..."
                 WipeProcess.Start()
-                WipeProcess.Close()
-                ToolStripStatusLabel1.Text = "Your Device has been successfully wiped."
-                MsgBox("Your Device has been successfully wiped.")
+                Dim Refusal As String = LoaderRefusal(WipeProcess)
+                If Refusal IsNot Nothing Then
+                    ToolStripStatusLabel1.Text = "Your Device could not be wiped. " & Refusal
+                    MsgBox("Your Device could not be wiped. " & Refusal)
+                Else
+                    ToolStripStatusLabel1.Text = "Your Device has been successfully wiped."
+                    MsgBox("Your Device has been successfully wiped.")
+                End If
             Else
                 ToolStripStatusLabel1.Text =
                     "Your Device has not been successfully wiped, as you did not enter the confirmation word."
@@ -780,14 +826,19 @@ Partial Public Class Form1
             AppsBackup.StartInfo = Parameters
             AppsBackup.Start()
 
-            AppsBackup.Close()
+            Dim Refusal As String = LoaderRefusal(AppsBackup)
 
             ' Nothing here fills CodList. Clearing it only removes leftovers from another command.
             My.MySettings.Default.CodList = ""
 
-            ToolStripStatusLabel1.Text = "All Apps + .jads have been saved to the current directory."
+            If Refusal IsNot Nothing Then
+                ToolStripStatusLabel1.Text = "The Apps could not be saved. " & Refusal
+                MsgBox("The Apps could not be saved. " & Refusal)
+            Else
+                ToolStripStatusLabel1.Text = "All Apps + .jads have been saved to the current directory."
 
-            MsgBox("All Apps + .jads have been saved to the current directory.")
+                MsgBox("All Apps + .jads have been saved to the current directory.")
+            End If
         End If
     End Sub
 

@@ -24,17 +24,12 @@ Partial Public Class Form1
             restoreapps.StartInfo = restorestartInfo
             restoreapps.Start()
 
-            ' The loader's answer is read to its end and its exit awaited, so a refusal (a wrong
-            ' password, no device) is told as one.
-            Dim Answer As String = restoreapps.StandardOutput.ReadToEnd()
-            restoreapps.WaitForExit()
-            Dim Refused As Boolean = restoreapps.ExitCode <> 0
-            restoreapps.Close()
+            Dim Refusal As String = LoaderRefusal(restoreapps)
             My.Settings.CodList = ""
 
-            If Refused Then
-                ToolStripStatusLabel1.Text = "The Apps could not be restored. " & Answer
-                MsgBox("The Apps could not be restored. " & Answer)
+            If Refusal IsNot Nothing Then
+                ToolStripStatusLabel1.Text = "The Apps could not be restored. " & Refusal
+                MsgBox("The Apps could not be restored. " & Refusal)
             Else
                 ToolStripStatusLabel1.Text = "All Apps have been restored to the current device."
                 MsgBox("All Apps have been restored to the current device.")

@@ -202,16 +202,14 @@ Partial Public Class Form1
         ' line. The loader is started whether or not CodList is empty.
         Dim loaderInfo As New ProcessStartInfo("JavaLoader.exe", " -u -w" + DevicePass.Text + " erase -f " + My.Settings.CodList)
         ' UseShellExecute must be False for RedirectStandardOutput and CreateNoWindow to apply.
-        ' The loader's answer is read to its end and its exit awaited, so a refusal (a wrong
-        ' password, no device) is told as one.
+        ' LoaderRefusal waits for the loader, so a refusal (a wrong password, no device) is told.
         loaderInfo.UseShellExecute = False : loaderInfo.CreateNoWindow = True : loaderInfo.RedirectStandardOutput = True : loaderProcess.StartInfo = loaderInfo : loaderProcess.Start()
-        Dim Answer As String = loaderProcess.StandardOutput.ReadToEnd() : loaderProcess.WaitForExit()
-        Dim Refused As Boolean = loaderProcess.ExitCode <> 0 : loaderProcess.Close()
+        Dim Refusal As String = LoaderRefusal(loaderProcess)
         ' An empty list means no ticked option added anything during the loop.
         If My.Settings.CodList = "" Then
             ToolStripStatusLabel1.Text = "No .COD file(s) to remove... Your OS has already been shrunk!" : MsgBox("No .COD file(s) to remove... Your OS has already been shrunk!")
-        ElseIf Refused Then
-            ToolStripStatusLabel1.Text = "The .COD file(s) could not be removed. " & Answer : MsgBox("The .COD file(s) could not be removed. " & Answer)
+        ElseIf Refusal IsNot Nothing Then
+            ToolStripStatusLabel1.Text = "The .COD file(s) could not be removed. " & Refusal : MsgBox("The .COD file(s) could not be removed. " & Refusal)
         Else
             ToolStripStatusLabel1.Text = ".COD file(s) were successfully removed." : MsgBox(".COD file(s) were successfully removed.")
         End If

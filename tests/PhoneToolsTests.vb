@@ -174,6 +174,38 @@ Public Class PhoneToolsTests
     End Sub
 
     <Fact>
+    Public Sub EachHandsetJobTellsARefusal()
+        Program.MakeFile(Path.Combine(Work, "new", "Maps.cod"), 100)
+        Using p = Connected()
+            Read(p)
+            p.Run(Sub()
+                      p.Form.JavaLoaderBox.SelectedItems.Add("Tetris.cod")
+                      p.Form.DevicePass.Text = "wrong"
+                  End Sub)
+            p.Click(p.Form.SaveCOD)
+            Await(p, p.Form.SaveFilesWorker)
+            p.Click(p.Form.SaveAllCods)
+            Await(p, p.Form.SaveAllWorker)
+            p.Click(p.Form.SaveApps)
+            Await(p, p.Form.SaveAppsWorker)
+            p.Answer(Path.Combine(Work, "new", "Maps.cod"))
+            p.Click(p.Form.InstallCOD)
+            p.Click(p.Form.ClearEventLog)
+            p.Click(p.Form.SyncTime)
+            p.Click(p.Form.RecoveryMem)
+            p.Answer(MsgBoxResult.Yes, "reset")
+            p.Click(p.Form.FactoryReset)
+            p.Answer(MsgBoxResult.Yes, "wipe")
+            p.Click(p.Form.WipeDevice)
+            For Each Refusal In {"The selected .COD(s) could not be saved.", "The .COD(s) could not be saved.", "The Apps could not be saved.", "The selected .COD(s) could not be installed.", "Your Event Log could not be cleared.", "Your Device's time could not be synced.", "Memory could not be recovered on your Device.", "Your Device's IT Policy could not be restored to factory settings.", "Your Device could not be wiped."}
+                p.AssertSaid(Refusal & " Error: invalid password")
+            Next
+        End Using
+        Assert.Equal(5, OnHandset().Length)
+        Assert.Empty(Directory.GetFiles(Path.Combine(Work, "Dump")))
+    End Sub
+
+    <Fact>
     Public Sub FactoryResetAndWipeNeedBothConfirmations()
         Using p = Connected()
             p.Answer(MsgBoxResult.No)

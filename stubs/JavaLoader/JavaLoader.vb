@@ -95,7 +95,7 @@ Module JavaLoader
             Case "recovermemory"
                 Dim Recovered = Math.Min(CInt(Names(0)), CInt(Setting("TotalMemory")) - CInt(Setting("FreeMemory")))
                 Device("FreeMemory") = (CInt(Setting("FreeMemory")) + Recovered).ToString()
-                ' Saved before it is told: AlviVex does not read this answer, and its pipe may be closed.
+                ' Saved before it is told, so that nothing is lost if the reader has gone.
                 SaveDevice()
                 Console.WriteLine("Recovered " & Recovered & " MB")
             Case Else
