@@ -74,7 +74,14 @@ Partial Public Class Form1
     ''' second line is where to download it.
     ''' </summary>
     Public Sub GrabLatest(ByVal Model As String, ByVal FileName As String)
-        Dim Latest() As String = New Net.WebClient().DownloadString("http://www.sellevik.com/BBHTool/" & Model & "/" & FileName).Split(New String() {vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim Latest() As String
+        ' A request that fails (no network, the site down or answering an error) is told, as the update check tells it.
+        Try
+            Latest = New Net.WebClient().DownloadString("http://www.sellevik.com/BBHTool/" & Model & "/" & FileName).Split(New String() {vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Catch ex As Net.WebException
+            ToolStripStatusLabel1.Text = "Could not check for the latest release: " & ex.Message
+            Exit Sub
+        End Try
         Dim Kind As String = FileName.Replace("Latest", "").Replace(".txt", "")
         ToolStripStatusLabel1.Text = "The latest " & Kind & " for the " & Model & " is " & Latest(0)
         If MsgBox("The latest " & Kind & " for the " & Model & " is " & Latest(0) & ". Would you like to download it?", MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, "Latest " & Kind) = MsgBoxResult.Yes Then

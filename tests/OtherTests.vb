@@ -121,8 +121,10 @@ Public Class OtherTests
         Servers.Serve("http://api.twitter.com/1/statuses/user_timeline/someone.xml", "<statuses>" & vbLf & "  <text>Say &quot;hi&quot;</text>" & vbLf & "</statuses>")
         Servers.Serve("http://api.twitter.com/1/statuses/user_timeline/theiexplorers.xml", "<statuses>" & vbLf & "  <text>Crew news</text>" & vbLf & "</statuses>")
         Using p As New Program(MsgBoxResult.No)
+            ' @BBTweaks has no timeline: the users after it are still pulled.
             p.Run(Sub()
                       p.Form.welsazatwitter.Checked = True
+                      p.Form.BBTweaks.Checked = True
                       p.Form.theiexplorers.Checked = True
                   End Sub)
             p.ClickOn(p.Form.OtherUser)
@@ -152,6 +154,9 @@ Public Class OtherTests
             Choose(p, "8520 (Gemini)")
             p.Click(p.Form.FindLatestHybrid)
             p.AssertSaid("The latest Hybrid for the 8520 is 5.0.0.900 Hybrid.")
+            Choose(p, "9700 (Bold)")
+            p.Click(p.Form.FindLatestOS)
+            Assert.StartsWith("Could not check for the latest release: ", p.Read(Function() p.Form.ToolStripStatusLabel1.Text))
         End Using
         Assert.Equal("browser http://downloads.example/OS/9105-5.0.0.600.exe " & vbLf, Program.Recorded())
     End Sub
