@@ -321,23 +321,23 @@ Partial Public Class Form1
                         FileText.Text = ShrunkName
                     End If
                     If My.Computer.FileSystem.FileExists("C:\Program Files (x86)\WinRAR\Rar.exe") Then
-                        Shell("""C:\Program Files (x86)\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus)
+                        Shell("""C:\Program Files (x86)\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus, True)
                     ElseIf My.Computer.FileSystem.FileExists("C:\Program Files\WinRAR\Rar.exe") Then
-                        Shell("""C:\Program Files\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus)
+                        Shell("""C:\Program Files\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus, True)
                     ElseIf My.Computer.FileSystem.FileExists("D:\Program Files (x86)\WinRAR\Rar.exe") Then
-                        Shell("""D:\Program Files (x86)\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus)
+                        Shell("""D:\Program Files (x86)\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus, True)
                     ElseIf My.Computer.FileSystem.FileExists("D:\Program Files\WinRAR\Rar.exe") Then
-                        Shell("""D:\Program Files\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus)
+                        Shell("""D:\Program Files\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus, True)
                     ElseIf My.Computer.FileSystem.FileExists("E:\Program Files\WinRAR\Rar.exe") Then
-                        Shell("""E:\Program Files\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus)
+                        Shell("""E:\Program Files\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus, True)
                     ElseIf My.Computer.FileSystem.FileExists("E:\Program Files (x86)\WinRAR\Rar.exe") Then
-                        Shell("""E:\Program Files (x86)\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus)
+                        Shell("""E:\Program Files (x86)\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus, True)
                     ElseIf My.Computer.FileSystem.FileExists("F:\Program Files\WinRAR\Rar.exe") Then
-                        Shell("""F:\Program Files\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus)
+                        Shell("""F:\Program Files\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus, True)
                     Else
                         ' Found in none of those places, Rar.exe is fetched (over https) into the install folder, once, and run from there.
                         If Not My.Computer.FileSystem.FileExists(My.Settings.InstallDir + "\Rar.exe") Then My.Computer.Network.DownloadFile("https://www.tooldownloads.example/BBHTool/Rar.exe", My.Settings.InstallDir + "\Rar.exe")
-                        Shell("""" + My.Settings.InstallDir + "\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus)
+                        Shell("""" + My.Settings.InstallDir + "\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus, True)
 
                     End If
 

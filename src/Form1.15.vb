@@ -508,7 +508,8 @@ Partial Public Class Form1
             My.Computer.FileSystem.CreateDirectory(RadioDir & "Backup\")
             For Each RadioFile As String In My.Computer.FileSystem.GetFiles(RadioDir, FileIO.SearchOption.SearchTopLevelOnly)
                 Dim RadioName As String = System.IO.Path.GetFileName(RadioFile)
-                System.IO.File.Copy(RadioFile, RadioDir & "Backup\" & RadioName, True)
+                ' The first swap's backup holds the install's own radio and is kept by the next swaps.
+                If Not System.IO.File.Exists(RadioDir & "Backup\" & RadioName) Then System.IO.File.Copy(RadioFile, RadioDir & "Backup\" & RadioName, True)
                 System.IO.File.Delete(RadioFile)
                 ToolStripStatusLabel1.Text = "Downloading the " & Radio.Text & " radio for your " & DeviceComboBox.Text & "..."
                 My.Computer.Network.DownloadFile("https://downloads.example/BBHTool/Radio/" & DeviceComboBox.Text.Substring(0, 4) & "/" & Radio.Text & "/" & RadioName, RadioDir & RadioName)
@@ -656,7 +657,7 @@ Partial Public Class Form1
             For Each OSFiles In OS6FileList.Lines
 
                 If System.IO.File.Exists(installDir & "\Java\" & OSFiles) Then
-                    System.IO.File.Copy(installDir & "\Java\" & OSFiles, installDir & "\Java\Backup\" & OSFiles, True)
+                    If Not System.IO.File.Exists(installDir & "\Java\Backup\" & OSFiles) Then System.IO.File.Copy(installDir & "\Java\" & OSFiles, installDir & "\Java\Backup\" & OSFiles, True)
                     System.IO.File.Delete(installDir & "\Java\" & OSFiles)
                 End If
                 ToolStripStatusLabel1.Text = "Downloading/Adding OS6 Files To Your Install!"
@@ -667,7 +668,7 @@ Partial Public Class Form1
             For Each OSFiles In OS52FileList.Lines
 
                 If System.IO.File.Exists(installDir & "\Java\" & OSFiles) Then
-                    System.IO.File.Copy(installDir & "\Java\" & OSFiles, installDir & "\Java\Backup\" & OSFiles, True)
+                    If Not System.IO.File.Exists(installDir & "\Java\Backup\" & OSFiles) Then System.IO.File.Copy(installDir & "\Java\" & OSFiles, installDir & "\Java\Backup\" & OSFiles, True)
                     System.IO.File.Delete(installDir & "\Java\" & OSFiles)
                 End If
                 ToolStripStatusLabel1.Text = "Downloading/Adding WelsaZa' OS 5.2 Files To Your Install!"

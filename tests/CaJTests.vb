@@ -243,7 +243,7 @@ Public Class CaJTests
             p.AssertSaid("You're OTA has been uploaded to: http://www.otahost.example/OTA/Up.jad")
             p.Run(Sub() p.Form.FileText.Text = "My App")
             p.ClickOn(p.Form.ZipIt)
-            p.WaitFor(Function() Zipped("MyApp.zip") = 2)
+            Assert.Equal(2, Zipped("MyApp.zip"))
         End Using
         Assert.Contains("CONNECT www.tooldownloads.example:443", Servers.Requests())
         Assert.Equal(500, New FileInfo(Path.Combine(Servers.FtpRoot, "html", "OTA", "App-1.cod")).Length)

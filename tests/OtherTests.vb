@@ -40,6 +40,8 @@ Public Class OtherTests
             p.Click(p.Form.Swap)
             Await(p, p.Form.SwapWorker)
             p.AssertSaid("Your radio has been swapped to 5.0.0.442!")
+            p.Click(p.Form.Swap)
+            Await(p, p.Form.SwapWorker)
             Choose(p, "8900 (Curve)")
             p.Click(p.Form.Swap)
             Await(p, p.Form.SwapWorker)
@@ -71,6 +73,7 @@ Public Class OtherTests
             p.AssertSaid("Added OS 5.2/6.0 Files To Your Install!")
         End Using
         Assert.Equal(6, Directory.GetFiles(Path.Combine(Install, "Java")).Length)
+        Assert.Equal("old", File.ReadAllText(Path.Combine(Install, "Java", "Backup", "net_rim_bb_browser_lib.cod")))
         Assert.Contains("CONNECT files.example:443", Servers.Requests())
     End Sub
 
