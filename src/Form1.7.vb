@@ -220,12 +220,13 @@ Partial Public Class Form1
                     End While
                     reader.Close()
                     ' Taken by position: the first four text nodes fill name, description, version
-                    ' and vendor. A file with fewer than four text nodes makes Items(n) throw
-                    ' ArgumentOutOfRangeException.
-                    AppText.Text = Alx2Jadbox.Items(0)
-                    Description.Text = Alx2Jadbox.Items(1)
-                    VersionText.Text = Alx2Jadbox.Items(2)
-                    VendorText.Text = Alx2Jadbox.Items(3)
+                    ' and vendor. A file with fewer than four text nodes leaves them empty.
+                    If Alx2Jadbox.Items.Count >= 4 Then
+                        AppText.Text = Alx2Jadbox.Items(0)
+                        Description.Text = Alx2Jadbox.Items(1)
+                        VersionText.Text = Alx2Jadbox.Items(2)
+                        VendorText.Text = Alx2Jadbox.Items(3)
+                    End If
 
                     FilePathBox.Items.Clear()
                     ' The same file is read again as plain lines to find module names. Any line
@@ -515,12 +516,13 @@ Partial Public Class Form1
                         End Select
                     End While
                     reader.Close()
-                    ' Fewer than four text nodes in the file makes this throw
-                    ' ArgumentOutOfRangeException.
-                    AppText.Text = Alx2Jadbox.Items(0)
-                    Description.Text = Alx2Jadbox.Items(1)
-                    VersionText.Text = Alx2Jadbox.Items(2)
-                    VendorText.Text = Alx2Jadbox.Items(3)
+                    ' Fewer than four text nodes in the file leave the fields empty.
+                    If Alx2Jadbox.Items.Count >= 4 Then
+                        AppText.Text = Alx2Jadbox.Items(0)
+                        Description.Text = Alx2Jadbox.Items(1)
+                        VersionText.Text = Alx2Jadbox.Items(2)
+                        VendorText.Text = Alx2Jadbox.Items(3)
+                    End If
 
                     FilePathBox.Items.Clear()
                     Dim filelines() As String = System.IO.File.ReadAllLines(DragPath3(j))
