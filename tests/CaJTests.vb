@@ -173,6 +173,13 @@ Public Class CaJTests
             Fill(p, "Moved", "Desktop (.alx)")
             p.Click(p.Form.Create)
             Assert.Equal({"App-1.cod", "App.cod", "Moved.alx"}, Directory.GetFiles(Path.Combine(Out, "Java")).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f, StringComparer.Ordinal))
+            ' Into the save folder itself, the descriptors just written there are not copied onto themselves.
+            Program.MakeFile(Path.Combine(Out, "JavaLoader.exe"))
+            p.Run(Sub() p.Form.JavaBox.Checked = False)
+            Fill(p, "Every", "All")
+            p.Click(p.Form.Create)
+            p.AssertSaid("Your Every's .alx, .bat, and .jad are ready to go!")
+            Assert.Equal(300, New FileInfo(Path.Combine(Out, "App.cod")).Length)
         End Using
         Dim Install = Path.Combine(Work, "9700")
         Directory.CreateDirectory(Install)
