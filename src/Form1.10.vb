@@ -335,7 +335,8 @@ Partial Public Class Form1
                     ElseIf My.Computer.FileSystem.FileExists("F:\Program Files\WinRAR\Rar.exe") Then
                         Shell("""F:\Program Files\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus, True)
                     Else
-                        ' Found in none of those places, Rar.exe is fetched (over https) into the install folder, once, and run from there.
+                        ' Found in none of those places, Rar.exe is fetched (over https) into the install
+                        ' folder, once, and run from there.
                         If Not My.Computer.FileSystem.FileExists(My.Settings.InstallDir + "\Rar.exe") Then My.Computer.Network.DownloadFile("https://www.tooldownloads.example/BBHTool/Rar.exe", My.Settings.InstallDir + "\Rar.exe")
                         Shell("""" + My.Settings.InstallDir + "\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus, True)
 

@@ -745,9 +745,8 @@ Partial Public Class Form1
     Public Sub PullTweets(ByVal User As String)
 
         Dim Web As WebRequest = System.Net.WebRequest.Create("http://api.twitter.com/1/statuses/user_timeline/" & User & ".xml")
-        Dim Response As WebResponse
         Try
-            Response = Web.GetResponse
+            Dim Response As WebResponse = Web.GetResponse
             Using responseReader As StreamReader = New StreamReader(Response.GetResponseStream())
                 While Not responseReader.EndOfStream
                     Dim text As String = responseReader.ReadLine
@@ -763,7 +762,8 @@ Partial Public Class Form1
             End Using
 
         Catch ex As Exception
-            'HTML content could not be read, or there is no such user: the next user's tweets are pulled.
+            'HTML content could not be read, or there is no such user: the next user's tweets are
+            'pulled.
 
         End Try
     End Sub

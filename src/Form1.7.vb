@@ -75,7 +75,8 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub GrabLatest(ByVal Model As String, ByVal FileName As String)
         Dim Latest() As String
-        ' A request that fails (no network, the site down or answering an error) is told, as the update check tells it.
+        ' A request that fails (no network, the site down or answering an error) is told, as the
+        ' update check tells it.
         Try
             Latest = New Net.WebClient().DownloadString("http://www.sellevik.com/BBHTool/" & Model & "/" & FileName).Split(New String() {vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
         Catch ex As Net.WebException

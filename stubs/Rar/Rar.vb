@@ -12,23 +12,14 @@ Module Rar
         End If
         Dim Names = Args.Skip(1).ToList()
         Dim KeepFolders = Not Names.Remove("-ep")
-        ' Zip It starts one Rar for each file, a moment apart: each waits for the archive's lock
-        ' file, made only when it is not there, before it opens the archive.
-        For Attempt = 1 To 50
-            Try
-                Using Lock As New FileStream(Names(0) & ".lock", FileMode.CreateNew, FileAccess.Write, FileShare.None, 1, FileOptions.DeleteOnClose),
-                      Archive = ZipFile.Open(Names(0), ZipArchiveMode.Update)
-                    For Each Name In Names.Skip(1)
-                        Dim Entry = If(KeepFolders, Name.TrimStart("/"c), Path.GetFileName(Name))
-                        Archive.GetEntry(Entry)?.Delete()
-                        Archive.CreateEntryFromFile(Name, Entry)
-                    Next
-                End Using
-                Return 0
-            Catch ex As IOException When File.Exists(Names(1))
-                Threading.Thread.Sleep(100)
-            End Try
-        Next
-        Return 2
+        ' Zip It runs one Rar for each file, each after the one before has ended.
+        Using Archive = ZipFile.Open(Names(0), ZipArchiveMode.Update)
+            For Each Name In Names.Skip(1)
+                Dim Entry = If(KeepFolders, Name.TrimStart("/"c), Path.GetFileName(Name))
+                Archive.GetEntry(Entry)?.Delete()
+                Archive.CreateEntryFromFile(Name, Entry)
+            Next
+        End Using
+        Return 0
     End Function
 End Module
