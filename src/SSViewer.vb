@@ -16,4 +16,11 @@ Public Class SSViewer
         Me.Controls.Add(PictureBox1)
         Me.Controls.Add(FileName)
     End Sub
+
+    ' Closing the window disposes the PictureBox but not its image: the bitmap is let go here, so
+    ' that its file is no longer locked.
+    Private Sub SSViewer_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
+        PictureBox1.Image = Nothing
+    End Sub
 End Class
