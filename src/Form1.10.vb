@@ -312,13 +312,10 @@ Partial Public Class Form1
             Else
                 Dim FName As String
                 ToolStripStatusLabel1.Text = "Zipping..."
-                FilePathBox.Items.ToString()
                 For Each FName In FilePathBox.Items
                     Sleep(200)
                     If FileText.Text.Contains(" ") Then
-                        Dim ShrunkName As String = FileText.Text
-                        ShrunkName = FileText.Text.Replace(" ", String.Empty)
-                        FileText.Text = ShrunkName
+                        FileText.Text = FileText.Text.Replace(" ", String.Empty)
                     End If
                     If My.Computer.FileSystem.FileExists("C:\Program Files (x86)\WinRAR\Rar.exe") Then
                         Shell("""C:\Program Files (x86)\WinRAR\Rar.exe"" a -ep """ + FileText.Text + ".zip"" """ + FName + """", AppWinStyle.MinimizedNoFocus, True)

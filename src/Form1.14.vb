@@ -129,9 +129,8 @@ Partial Public Class Form1
 
             Dim compare As String
             For Each compare In JavaLoaderBox.Items
-                Dim versioncompare As String = compare
                 ' Each call opens, appends one line to and closes the file.
-                My.Computer.FileSystem.WriteAllText("SystemRead.txt", versioncompare + vbNewLine, True)
+                My.Computer.FileSystem.WriteAllText("SystemRead.txt", compare + vbNewLine, True)
             Next
 
 
@@ -384,8 +383,7 @@ Partial Public Class Form1
 
             Dim compare As String
             For Each compare In JavaLoaderBox.Items
-                Dim versioncompare As String = compare
-                My.Computer.FileSystem.WriteAllText("EventLog.txt", versioncompare + vbNewLine, True)
+                My.Computer.FileSystem.WriteAllText("EventLog.txt", compare + vbNewLine, True)
             Next
 
             ToolStripStatusLabel1.Text = "Your Event Log has been saved to the as EventLog.txt in the current directory."
@@ -646,7 +644,7 @@ Partial Public Class Form1
             ' InputBox returns an empty string when cancelled. Only the exact word "reset" starts
             ' the loader; any other input leaves the device untouched.
             strDefault = InputBox("Please enter the word reset below to confirm, otherwise click the X to cancel.")
-            If CStr(strDefault) = "reset" Then
+            If strDefault = "reset" Then
                 ToolStripStatusLabel1.Text = "Restoring your Device's IT Policy to factory settings..."
                 ResetDevice.Start()
                 Dim Refusal As String = LoaderRefusal(ResetDevice)
@@ -700,7 +698,7 @@ Partial Public Class Form1
         If intResult = MsgBoxResult.Yes Then
             strDefault =
                 InputBox("Please enter the word wipe below to confirm, otherwise click the X to cancel.")
-            If CStr(strDefault) = "wipe" Then
+            If strDefault = "wipe" Then
                 ToolStripStatusLabel1.Text = "Wiping your Device..."
                 WipeProcess.Start()
                 Dim Refusal As String = LoaderRefusal(WipeProcess)

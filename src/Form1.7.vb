@@ -184,8 +184,6 @@ Partial Public Class Form1
 
                     Dim PureFile As String = Path.GetFileName(DragPath3(j))
 
-                    Dim dfile As System.IO.FileInfo
-                    dfile = My.Computer.FileSystem.GetFileInfo(DragPath3(j))
 
                     ToolStripStatusLabel1.Text = PureFile & "'s info being input for you..."
                     FilePathBox.Items.Add(DragPath3(j))
@@ -250,8 +248,6 @@ Partial Public Class Form1
 
                             Dim L As Integer
                             For L = j To j ' once, for the descriptor being read
-                                Dim dfile00 As System.IO.FileInfo
-                                dfile00 = My.Computer.FileSystem.GetFileInfo(DragPath3(L))
 
                                 ' Strips the wrapper tags. For example, "
                                 ' <files>App.cod</files>" becomes "App.cod" after TrimStart.
@@ -286,15 +282,11 @@ Partial Public Class Form1
                     VendorText.Text = ""
 
                     Dim PureFile As String = Path.GetFileName(Dragpath4(z))
-                    Dim dfile As System.IO.FileInfo
-                    dfile = My.Computer.FileSystem.GetFileInfo(Dragpath4(z))
 
                     ToolStripStatusLabel1.Text = PureFile & "'s info being input for you..."
 
                     FilePathBox.Items.Add(Dragpath4(z))
 
-                    Dim JadPath As String = Dragpath4(z)
-                    Dim reader As New XmlTextReader(JadPath)
 
                     Dim filelines() As String = System.IO.File.ReadAllLines(Dragpath4(z))
 
@@ -387,8 +379,6 @@ Partial Public Class Form1
 
                             Dim ba As Integer
                             For ba = z To z ' once, for the descriptor being read
-                                Dim dfile00 As System.IO.FileInfo
-                                dfile00 = My.Computer.FileSystem.GetFileInfo(Dragpath4(ba))
 
                                 ToolStripStatusLabel1.Text = newstring00 & " is being added to the file list..."
                                 FileBox.Items.Add(newstring00)
@@ -485,8 +475,6 @@ Partial Public Class Form1
 
                     Dim PureFile As String = Path.GetFileName(DragPath3(j))
 
-                    Dim dfile As System.IO.FileInfo
-                    dfile = My.Computer.FileSystem.GetFileInfo(DragPath3(j))
 
                     ToolStripStatusLabel1.Text = PureFile & "'s info being input for you..."
                     FilePathBox.Items.Add(DragPath3(j))
@@ -581,8 +569,6 @@ Partial Public Class Form1
 
                             Dim L As Integer
                             For L = j To j ' once, for the descriptor being read
-                                Dim dfile00 As System.IO.FileInfo
-                                dfile00 = My.Computer.FileSystem.GetFileInfo(DragPath3(L))
 
                                 newstring = Replace(linestring, "<files>", "")
                                 newstring3 = Replace(newstring, "</files>", "")
@@ -616,15 +602,11 @@ Partial Public Class Form1
                     VendorText.Text = ""
 
                     Dim PureFile As String = Path.GetFileName(DragPath4(z))
-                    Dim dfile As System.IO.FileInfo
-                    dfile = My.Computer.FileSystem.GetFileInfo(DragPath4(z))
 
                     ToolStripStatusLabel1.Text = PureFile & "'s info being input for you..."
 
                     FilePathBox.Items.Add(DragPath4(z))
 
-                    Dim DragPathX = DragPath4(z)
-                    Dim reader As New XmlTextReader(DragPathX)
 
                     Dim filelines() As String = System.IO.File.ReadAllLines(DragPath4(z))
 
@@ -704,8 +686,6 @@ Partial Public Class Form1
 
                             Dim ba As Integer
                             For ba = z To z ' once, for the descriptor being read
-                                Dim dfile00 As System.IO.FileInfo
-                                dfile00 = My.Computer.FileSystem.GetFileInfo(DragPath4(ba))
 
                                 ToolStripStatusLabel1.Text = newstring00 & " is being added to the file list..."
                                 FileBox.Items.Add(newstring00)

@@ -190,16 +190,16 @@ Partial Public Class Form1
         ' The file sits in the process's current directory, not the program's folder, so the
         ' location follows whatever the current directory is at the time of saving.
         If System.IO.File.Exists(My.Computer.FileSystem.CurrentDirectory & "\BBHToolSettings.ini") Then
-            Dim LoadText, SaveText, SaveTitle As String
-            Dim LoadStyle As MsgBoxStyle
-            Dim LoadResult As MsgBoxResult
+            Dim SaveText, SaveTitle As String
+            Dim SaveStyle As MsgBoxStyle
+            Dim SaveResult As MsgBoxResult
             SaveText = "BBHToolSettings.ini already exists, would you like to overwrite?"
             SaveTitle = "Overwrite BBHToolSettings.ini?"
             ' DefaultButton2 makes No the default answer, so pressing Enter keeps the existing
             ' file. Critical only sets the icon.
-            LoadStyle = CType(MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.Critical Or MsgBoxStyle.YesNo, MsgBoxStyle)
-            LoadResult = MsgBox(SaveText, LoadStyle, SaveTitle)
-            If LoadResult = MsgBoxResult.Yes Then
+            SaveStyle = MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.Critical Or MsgBoxStyle.YesNo
+            SaveResult = MsgBox(SaveText, SaveStyle, SaveTitle)
+            If SaveResult = MsgBoxResult.Yes Then
                 'Yes, delete and create another.
                 System.IO.File.Delete(My.Computer.FileSystem.CurrentDirectory & "\BBHToolSettings.ini")
                 WriteSettingsFile()

@@ -47,7 +47,6 @@ Partial Public Class Form1
     Friend WithEvents BeforeFiles As System.Windows.Forms.TextBox
     Friend WithEvents AfterFiles As System.Windows.Forms.TextBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Private a As NumberOnlyTextbox
 
 #End Region
 
