@@ -38,8 +38,8 @@ Partial Public Class Form1
 
                 ' The URL segment holding ".jad" is taken as the descriptor's file name and reused
                 ' as the local file name.
-                For Each thing As String In (OTALink.Text.Split("/"c))
-                    If thing.Contains(".jad") Then
+                For Each Segment As String In (OTALink.Text.Split("/"c))
+                    If Segment.Contains(".jad") Then
                         ' Get MIDlet-Name from JAD file
                         Using srO As New StreamReader(myOTALinkResponse.GetResponseStream)
                             Dim lineO As String
@@ -77,26 +77,26 @@ Partial Public Class Form1
                         ' Set the OTA's folder path to be easily accessible
                         OTAFolder = (OTAName.Text & "\")
                         ' Download the JAD to the OTA folder
-                        If File.Exists(OTAPathD & OTAFolder & thing) Then
+                        If File.Exists(OTAPathD & OTAFolder & Segment) Then
                             ' DownloadFile without the overwrite argument throws if the
                             ' destination already exists, so an earlier copy is deleted first.
-                            File.Delete(OTAPathD & OTAFolder & thing)
-                            My.Computer.Network.DownloadFile(OTALink.Text, OTAPathD & OTAFolder & thing)
+                            File.Delete(OTAPathD & OTAFolder & Segment)
+                            My.Computer.Network.DownloadFile(OTALink.Text, OTAPathD & OTAFolder & Segment)
                         Else
-                            My.Computer.Network.DownloadFile(OTALink.Text, OTAPathD & OTAFolder & thing)
+                            My.Computer.Network.DownloadFile(OTALink.Text, OTAPathD & OTAFolder & Segment)
                         End If
                         ' Get the OTA's path to be used to locate the COD files that need to be downloaded
-                        Dim OTACODFolder As String = OTALink.Text.Replace(thing, "")
+                        Dim OTACODFolder As String = OTALink.Text.Replace(Segment, "")
                         ' The saved local copy is parsed, because the response stream has already
                         ' been read to its end.
-                        Using OTAParser As New Microsoft.VisualBasic.FileIO.TextFieldParser(OTAPathD & OTAFolder & thing)
+                        Using OTAParser As New Microsoft.VisualBasic.FileIO.TextFieldParser(OTAPathD & OTAFolder & Segment)
                             With (OTAParser)
                                 .TextFieldType = FieldType.Delimited
                                 .SetDelimiters(":")
-                                Dim thingie() As String
+                                Dim Fields() As String
                                 While (Not OTAParser.EndOfData)
-                                    thingie = OTAParser.ReadFields()
-                                    For Each item As String In thingie
+                                    Fields = OTAParser.ReadFields()
+                                    For Each item As String In Fields
                                         ' Only bare file names are kept, so appending them to the
                                         ' OTA folder path cannot point outside it.
                                         If item.Contains(".cod") AndAlso IsPlainFileName(item) Then

@@ -216,12 +216,12 @@ Partial Public Class Form1
                 ' name is wrapped in spaces, for example " a.cod  b.cod ". Names are not quoted,
                 ' so a name containing a space would become separate arguments.
                 For Each Selected As String In JavaLoaderBox.SelectedItems
-                    My.MySettings.Default.CodList = My.MySettings.Default.CodList + " " + Selected + " "
+                    My.Settings.CodList = My.Settings.CodList + " " + Selected + " "
                 Next
 
                 Dim CodRemove As New Process()
                 Dim Parameters As New ProcessStartInfo("JavaLoader.exe",
-                                                       " -u -w" + DevicePass.Text + " erase -f " + My.MySettings.Default.CodList)
+                                                       " -u -w" + DevicePass.Text + " erase -f " + My.Settings.CodList)
                 Parameters.UseShellExecute = False
                 Parameters.CreateNoWindow = True
                 Parameters.RedirectStandardOutput = True
@@ -232,7 +232,7 @@ Partial Public Class Form1
                 Dim Refusal As String = LoaderRefusal(CodRemove)
 
                 ' Clearing the list keeps these names out of the next save, erase or load command.
-                My.MySettings.Default.CodList = ""
+                My.Settings.CodList = ""
 
                 If Refusal IsNot Nothing Then
                     ToolStripStatusLabel1.Text = "The .COD file(s) could not be removed. " & Refusal
@@ -268,12 +268,12 @@ Partial Public Class Form1
 
 
                 For Each Selected As String In JavaLoaderBox.SelectedItems
-                    My.MySettings.Default.CodList = My.MySettings.Default.CodList + " " + Selected + " "
+                    My.Settings.CodList = My.Settings.CodList + " " + Selected + " "
                 Next
 
                 Dim CodRemove As New Process()
                 Dim Parameters As New ProcessStartInfo("JavaLoader.exe",
-                                                       " -u -w" + DevicePass.Text + " save " + My.MySettings.Default.CodList)
+                                                       " -u -w" + DevicePass.Text + " save " + My.Settings.CodList)
                 Parameters.UseShellExecute = False
                 Parameters.CreateNoWindow = True
                 Parameters.RedirectStandardOutput = True
@@ -283,7 +283,7 @@ Partial Public Class Form1
 
                 Dim Refusal As String = LoaderRefusal(CodRemove)
 
-                My.MySettings.Default.CodList = ""
+                My.Settings.CodList = ""
 
                 If Refusal IsNot Nothing Then
                     ToolStripStatusLabel1.Text = "The selected .COD(s) could not be saved. " & Refusal
@@ -325,12 +325,12 @@ Partial Public Class Form1
 
             ' Unlike SaveCOD, this uses every listed item, not just the selected ones.
             For Each Selected As String In JavaLoaderBox.Items
-                My.MySettings.Default.CodList = My.MySettings.Default.CodList + " " + Selected + " "
+                My.Settings.CodList = My.Settings.CodList + " " + Selected + " "
             Next
 
             Dim CodRemove As New Process()
             Dim Parameters As New ProcessStartInfo("JavaLoader.exe",
-                                                   " -u -w" + DevicePass.Text + " save " + My.MySettings.Default.CodList)
+                                                   " -u -w" + DevicePass.Text + " save " + My.Settings.CodList)
             Parameters.UseShellExecute = False
             Parameters.CreateNoWindow = True
             Parameters.RedirectStandardOutput = True
@@ -340,7 +340,7 @@ Partial Public Class Form1
             ' The modules must be saved before they can be moved into Dump.
             Dim Refusal As String = LoaderRefusal(CodRemove)
 
-            My.MySettings.Default.CodList = ""
+            My.Settings.CodList = ""
 
             If Refusal IsNot Nothing Then
                 ToolStripStatusLabel1.Text = "The .COD(s) could not be saved. " & Refusal
@@ -476,7 +476,7 @@ Partial Public Class Form1
     Sub InstallCOD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InstallCOD.Click
         ' The list is emptied both before and after the load, so names left over from another
         ' command never reach the load arguments.
-        My.MySettings.Default.CodList = ""
+        My.Settings.CodList = ""
 
         ToolStripStatusLabel1.Text = "Browsing... (Select your .cod/.jad files to install)"
 
@@ -493,12 +493,12 @@ Partial Public Class Form1
             For Each codPath As String In OpenFileDialog1.FileNames
                 ' Full paths are quoted and joined with a trailing space, so a path containing a
                 ' space stays one argument.
-                My.MySettings.Default.CodList = My.MySettings.Default.CodList + """" + codPath + """ "
+                My.Settings.CodList = My.Settings.CodList + """" + codPath + """ "
             Next
 
             Dim CodInstall As New Process()
             Dim Parameters As New ProcessStartInfo("JavaLoader.exe",
-                                                   " -u -w" + DevicePass.Text + " load " + My.MySettings.Default.CodList)
+                                                   " -u -w" + DevicePass.Text + " load " + My.Settings.CodList)
             Parameters.UseShellExecute = False
             Parameters.CreateNoWindow = True
             Parameters.RedirectStandardOutput = True
@@ -521,7 +521,7 @@ Partial Public Class Form1
             MsgBox("You did not choose any .COD(s). Please choose some .COD(s) to install.")
         End If
 
-        My.MySettings.Default.CodList = ""
+        My.Settings.CodList = ""
     End Sub
 
     Sub Screenshot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Screenshot.Click
@@ -725,26 +725,26 @@ Partial Public Class Form1
         ' Process.Start opens the URL in the default browser. The setting values are inserted into
         ' the status text as they are, without URL encoding.
         Process.Start("http://www.twitter.com?status=@WelsaZa I just Shrunk My " +
-                      My.MySettings.Default.OSFolderBox + " OS from " + My.MySettings.Default.TweetSize +
-                      " to " + My.MySettings.Default.TweetShrunkSize + " using AlviVex: " +
+                      My.Settings.OSFolderBox + " OS from " + My.Settings.TweetSize +
+                      " to " + My.Settings.TweetShrunkSize + " using AlviVex: " +
                       "Shrink-A-OS")
     End Sub
 
     Private Sub LaunchLoaderAfterShrinkToolStripMenuItem_Click(sender As Object, e As EventArgs) _
         Handles LaunchLoaderAfterShrinkToolStripMenuItem.Click
         If LaunchLoaderAfterShrinkToolStripMenuItem.Checked = True Then
-            My.MySettings.Default.AutoLoader = True
+            My.Settings.AutoLoader = True
         Else
-            My.MySettings.Default.AutoLoader = False
+            My.Settings.AutoLoader = False
         End If
     End Sub
 
     Private Sub SaveSettingsOnShrinkToolStripMenuItem_Click(sender As Object, e As EventArgs) _
         Handles SaveSettingsOnShrinkToolStripMenuItem.Click
         If SaveSettingsOnShrinkToolStripMenuItem.Checked = True Then
-            My.MySettings.Default.SaveSettingsOnShrink = True
+            My.Settings.SaveSettingsOnShrink = True
         Else
-            My.MySettings.Default.SaveSettingsOnShrink = False
+            My.Settings.SaveSettingsOnShrink = False
         End If
     End Sub
 
@@ -771,14 +771,14 @@ Partial Public Class Form1
 
             ' Declining stores False and hides Advanced, the same result as unchecking the item.
             If intResult = MsgBoxResult.Yes Then
-                My.MySettings.Default.ShowOverTheTop = True
+                My.Settings.ShowOverTheTop = True
                 Advanced.Show()
             Else
-                My.MySettings.Default.ShowOverTheTop = False
+                My.Settings.ShowOverTheTop = False
                 Advanced.Hide()
             End If
         Else
-            My.MySettings.Default.ShowOverTheTop = False
+            My.Settings.ShowOverTheTop = False
             Advanced.Hide()
         End If
     End Sub
@@ -791,9 +791,9 @@ Partial Public Class Form1
     Sub AutoTweetToolStripMenuItem1_Click(sender As Object, e As EventArgs) _
         Handles AutoTweetToolStripMenuItem1.Click
         If AutoTweetToolStripMenuItem1.Checked = True Then
-            My.MySettings.Default.AutoTweet = True
+            My.Settings.AutoTweet = True
         Else
-            My.MySettings.Default.AutoTweet = False
+            My.Settings.AutoTweet = False
         End If
     End Sub
 
@@ -827,7 +827,7 @@ Partial Public Class Form1
             Dim Refusal As String = LoaderRefusal(AppsBackup)
 
             ' Nothing here fills CodList. Clearing it only removes leftovers from another command.
-            My.MySettings.Default.CodList = ""
+            My.Settings.CodList = ""
 
             If Refusal IsNot Nothing Then
                 ToolStripStatusLabel1.Text = "The Apps could not be saved. " & Refusal

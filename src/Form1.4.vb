@@ -276,40 +276,40 @@ Partial Public Class Form1
     ''' The master box is set as well, so calls from code such as SelectAll or load leave it
     ''' matching its members. The other group setters follow the same pattern.
     ''' </summary>
-    Public Sub RemoveAllLangs(ByVal Variable As Boolean)
-        RemoveLangs.Checked = Variable
-        Afrikaans.Checked = Variable
-        Arabic.Checked = Variable
-        Catalan.Checked = Variable
-        Chinese.Checked = Variable
-        Czech.Checked = Variable
-        Danish.Checked = Variable
-        Dutch.Checked = Variable
-        French.Checked = Variable
-        Galician.Checked = Variable
-        German.Checked = Variable
-        Greek.Checked = Variable
-        Hebrew.Checked = Variable
-        Hindi.Checked = Variable
-        Hungarian.Checked = Variable
-        Indonesian.Checked = Variable
-        Italian.Checked = Variable
-        Japanese.Checked = Variable
-        Korean.Checked = Variable
-        Norwegian.Checked = Variable
-        Polish.Checked = Variable
-        Portuguese.Checked = Variable
-        Romanian.Checked = Variable
-        Russian.Checked = Variable
-        Spanish.Checked = Variable
-        Swedish.Checked = Variable
-        Thai.Checked = Variable
-        Turkish.Checked = Variable
-        UKEnglish.Checked = Variable
-        Vietnamese.Checked = Variable
-        Financial.Checked = Variable
-        Legal.Checked = Variable
-        Medical.Checked = Variable
+    Public Sub RemoveAllLangs(ByVal Checked As Boolean)
+        RemoveLangs.Checked = Checked
+        Afrikaans.Checked = Checked
+        Arabic.Checked = Checked
+        Catalan.Checked = Checked
+        Chinese.Checked = Checked
+        Czech.Checked = Checked
+        Danish.Checked = Checked
+        Dutch.Checked = Checked
+        French.Checked = Checked
+        Galician.Checked = Checked
+        German.Checked = Checked
+        Greek.Checked = Checked
+        Hebrew.Checked = Checked
+        Hindi.Checked = Checked
+        Hungarian.Checked = Checked
+        Indonesian.Checked = Checked
+        Italian.Checked = Checked
+        Japanese.Checked = Checked
+        Korean.Checked = Checked
+        Norwegian.Checked = Checked
+        Polish.Checked = Checked
+        Portuguese.Checked = Checked
+        Romanian.Checked = Checked
+        Russian.Checked = Checked
+        Spanish.Checked = Checked
+        Swedish.Checked = Checked
+        Thai.Checked = Checked
+        Turkish.Checked = Checked
+        UKEnglish.Checked = Checked
+        Vietnamese.Checked = Checked
+        Financial.Checked = Checked
+        Legal.Checked = Checked
+        Medical.Checked = Checked
     End Sub
 
     Public Sub RemoveGames_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveGames.Click
@@ -321,19 +321,19 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Public Sub RemoveAllGames(ByVal Variable As Boolean)
-        RemoveGames.Checked = Variable
-        BlockBreaker.Checked = Variable
-        Bejeweled.Checked = Variable
-        Brickbreaker.Checked = Variable
-        Klondike.Checked = Variable
-        Monoply.Checked = Variable
-        Peggle.Checked = Variable
-        Sudoku.Checked = Variable
-        Tetris.Checked = Variable
-        Texas.Checked = Variable
-        TheSims.Checked = Variable
-        WordMole.Checked = Variable
+    Public Sub RemoveAllGames(ByVal Checked As Boolean)
+        RemoveGames.Checked = Checked
+        BlockBreaker.Checked = Checked
+        Bejeweled.Checked = Checked
+        Brickbreaker.Checked = Checked
+        Klondike.Checked = Checked
+        Monoply.Checked = Checked
+        Peggle.Checked = Checked
+        Sudoku.Checked = Checked
+        Tetris.Checked = Checked
+        Texas.Checked = Checked
+        TheSims.Checked = Checked
+        WordMole.Checked = Checked
     End Sub
 
 
@@ -346,11 +346,11 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Public Sub RemoveDocs2Go(ByVal Variable As Boolean)
-        RemoveDocsToGo.Checked = Variable
-        SheetToGo.Checked = Variable
-        SlideshowsToGo.Checked = Variable
-        WordToGo.Checked = Variable
+    Public Sub RemoveDocs2Go(ByVal Checked As Boolean)
+        RemoveDocsToGo.Checked = Checked
+        SheetToGo.Checked = Checked
+        SlideshowsToGo.Checked = Checked
+        WordToGo.Checked = Checked
     End Sub
 
     Protected Overloads Sub RemoveIM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveIM.Click
@@ -362,21 +362,21 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Public Sub RemoveIMs(ByVal Variable As Boolean)
-        RemoveIM.Checked = Variable
-        AIM.Checked = Variable
-        BBM.Checked = Variable
-        Facebook.Checked = Variable
-        Fetion.Checked = Variable
-        Feeds.Checked = Variable
-        Flickr.Checked = Variable
-        Gmail.Checked = Variable
-        Google.Checked = Variable
-        ICQ.Checked = Variable
-        MSN.Checked = Variable
-        MySpace.Checked = Variable
-        Twitter.Checked = Variable
-        Yahoo.Checked = Variable
+    Public Sub RemoveIMs(ByVal Checked As Boolean)
+        RemoveIM.Checked = Checked
+        AIM.Checked = Checked
+        BBM.Checked = Checked
+        Facebook.Checked = Checked
+        Fetion.Checked = Checked
+        Feeds.Checked = Checked
+        Flickr.Checked = Checked
+        Gmail.Checked = Checked
+        Google.Checked = Checked
+        ICQ.Checked = Checked
+        MSN.Checked = Checked
+        MySpace.Checked = Checked
+        Twitter.Checked = Checked
+        Yahoo.Checked = Checked
     End Sub
 
 
@@ -389,20 +389,20 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Public Sub RemoveAllFonts(ByVal Variable As Boolean)
-        RemoveFonts.Checked = Variable
-        Arial.Checked = Variable
-        ArabicFont.Checked = Variable
-        Courier.Checked = Variable
-        European.Checked = Variable
-        Georgia.Checked = Variable
-        Indic.Checked = Variable
-        JapaneseFont.Checked = Variable
-        Misc.Checked = Variable
-        Tahoma.Checked = Variable
-        Times.Checked = Variable
-        Trebuchet.Checked = Variable
-        Verdana.Checked = Variable
+    Public Sub RemoveAllFonts(ByVal Checked As Boolean)
+        RemoveFonts.Checked = Checked
+        Arial.Checked = Checked
+        ArabicFont.Checked = Checked
+        Courier.Checked = Checked
+        European.Checked = Checked
+        Georgia.Checked = Checked
+        Indic.Checked = Checked
+        JapaneseFont.Checked = Checked
+        Misc.Checked = Checked
+        Tahoma.Checked = Checked
+        Times.Checked = Checked
+        Trebuchet.Checked = Checked
+        Verdana.Checked = Checked
     End Sub
 
 
@@ -418,16 +418,16 @@ Partial Public Class Form1
     ''' <summary>
     ''' Ringtones is cleared with the group but never set by it; SelectAll asks about it separately.
     ''' </summary>
-    Public Sub RemoveDefault(ByVal Variable As Boolean)
-        RemoveDefaults.Checked = Variable
-        Backgrounds.Checked = Variable
-        Music.Checked = Variable
+    Public Sub RemoveDefault(ByVal Checked As Boolean)
+        RemoveDefaults.Checked = Checked
+        Backgrounds.Checked = Checked
+        Music.Checked = Checked
         ' Turning the group on keeps whatever the user chose for Ringtones.
-        If Variable = False Then
+        If Checked = False Then
             Ringtones.Checked = False
         End If
-        Themes.Checked = Variable
-        Videos.Checked = Variable
+        Themes.Checked = Checked
+        Videos.Checked = Checked
     End Sub
 
     Protected Overloads Sub RemoveAllApps_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveAllApps.Click
@@ -442,48 +442,48 @@ Partial Public Class Form1
     ''' Backgrounds, Themes and Videos also belong to the defaults group, so toggling this master
     ''' box changes them too.
     ''' </summary>
-    Public Sub RemoveApps(ByVal Variable As Boolean)
-        RemoveAllApps.Checked = Variable
-        AppWorld.Checked = Variable
-        AppCenter.Checked = Variable
-        ATTHotSpot.Checked = Variable
-        Backup.Checked = Variable
-        BBMaps.Checked = Variable
-        CityID.Checked = Variable
-        DoDCerts.Checked = Variable
-        Backgrounds.Checked = Variable
-        Themes.Checked = Variable
-        Videos.Checked = Variable
-        EventLog.Checked = Variable
-        HelpFiles.Checked = Variable
-        ITPolicyViewer.Checked = Variable
-        LunarCalendar.Checked = Variable
-        MemoPad.Checked = Variable
-        MusicCN.Checked = Variable
-        Movitalk.Checked = Variable
-        MyFaves.Checked = Variable
-        Stock.Checked = Variable
-        OTAUpgrade.Checked = Variable
-        PassApps.Checked = Variable
-        Podcasts.Checked = Variable
-        SetupWiz.Checked = Variable
-        SimCard.Checked = Variable
-        Slacker.Checked = Variable
-        SuretypeT12.Checked = Variable
-        SMime.Checked = Variable
-        MobileBackup.Checked = Variable
-        Tasks.Checked = Variable
-        TeleNav.Checked = Variable
-        TTY.Checked = Variable
-        VcastMusic.Checked = Variable
-        Vcast.Checked = Variable
-        VZWPTT.Checked = Variable
-        VVM.Checked = Variable
-        Vodafone.Checked = Variable
-        VNR.Checked = Variable
-        VAD.Checked = Variable
-        VZNav.Checked = Variable
-        YouTube.Checked = Variable
+    Public Sub RemoveApps(ByVal Checked As Boolean)
+        RemoveAllApps.Checked = Checked
+        AppWorld.Checked = Checked
+        AppCenter.Checked = Checked
+        ATTHotSpot.Checked = Checked
+        Backup.Checked = Checked
+        BBMaps.Checked = Checked
+        CityID.Checked = Checked
+        DoDCerts.Checked = Checked
+        Backgrounds.Checked = Checked
+        Themes.Checked = Checked
+        Videos.Checked = Checked
+        EventLog.Checked = Checked
+        HelpFiles.Checked = Checked
+        ITPolicyViewer.Checked = Checked
+        LunarCalendar.Checked = Checked
+        MemoPad.Checked = Checked
+        MusicCN.Checked = Checked
+        Movitalk.Checked = Checked
+        MyFaves.Checked = Checked
+        Stock.Checked = Checked
+        OTAUpgrade.Checked = Checked
+        PassApps.Checked = Checked
+        Podcasts.Checked = Checked
+        SetupWiz.Checked = Checked
+        SimCard.Checked = Checked
+        Slacker.Checked = Checked
+        SuretypeT12.Checked = Checked
+        SMime.Checked = Checked
+        MobileBackup.Checked = Checked
+        Tasks.Checked = Checked
+        TeleNav.Checked = Checked
+        TTY.Checked = Checked
+        VcastMusic.Checked = Checked
+        Vcast.Checked = Checked
+        VZWPTT.Checked = Checked
+        VVM.Checked = Checked
+        Vodafone.Checked = Checked
+        VNR.Checked = Checked
+        VAD.Checked = Checked
+        VZNav.Checked = Checked
+        YouTube.Checked = Checked
     End Sub
 
 
@@ -622,24 +622,24 @@ Partial Public Class Form1
             ' of the same name already in RemovedFiles. A missing folder makes GetFiles throw
             ' instead of yielding nothing.
             For Each ToGo In My.Computer.FileSystem.GetFiles(InstallDir & "\Java\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
-                Dim foo As New FileInfo(ToGo)
-                My.Computer.FileSystem.MoveFile(ToGo, InstallDir & "\Java\" & "RemovedFiles\" & foo.Name, True)
+                Dim ToGoInfo As New FileInfo(ToGo)
+                My.Computer.FileSystem.MoveFile(ToGo, InstallDir & "\Java\" & "RemovedFiles\" & ToGoInfo.Name, True)
             Next
 
         ElseIf Command = "ShrinkALX" Then
             ' The package root is searched, but matches go into the same Java\RemovedFiles folder
             ' as Java files.
             For Each ToGo In My.Computer.FileSystem.GetFiles(InstallDir & "\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
-                Dim foo As New FileInfo(ToGo)
-                My.Computer.FileSystem.MoveFile(ToGo, InstallDir & "\Java\" & "RemovedFiles\" & foo.Name, True)
+                Dim ToGoInfo As New FileInfo(ToGo)
+                My.Computer.FileSystem.MoveFile(ToGo, InstallDir & "\Java\" & "RemovedFiles\" & ToGoInfo.Name, True)
             Next
 
         ElseIf Command = "PutBack" Then
             ' Everything matching in RemovedFiles goes back into Java, except the .alx files that
             ' ShrinkALX took from the package root: they go back to the root.
             For Each ToGo In My.Computer.FileSystem.GetFiles(InstallDir & "\Java\" & "RemovedFiles\", FileIO.SearchOption.SearchTopLevelOnly, SearchString)
-                Dim foo As New FileInfo(ToGo)
-                My.Computer.FileSystem.MoveFile(ToGo, InstallDir & If(foo.Extension.ToLower() = ".alx", "\", "\Java\") & foo.Name, True)
+                Dim ToGoInfo As New FileInfo(ToGo)
+                My.Computer.FileSystem.MoveFile(ToGo, InstallDir & If(ToGoInfo.Extension.ToLower() = ".alx", "\", "\Java\") & ToGoInfo.Name, True)
             Next
 
         ElseIf Command = "LiveShrink" Then

@@ -4,7 +4,7 @@ Imports System.Xml
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "MD5 Checker"
+#Region "Latest OS"
     ''' <summary>
     ''' Maps the chosen handset entry to its model number and passes it to GrabLatest with
     ''' LatestOS.txt. Each test is a separate If, so an entry with no matching branch only changes

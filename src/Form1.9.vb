@@ -139,9 +139,7 @@ Partial Public Class Form1
     End Sub
 
     'OS Shrink - 8330 selected
-    Public Sub CurveComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox8330.SelectedIndexChanged
-        ' The handler name says Curve, but it is wired to ComboBox8330 and writes the shared Radio
-        ' field.
+    Public Sub ComboBox8330_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox8330.SelectedIndexChanged
         Radio.Text = ComboBox8330.SelectedItem
     End Sub
 
@@ -156,32 +154,27 @@ Partial Public Class Form1
     End Sub
 
     'OS Shrink - 9500 selected
-    Public Sub Radio9500ComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox9500.SelectedIndexChanged
-        ' The handler name mentions Radio9500, but it is wired to ComboBox9500.
+    Public Sub ComboBox9500_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox9500.SelectedIndexChanged
         Radio.Text = ComboBox9500.SelectedItem
     End Sub
 
     'OS Shrink - 9530 selected
-    Public Sub Radio9530ComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox9530.SelectedIndexChanged
-        ' The handler name mentions Radio9530, but it is wired to ComboBox9530.
+    Public Sub ComboBox9530_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox9530.SelectedIndexChanged
         Radio.Text = ComboBox9530.SelectedItem
     End Sub
 
     'OS Shrink - 9000 (Bold) selected
-    Public Sub BoldComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox9000.SelectedIndexChanged
-        ' The handler name says Bold, but it is wired to ComboBox9000.
+    Public Sub ComboBox9000_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox9000.SelectedIndexChanged
         Radio.Text = ComboBox9000.SelectedItem
     End Sub
 
     'OS Shrink - 9630 (Tour) selected
-    Public Sub TourComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox9630.SelectedIndexChanged
-        ' The handler name says Tour, but it is wired to ComboBox9630.
+    Public Sub ComboBox9630_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox9630.SelectedIndexChanged
         Radio.Text = ComboBox9630.SelectedItem
     End Sub
 
     'OS Shrink - 8520 (Gemini) selected
-    Public Sub GeminiComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox8520.SelectedIndexChanged
-        ' The handler name says Gemini, but it is wired to ComboBox8520.
+    Public Sub ComboBox8520_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox8520.SelectedIndexChanged
         Radio.Text = ComboBox8520.SelectedItem
     End Sub
 
